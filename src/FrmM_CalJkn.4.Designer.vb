@@ -1,0 +1,52 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_P702 As TabPage
+    Friend WithEvents Bt_Help0702 As Button
+    Friend WithEvents Gpb_gm0725 As GroupBox
+    Friend WithEvents Pnl_gm0705 As Panel
+    Friend WithEvents Label243 As Label
+    Friend WithEvents Txt_gm0712 As TextBox
+    Friend WithEvents Opt_gm0746 As RadioButton
+    Friend WithEvents Opt_gm0747 As RadioButton
+    Friend WithEvents Gpb_gm0724 As GroupBox
+    Friend WithEvents Pnl_gm0703 As Panel
+    Friend WithEvents Label204 As Label
+    Friend WithEvents Label203 As Label
+    Friend WithEvents Txt_gm0711 As TextBox
+    Friend WithEvents Opt_gm0739 As RadioButton
+    Friend WithEvents Opt_gm0740 As RadioButton
+    Friend WithEvents Gpb_gm0720 As GroupBox
+    Friend WithEvents Opt_gm0733 As RadioButton
+    Friend WithEvents Opt_gm0734 As RadioButton
+    Friend WithEvents Gpb_gm0717 As GroupBox
+    Friend WithEvents Opt_gm0721 As RadioButton
+    Friend WithEvents Opt_gm0722 As RadioButton
+    Friend WithEvents Pnl_gm0714 As Panel
+    Friend WithEvents Pnl_gm0711 As Panel
+    Friend WithEvents Cmb_gm0701 As ComboBox
+    Friend WithEvents Btn_gm0712 As Button
+    Friend WithEvents Btn_gm0714 As Button
+    Friend WithEvents Btn_gm0710 As Button
+    Friend WithEvents Btn_gm0711 As Button
+    Friend WithEvents Btn_gm0713 As Button
+    Friend WithEvents Chk_gm0721 As CheckBox
+    Friend WithEvents Label179 As Label
+    Friend WithEvents GridofKuiTob As AEC_GRID
+    Friend WithEvents Gpb_gm0716 As GroupBox
+    Friend WithEvents Pnl_gm0704 As Panel
+    Friend WithEvents Chk_gm0708 As CheckBox
+    Friend WithEvents Chk_gm0707 As CheckBox
+    Friend WithEvents Chk_gm0706 As CheckBox
+    Friend WithEvents Chk_gm0705 As CheckBox
+    Friend WithEvents Label241 As Label
+    Friend WithEvents Pnl_gm0700 As Panel
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Txt_gm0703 As TextBox
+    Friend WithEvents Txt_gm0706 As TextBox
+    Friend WithEvents Txt_gm0704 As TextBox
+    Friend WithEvents Txt_gm0705 As TextBox
+    Friend WithEvents Chk_gm0704 As CheckBox
+    Friend WithEvents Chk_gm0703 As CheckBox
+    Friend WithEvents Chk_gm0702 As CheckBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmM_JbkDat_PC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0203 As System.Windows.Forms.TextBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0204 As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0205 As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0207 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0206 As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Pic_gm0201 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_P205 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0207 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0202 As System.Windows.Forms.CheckBox
+    Friend WithEvents GridofHoro1 As AEC_GRID
+    Friend WithEvents GridofHoro0 As AEC_GRID
+    Friend WithEvents Btn_gm0224 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0223 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0222 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0221 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0220 As System.Windows.Forms.Button
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0214 As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0213 As System.Windows.Forms.TextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Btn_gm0203 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0202 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0201 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0200 As System.Windows.Forms.Button
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0200 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pic_gm0202 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0208 As GroupBox
+    Friend WithEvents Label76 As Label
+    Friend WithEvents Label161 As Label
+    Friend WithEvents Label77 As Label
+    Friend WithEvents Txt_gm0218 As TextBox
+    Friend WithEvents Txt_gm0217 As TextBox
+    Friend WithEvents Txt_gm0216 As TextBox
+    Friend WithEvents Label79 As Label
+    Friend WithEvents Txt_gm0215 As TextBox
+    Friend WithEvents Label164 As Label
+    Friend WithEvents Label80 As Label
+End Class

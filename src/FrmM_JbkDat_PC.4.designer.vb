@@ -1,0 +1,52 @@
+Partial Class FrmM_JbkDat_PC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bt_Help0205 As System.Windows.Forms.Button
+    Friend WithEvents Tab_P206 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0207 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0211 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofHoroLen As GARDENIA_GRID
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0214 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0213 As System.Windows.Forms.RadioButton
+    Friend WithEvents Chk_gm0200 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pic_gm0204 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_P207 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0214 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0213 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label549 As System.Windows.Forms.Label
+    Friend WithEvents Label548 As System.Windows.Forms.Label
+    Friend WithEvents Label546 As System.Windows.Forms.Label
+    Friend WithEvents Label547 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0228 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0227 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0210 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0209 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0208 As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_gm0204 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0203 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0202 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0201 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0226 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0225 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0224 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0223 As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_gm0207 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bt_Help0208 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0212 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0200 As System.Windows.Forms.TextBox
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0221 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0204 As System.Windows.Forms.Panel
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Label251 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0222 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm0205 As System.Windows.Forms.Panel
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0220 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0223 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmM_KuiSun
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class FrmM_OthGykB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C005 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P500 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0500 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofGPow00 As AEC_GRID
+    Friend WithEvents Gpb_gm0501 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0502 As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_gm0502 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0509A As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0509B As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0509A As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0500B As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0500A As System.Windows.Forms.RadioButton
+    Friend WithEvents Chk_gm0501 As System.Windows.Forms.CheckBox
+    Friend WithEvents Cmb_gm0500 As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_gm0500 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0504 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0501 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0503 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0502 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0506A As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0508A As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0505 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0506 As System.Windows.Forms.TextBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0507A As System.Windows.Forms.Panel
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0504 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0508A As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0506A As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0505A As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0507A As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0508A As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0507A As System.Windows.Forms.RadioButton
+    Friend WithEvents Pic_gm0500 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0506B As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0508B As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0506B As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0505B As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0507B As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0508B As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0507B As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0507B As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0507 As System.Windows.Forms.TextBox
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0508B As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0508 As System.Windows.Forms.TextBox
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0509 As System.Windows.Forms.TextBox
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+End Class

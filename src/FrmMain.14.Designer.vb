@@ -1,0 +1,49 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuItem_Dsp_Moshiki As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0022 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0021 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P005 As System.Windows.Forms.TabPage
+    Friend WithEvents Btn_gm0027 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0026 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox48 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label281 As System.Windows.Forms.Label
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents Panel54 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0092 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0093 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0094 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel55 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0089 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0090 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0091 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel40 As System.Windows.Forms.Panel
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Label265 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel42 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0056 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0057 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0058 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel43 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0059 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0060 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0061 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel46 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0068 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0069 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0070 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+End Class

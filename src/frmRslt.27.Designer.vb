@@ -1,0 +1,56 @@
+Partial Class frmRslt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl_gm3047 As Label
+    Friend WithEvents Lbl_gm3045 As Label
+    Friend WithEvents Panel185 As Panel
+    Friend WithEvents Cmb_hk003 As ComboBox
+    Friend WithEvents Label594 As Label
+    Friend WithEvents Label595 As Label
+    Friend WithEvents Lbl_gm3032 As Label
+    Friend WithEvents Pnl_gm3004 As Panel
+    Friend WithEvents Btn_gm319 As Button
+    Friend WithEvents Btn_gm318 As Button
+    Friend WithEvents Btn_gm317 As Button
+    Friend WithEvents Btn_gm316 As Button
+    Friend WithEvents Cmb_gm304 As ComboBox
+    Friend WithEvents GridofRslt03 As GARDENIA_GRID
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents Btn_gm023 As Button
+    Friend WithEvents Btn_gm022 As Button
+    Friend WithEvents Btn_gm021 As Button
+    Friend WithEvents Btn_gm020 As Button
+    Friend WithEvents Lbl_gmKnt0000 As Label
+    Friend WithEvents Panel29 As Panel
+    Friend WithEvents Btn_gm027 As Button
+    Friend WithEvents Btn_gm026 As Button
+    Friend WithEvents Btn_gm025 As Button
+    Friend WithEvents Btn_gm024 As Button
+    Friend WithEvents Lbl_gmKnt0001 As Label
+    Friend WithEvents Panel49 As Panel
+    Friend WithEvents Btn_gm039 As Button
+    Friend WithEvents Btn_gm038 As Button
+    Friend WithEvents Btn_gm037 As Button
+    Friend WithEvents Btn_gm036 As Button
+    Friend WithEvents Lbl_gmKnt0004 As Label
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents Btn_gm123 As Button
+    Friend WithEvents Btn_gm122 As Button
+    Friend WithEvents Btn_gm121 As Button
+    Friend WithEvents Btn_gm120 As Button
+    Friend WithEvents Lbl_gmKnt1000 As Label
+    Friend WithEvents Panel52 As Panel
+    Friend WithEvents Btn_gm127 As Button
+    Friend WithEvents Btn_gm126 As Button
+    Friend WithEvents Btn_gm125 As Button
+    Friend WithEvents Btn_gm124 As Button
+    Friend WithEvents Lbl_gmKnt1001 As Label
+    Friend WithEvents Panel59 As Panel
+    Friend WithEvents Btn_gm139 As Button
+    Friend WithEvents Btn_gm138 As Button
+    Friend WithEvents Btn_gm137 As Button
+    Friend WithEvents Btn_gm136 As Button
+    Friend WithEvents Lbl_gmKnt1004 As Label
+    Friend WithEvents Panel19 As Panel
+    Friend WithEvents Btn_gm223 As Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmRslt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_gm329 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm328 As System.Windows.Forms.Button
+    Friend WithEvents Cmb_gm305 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel188 As System.Windows.Forms.Panel
+    Friend WithEvents Btn_gm035 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm034 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm033 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm032 As System.Windows.Forms.Button
+    Friend WithEvents Lbl_gmKnt0005 As System.Windows.Forms.Label
+    Friend WithEvents Panel189 As System.Windows.Forms.Panel
+    Friend WithEvents Panel190 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_nm0081 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0073 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0074 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0072 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_nm0080 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0071 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0070 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0005 As System.Windows.Forms.Panel
+    Friend WithEvents Btn_gm031 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm030 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm029 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm028 As System.Windows.Forms.Button
+    Friend WithEvents Cmb_gm005 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel192 As System.Windows.Forms.Panel
+    Friend WithEvents Btn_gm135 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm134 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm133 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm132 As System.Windows.Forms.Button
+    Friend WithEvents Lbl_gmKnt1005 As System.Windows.Forms.Label
+    Friend WithEvents Panel193 As System.Windows.Forms.Panel
+    Friend WithEvents Panel194 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_nm1081 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1073 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1074 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1072 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_nm1080 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1071 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm1070 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm1005 As System.Windows.Forms.Panel
+    Friend WithEvents Btn_gm131 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm130 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm129 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm128 As System.Windows.Forms.Button
+    Friend WithEvents Cmb_gm105 As System.Windows.Forms.ComboBox
+    Friend WithEvents GridofRsltPst00 As AEC_GRID
+    Friend WithEvents GridofRsltPst01 As AEC_GRID
+    Friend WithEvents GridofRsltPst02 As AEC_GRID
+    Friend WithEvents GridofRsltPst03 As AEC_GRID
+End Class
