@@ -1,7 +1,7 @@
 #Region "使用クラス一覧"
 Imports System.Drawing.Drawing2D
 Imports GARDENIAList.GARDENIAList
-Imports GARDENIA_DOCUNAVI
+Imports AEC_DOCUNAVI
 Imports Wellerex.StrTool
 #End Region
 
@@ -404,7 +404,7 @@ Module Draw_KuiSun
     ''' of Grid. Ckx is whatever the last DrawKuiSun or Draw_Kui_Hokyo left; it is not recomputed
     ''' here.
     ''' </summary>
-    Public Sub Draw_Kui_Juten(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID, ByVal leng As Double)
+    Public Sub Draw_Kui_Juten(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID, ByVal leng As Double)
 
 
         Pic_bm.Clear(Drawing.Color.Black)
@@ -566,7 +566,7 @@ Module Draw_KuiSun
     ''' lines across the pile instead of filled spans, and it also relies on Ckx left by an earlier
     ''' call.
     ''' </summary>
-    Public Sub Draw_Kui_Tgt(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID, ByVal leng As Double)
+    Public Sub Draw_Kui_Tgt(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID, ByVal leng As Double)
 
         Pic_bm.Clear(Drawing.Color.Black)
 
@@ -956,7 +956,7 @@ Module Draw_KuiSun
     ''' Draws the side friction distribution beside the pile, scaled from the pile head to the
     ''' lowest virtual ground. Index picks the pile through KuHNum and kuiNum.
     ''' </summary>
-    Public Sub Draw_Kui_TKj(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Public Sub Draw_Kui_TKj(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Grid As AEC_GRID, ByVal Index As Integer)
 
         '*****************************************************************************
         '           名称：地盤条件を描画

@@ -6,7 +6,7 @@ Partial Module Draw_PCData
     '**   引き数  m : ﾃﾞｰﾀｸﾞﾘｯﾄﾞの行
     '**           n : ﾃﾞｰﾀｸﾞﾘｯﾄﾞの列
     '****************************************************************************
-    Public Sub DrawHoroLength(m As Integer, n As Integer, Grid As GARDENIA_GRID, Pic_bm As System.Drawing.Graphics, Pic_gm As System.Windows.Forms.PictureBox)
+    Public Sub DrawHoroLength(m As Integer, n As Integer, Grid As AEC_GRID, Pic_bm As System.Drawing.Graphics, Pic_gm As System.Windows.Forms.PictureBox)
         Dim i, k As Single
         ' W(0) to W(16) hold the layout. W(8), W(13) and W(14) take different meanings later in
         ' the method.

@@ -221,12 +221,12 @@ Partial Public Class FrmM_CalJkn
         Grid.Columns(9).Width = 65
         Grid.Columns(10).Width = 65
 
-        Grid.set_AEC_HelpMsgTxt(0, 0, "フレーム計算における上部工の断面の取り方を指定します")
-        Grid.set_AEC_HelpMsgTxt(1, 0, "フレーム計算に用いる杭諸元を杭列における杭本数で指定します")
-        Grid.set_AEC_HelpMsgTxt(2, 0, "フレーム計算に用いる杭諸元を杭列における杭本数入力画面を開きます")
-        Grid.set_AEC_HelpMsgTxt(3, 0, "設計震度の設定方法を指定します")
-        Grid.set_AEC_HelpMsgTxt(4, 0, "設計震度を入力します")
-        Grid.set_AEC_HelpMsgTxt(5, 0, "加速度応答スペクトルによる設計震度の算定画面を開きます")
+        Grid.AEC_HelpMsgTxt(0, 0) = "フレーム計算における上部工の断面の取り方を指定します"
+        Grid.AEC_HelpMsgTxt(1, 0) = "フレーム計算に用いる杭諸元を杭列における杭本数で指定します"
+        Grid.AEC_HelpMsgTxt(2, 0) = "フレーム計算に用いる杭諸元を杭列における杭本数入力画面を開きます"
+        Grid.AEC_HelpMsgTxt(3, 0) = "設計震度の設定方法を指定します"
+        Grid.AEC_HelpMsgTxt(4, 0) = "設計震度を入力します"
+        Grid.AEC_HelpMsgTxt(5, 0) = "加速度応答スペクトルによる設計震度の算定画面を開きます"
 
         Grid.AEC_SelectCellColor_Flg = True
         Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1

@@ -22,10 +22,10 @@ Partial Class FrmM_CalJkn
     Friend WithEvents Opt_gm0755 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0754 As System.Windows.Forms.RadioButton
     Friend WithEvents Gpb_gm0719 As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofBKS_Name As Wellerex.GARDENIA_GRID
+    Friend WithEvents GridofBKS_Name As Wellerex.AEC_GRID
     Friend WithEvents Opt_gm0720 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0719 As System.Windows.Forms.RadioButton
-    Friend WithEvents GridofCaseName As Wellerex.GARDENIA_GRID
+    Friend WithEvents GridofCaseName As Wellerex.AEC_GRID
     Friend WithEvents Gpb_gm0718 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm0718 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0717 As System.Windows.Forms.RadioButton

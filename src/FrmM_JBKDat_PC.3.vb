@@ -14,7 +14,7 @@ Partial Public Class FrmM_JbkDat_PC
     ''' 9 position clashes with Dn. Only a row that passes all four gets O.K. in blue. If the grid
     ''' holds fewer than HNum rows, nothing is written.
     ''' </summary>
-    Private Sub Set_Grid_HoroLen_Chk_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_HoroLen_Chk_Data(ByVal Grid As AEC_GRID)
 
         '********************************************************************************
         '　機能：グリッドビューに補顎長さデータを設定する

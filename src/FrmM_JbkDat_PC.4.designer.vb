@@ -5,7 +5,7 @@ Partial Class FrmM_JbkDat_PC
     Friend WithEvents Tab_P206 As System.Windows.Forms.TabPage
     Friend WithEvents Bt_Help0207 As System.Windows.Forms.Button
     Friend WithEvents Gpb_gm0211 As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofHoroLen As GARDENIA_GRID
+    Friend WithEvents GridofHoroLen As AEC_GRID
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm0214 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0213 As System.Windows.Forms.RadioButton

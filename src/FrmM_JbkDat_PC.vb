@@ -49,7 +49,7 @@ Partial Public Class FrmM_JbkDat_PC
     ''' </summary>
     Public Pic_gm() As PictureBox
     Public Txt_gm20() As TextBox
-    Public GridofHoro() As GARDENIA_GRID
+    Public GridofHoro() As AEC_GRID
     Public Opt_gm20() As RadioButton
     Public Chk_gm20() As CheckBox
     ''' <summary>

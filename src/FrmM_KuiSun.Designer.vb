@@ -74,7 +74,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Gpb_gm0101 As System.Windows.Forms.GroupBox
     Friend WithEvents Opt_gm0103 As System.Windows.Forms.RadioButton
     Friend WithEvents Opt_gm0102 As System.Windows.Forms.RadioButton
-    Friend WithEvents GridofKuiSun As GARDENIA_GRID
+    Friend WithEvents GridofKuiSun As AEC_GRID
     Friend WithEvents Bt_Help0100 As System.Windows.Forms.Button
     Friend WithEvents Tab_P101 As System.Windows.Forms.TabPage
     Friend WithEvents Panel409 As System.Windows.Forms.Panel
@@ -157,7 +157,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Label186 As System.Windows.Forms.Label
     Friend WithEvents Panel16 As System.Windows.Forms.Panel
     Friend WithEvents Label184 As System.Windows.Forms.Label
-    Friend WithEvents GridofKuiHky1 As GARDENIA_GRID
+    Friend WithEvents GridofKuiHky1 As AEC_GRID
     Friend WithEvents Chk_gm0103 As System.Windows.Forms.CheckBox
     Friend WithEvents Pnl_gm0110 As System.Windows.Forms.Panel
     Friend WithEvents Cmb_gm0101 As System.Windows.Forms.ComboBox
@@ -184,9 +184,9 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Label231 As System.Windows.Forms.Label
     Friend WithEvents Panel27 As System.Windows.Forms.Panel
     Friend WithEvents Label232 As System.Windows.Forms.Label
-    Friend WithEvents GridofKuiHky2 As GARDENIA_GRID
+    Friend WithEvents GridofKuiHky2 As AEC_GRID
     Friend WithEvents Bt_Help0101 As System.Windows.Forms.Button
-    Friend WithEvents GridofKuiHky0 As GARDENIA_GRID
+    Friend WithEvents GridofKuiHky0 As AEC_GRID
     Friend WithEvents Tab_P102 As System.Windows.Forms.TabPage
     Friend WithEvents Bt_Help0102 As System.Windows.Forms.Button
     Friend WithEvents Gpb_gm0103 As System.Windows.Forms.GroupBox
@@ -198,7 +198,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Label605 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0101 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofKuiFsk0 As GARDENIA_GRID
+    Friend WithEvents GridofKuiFsk0 As AEC_GRID
     Friend WithEvents Chk_gm0102 As System.Windows.Forms.CheckBox
     Friend WithEvents Pnl_gm0104 As System.Windows.Forms.Panel
     Friend WithEvents Cmb_gm0103 As System.Windows.Forms.ComboBox
@@ -216,7 +216,7 @@ Partial Class FrmM_KuiSun
     Friend WithEvents Label609 As System.Windows.Forms.Label
     Friend WithEvents Label608 As System.Windows.Forms.Label
     Friend WithEvents Txt_gm0104 As System.Windows.Forms.TextBox
-    Friend WithEvents GridofKuiFsk1 As GARDENIA_GRID
+    Friend WithEvents GridofKuiFsk1 As AEC_GRID
     Friend WithEvents Chk_gm0101 As System.Windows.Forms.CheckBox
     Friend WithEvents Pnl_gm0103 As System.Windows.Forms.Panel
     Friend WithEvents Cmb_gm0102 As System.Windows.Forms.ComboBox
@@ -236,7 +236,7 @@ Partial Class FrmM_KuiSun
     Public Cmb_HH() As System.Windows.Forms.ComboBox
     Public Cmb_HT() As System.Windows.Forms.ComboBox
     Public Txt_gm10() As System.Windows.Forms.TextBox
-    Public GridofFsk() As Wellerex.GARDENIA_GRID
+    Public GridofFsk() As Wellerex.AEC_GRID
     Public Btn_Fsk() As System.Windows.Forms.Button
     Public Gpb_Fsk() As System.Windows.Forms.GroupBox
     Public Cmb_gm10() As System.Windows.Forms.ComboBox

@@ -437,7 +437,7 @@ NEXTj:
     Private Sub GridofGPow00_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles GridofGPow00.CellEndEdit
         ' This local shadows the field, so the lock, the colouring and the drawing act on the grid
         ' that raised the event.
-        Dim GridofGPow As GARDENIA_GRID = sender
+        Dim GridofGPow As AEC_GRID = sender
         Dim k, kSelect As Integer
 
         k = B_Index
@@ -459,7 +459,7 @@ NEXTj:
     Private Sub GridofGPow01_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles GridofGPow01.CellEndEdit
         ' This local shadows the field GridofGJKj, so the drawing gets the edited grid paired with
         ' the field GridofGPow.
-        Dim GridofGJKj As GARDENIA_GRID = sender
+        Dim GridofGJKj As AEC_GRID = sender
         Dim k As Integer
 
         k = B_Index
@@ -506,7 +506,7 @@ NEXTj:
     End Sub
 
     Private Sub GridofGPow00_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles GridofGPow00.KeyUp
-        Dim GridofGPow As GARDENIA_GRID = sender
+        Dim GridofGPow As AEC_GRID = sender
 
         Dim k, kSelect As Integer
 
@@ -533,7 +533,7 @@ NEXTj:
     End Sub
 
     Private Sub GridofGPow00_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofGPow00.CellContentClick
-        Dim grid As GARDENIA_GRID = CType(sender, GARDENIA_GRID)
+        Dim grid As AEC_GRID = CType(sender, AEC_GRID)
 
         If e.RowIndex >= 0 And e.ColumnIndex >= 0 Then
             Select Case e.ColumnIndex
@@ -551,7 +551,7 @@ NEXTj:
     End Sub
 
     Private Sub GridofGPow00_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles GridofGPow00.CellValueChanged
-        Dim GridofGPow As GARDENIA_GRID = sender
+        Dim GridofGPow As AEC_GRID = sender
         Dim k As Integer
 
         If e.RowIndex >= 0 And e.ColumnIndex >= 0 Then

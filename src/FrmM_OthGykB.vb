@@ -44,7 +44,7 @@ Partial Public Class FrmM_OthGykB
     Friend WithEvents Opt_gm0501 As RadioButton
     Friend WithEvents Opt_gm0500 As RadioButton
     Friend WithEvents Gpb_gm0502 As GroupBox
-    Friend WithEvents GridofGPow01 As GARDENIA_GRID
+    Friend WithEvents GridofGPow01 As AEC_GRID
     Friend WithEvents Gpb_gm0505 As GroupBox
     Friend WithEvents Label296 As Label
     Friend WithEvents Label295 As Label
@@ -78,8 +78,8 @@ Partial Public Class FrmM_OthGykB
     Public Gpb_gmHT3 As GroupBox
     Public Pnl_gmHT1() As Panel
     Public Gpb_gmYat As GroupBox
-    Public GridofGPow As GARDENIA_GRID
-    Public GridofGJKj As GARDENIA_GRID
+    Public GridofGPow As AEC_GRID
+    Public GridofGJKj As AEC_GRID
     Public Cmb_gm50 As ComboBox
     Public Opt_gmHT1() As RadioButton
     Public Opt_gmHT2() As RadioButton

@@ -53,7 +53,7 @@ Partial Public Class FrmM_OthGykP
         Me.Btn_gm0551 = New System.Windows.Forms.Button()
         Me.Btn_gm0552 = New System.Windows.Forms.Button()
         Me.Btn_gm0553 = New System.Windows.Forms.Button()
-        Me.GridofGPow40 = New Wellerex.GARDENIA_GRID()
+        Me.GridofGPow40 = New Wellerex.AEC_GRID()
         Me.Tab_C005.SuspendLayout()
         Me.Tab_P500.SuspendLayout()
         Me.Panel34.SuspendLayout()
@@ -373,30 +373,30 @@ Partial Public Class FrmM_OthGykP
         '
         'GridofGPow40
         '
-        Me.GridofGPow40.GARDENIA_Cell_Col_Flg = True
-        Me.GridofGPow40.GARDENIA_Cell_EditFlg = True
-        Me.GridofGPow40.GARDENIA_Cell_MAX_Value = 0.0R
-        Me.GridofGPow40.GARDENIA_Cell_MIN_Value = 0.0R
-        Me.GridofGPow40.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GridofGPow40.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GridofGPow40.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GridofGPow40.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GridofGPow40.GARDENIA_EnterFlg = False
-        Me.GridofGPow40.GARDENIA_GridName = ""
-        Me.GridofGPow40.GARDENIA_Gyo_CFlg = False
-        Me.GridofGPow40.GARDENIA_Gyo_Nmax = 0
-        Me.GridofGPow40.GARDENIA_HelpMsgCtl = Nothing
-        Me.GridofGPow40.GARDENIA_HelpMsgFlag = False
-        Me.GridofGPow40.Gardenia_Img_Click_Flg = True
-        Me.GridofGPow40.GARDENIA_Img_Enb_Change = 0
-        Me.GridofGPow40.GARDENIA_KeyCmdDelFlg = False
-        Me.GridofGPow40.GARDENIA_LeaveEv_Flg = 0
-        Me.GridofGPow40.GARDENIA_LineMenuFlag = False
-        Me.GridofGPow40.GARDENIA_LineNoFlag = False
-        Me.GridofGPow40.GARDENIA_ReadOnly_Flg = False
-        Me.GridofGPow40.GARDENIA_RowCount = 0
-        Me.GridofGPow40.GARDENIA_SelectCellColor_Flg = False
-        Me.GridofGPow40.GARDENIA_Txt_Enb_Change = 0
+        Me.GridofGPow40.AEC_Cell_Col_Flg = True
+        Me.GridofGPow40.AEC_Cell_EditFlg = True
+        Me.GridofGPow40.AEC_Cell_MAX_Value = 0.0R
+        Me.GridofGPow40.AEC_Cell_MIN_Value = 0.0R
+        Me.GridofGPow40.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.GridofGPow40.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.GridofGPow40.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.GridofGPow40.AEC_CellPst_ReadOnlyFlg = False
+        Me.GridofGPow40.AEC_EnterFlg = False
+        Me.GridofGPow40.AEC_GridName = ""
+        Me.GridofGPow40.AEC_Gyo_CFlg = False
+        Me.GridofGPow40.AEC_Gyo_Nmax = 0
+        Me.GridofGPow40.AEC_HelpMsgCtl = Nothing
+        Me.GridofGPow40.AEC_HelpMsgFlag = False
+        Me.GridofGPow40.Aec_Img_Click_Flg = True
+        Me.GridofGPow40.AEC_Img_Enb_Change = 0
+        Me.GridofGPow40.AEC_KeyCmdDelFlg = False
+        Me.GridofGPow40.AEC_LeaveEv_Flg = 0
+        Me.GridofGPow40.AEC_LineMenuFlag = False
+        Me.GridofGPow40.AEC_LineNoFlag = False
+        Me.GridofGPow40.AEC_ReadOnly_Flg = False
+        Me.GridofGPow40.AEC_RowCount = 0
+        Me.GridofGPow40.AEC_SelectCellColor_Flg = False
+        Me.GridofGPow40.AEC_Txt_Enb_Change = 0
         Me.GridofGPow40.AllowUserToAddRows = False
         Me.GridofGPow40.AllowUserToDeleteRows = False
         Me.GridofGPow40.AllowUserToResizeColumns = False
@@ -486,5 +486,5 @@ Partial Public Class FrmM_OthGykP
     Friend WithEvents Btn_gm0551 As System.Windows.Forms.Button
     Friend WithEvents Btn_gm0552 As System.Windows.Forms.Button
     Friend WithEvents Btn_gm0553 As System.Windows.Forms.Button
-    Friend WithEvents GridofGPow40 As GARDENIA_GRID
+    Friend WithEvents GridofGPow40 As AEC_GRID
 End Class

@@ -6,7 +6,7 @@ Public Class FrmM_OthGykP
     '============================================================================
     Public Cmb_HH As ComboBox
     Public Cmb_HT As ComboBox
-    Public GridofGPl As GARDENIA_GRID   'H20/11/4
+    Public GridofGPl As AEC_GRID   'H20/11/4
     Public Cmb_gm5Pl() As ComboBox
     Public Cmb_gm5GP As ComboBox
     Public Chk_KC50() As CheckBox   '杭外力データコピー表示のチェックボックス
@@ -364,11 +364,11 @@ Public Class FrmM_OthGykP
     '   複数データ表示グリッドのセット
     '       Grid        対象グリッド
     '-------------------------------------------------------------------
-    Private Sub Set_Grid_GPow_Pil(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_GPow_Pil(ByVal Grid As AEC_GRID)
         Dim tDTG As Single
         Dim tSPG As Single
         Dim I As Integer    'AddStr
-        Grid.GARDENIA_LineMenuFlag = True   'H30/3/16
+        Grid.AEC_LineMenuFlag = True   'H30/3/16
         '============================================================================
         ' 複数データ表示グリッドの設定
         ' 杭本数・行数の設定   'H30/03/16
@@ -445,21 +445,21 @@ Public Class FrmM_OthGykP
         '-----------------------------------
         ' ｸﾞﾘｯﾄﾞﾍｯﾙﾌﾟﾒｯｾｰｼﾞの設定
         '-----------------------------------
-        Call Grid.set_GARDENIA_HelpMsgTxt(0, 0, "杭・上部方向に作用する荷重の標高の入力方法を指定します") 'H30/08/02
-        Call Grid.set_GARDENIA_HelpMsgTxt(1, 0, "杭・上部方向に作用する荷重の標高を入力します")
-        Call Grid.set_GARDENIA_HelpMsgTxt(2, 0, "杭・上部方向に作用する荷重を入力します")
-        Call Grid.set_GARDENIA_HelpMsgTxt(3, 0, "杭・下部方向に作用する荷重の標高の入力方法を指定します") 'H30/08/02
-        Call Grid.set_GARDENIA_HelpMsgTxt(4, 0, "杭・下部方向に作用する荷重の標高を入力します")
-        Call Grid.set_GARDENIA_HelpMsgTxt(5, 0, "杭・下部方向に作用する荷重を入力します")
+        Grid.AEC_HelpMsgTxt(0, 0) = "杭・上部方向に作用する荷重の標高の入力方法を指定します" 'H30/08/02
+        Grid.AEC_HelpMsgTxt(1, 0) = "杭・上部方向に作用する荷重の標高を入力します"
+        Grid.AEC_HelpMsgTxt(2, 0) = "杭・上部方向に作用する荷重を入力します"
+        Grid.AEC_HelpMsgTxt(3, 0) = "杭・下部方向に作用する荷重の標高の入力方法を指定します" 'H30/08/02
+        Grid.AEC_HelpMsgTxt(4, 0) = "杭・下部方向に作用する荷重の標高を入力します"
+        Grid.AEC_HelpMsgTxt(5, 0) = "杭・下部方向に作用する荷重を入力します"
         '
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
         '
         Grid.Width = tSPG + 2
         Grid.Height = tDTG + 2
         '
-        Grid.GARDENIA_LineNoFlag = True
-        Grid.GARDENIA_EnterFlg = True
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_EnterFlg = True
         ' Sets the current cell to place the grid at its start, then clears the highlight so
         ' nothing looks selected. Any exception here is ignored.
         Try
@@ -803,8 +803,8 @@ Public Class FrmM_OthGykP
     '   複数荷重表示用グリッドエンターイベント：杭芯位置参照描画処理
     '-------------------------------------------------------------------
     Private Sub GridofGPow40_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles GridofGPow40.CellEnter
-        Dim Grid As GARDENIA_GRID, J1 As Integer
-        Grid = CType(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID, J1 As Integer
+        Grid = CType(sender, AEC_GRID)
         J1 = P_Index
         ' Redraws the pile reference for slot 7 + P_Index whenever the current cell moves, both on
         ' enter and on leave.
@@ -816,8 +816,8 @@ Public Class FrmM_OthGykP
     '   複数作用力表示用グリッドリーブイベント：杭芯位置参照描画処理
     '-------------------------------------------------------------------
     Private Sub GridofGPow40_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles GridofGPow40.CellLeave
-        Dim Grid As GARDENIA_GRID, J1 As Integer
-        Grid = CType(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID, J1 As Integer
+        Grid = CType(sender, AEC_GRID)
 
         J1 = P_Index
         '

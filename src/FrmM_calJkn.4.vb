@@ -6,7 +6,7 @@ Partial Public Class FrmM_CalJkn
     ''' Builds the 7 × 4 grid of load-case names. Rows are the load cases, and columns are the two
     ''' directions parallel and the two perpendicular to the face line.
     ''' </summary>
-    Private Sub Set_Grid_CaseName(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_CaseName(ByVal Grid As AEC_GRID)
         Dim wRow As Integer
         Dim w_Column As Integer
         Dim w_W As Single
@@ -29,11 +29,11 @@ Partial Public Class FrmM_CalJkn
         Next
         For w_Column = 0 To Grid.Columns.Count - 1
             Grid.Columns(w_Column).Width = 155
-            Grid.GARDENIA_HelpMsgTxt(w_Column, 0) = "検討条件の名称を変更します"
+            Grid.AEC_HelpMsgTxt(w_Column, 0) = "検討条件の名称を変更します"
         Next
         ' Both grids send their help text to the same status label.
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
         '全体セグリットの大きさを変更
         '横幅
@@ -63,7 +63,7 @@ Partial Public Class FrmM_CalJkn
         Grid.Columns(3).HeaderText = "法線直角方向２"
 
     End Sub
-    Private Sub Set_Grid_CaseName_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_CaseName_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer
         Dim j As Integer
         ' Maps grid column i to the sw_Cal entry that switches it on: column 0 uses sw_Cal(1),
@@ -121,7 +121,7 @@ Partial Public Class FrmM_CalJkn
         End Try
 
     End Sub
-    Private Sub Get_Grid_CaseName_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_CaseName_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer
         Dim j As Integer
 
@@ -143,7 +143,7 @@ Partial Public Class FrmM_CalJkn
     ''' Builds the 3-row grid of partial-factor condition names. The data methods read and write
     ''' column 0 only.
     ''' </summary>
-    Private Sub Set_Grid_BKS_Name(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_BKS_Name(ByVal Grid As AEC_GRID)
         Dim wRow As Integer
         Dim w_Column As Integer
         Dim w_W As Single
@@ -166,10 +166,10 @@ Partial Public Class FrmM_CalJkn
         Next
         For w_Column = 0 To Grid.Columns.Count - 1
             Grid.Columns(w_Column).Width = 140
-            Grid.GARDENIA_HelpMsgTxt(w_Column, 0) = "部分係数の条件名称を変更します"
+            Grid.AEC_HelpMsgTxt(w_Column, 0) = "部分係数の条件名称を変更します"
         Next
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
         '全体セグリットの大きさを変更
         '横幅
@@ -191,7 +191,7 @@ Partial Public Class FrmM_CalJkn
 
     End Sub
 
-    Private Sub Set_Grid_BKS_Name_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_BKS_Name_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer
 
         For i = 0 To 2
@@ -208,7 +208,7 @@ Partial Public Class FrmM_CalJkn
         End Try
 
     End Sub
-    Private Sub Get_Grid_BKS_Name_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_BKS_Name_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer
 
         ' Commits an open edit, as in the case-name grid, before the three names are copied.

@@ -216,7 +216,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub Set_Grid_Pile(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_Pile(ByVal Grid As AEC_GRID, ByVal Index As Integer)
 
         'default
         Grid.AllowUserToAddRows = False
@@ -248,9 +248,9 @@ Partial Public Class FrmMain
 
         Grid.Columns(0).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
-        Grid.GARDENIA_HelpMsgTxt(0, 0) = "杭の設置位置を入力します"
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgTxt(0, 0) = "杭の設置位置を入力します"
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
         Dim Hgt As Integer
         Hgt = Grid.ColumnHeadersHeight

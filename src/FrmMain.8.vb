@@ -385,7 +385,7 @@ Partial Public Class FrmMain
         '[引数の型.対象クラス名:"FrmMain",関数名:"GridofPile0_CellClick",引数:["GARDENIA.VisualStyle.Controls.GARDENIA_GRID","System.Windows.Forms.DataGridViewCellEventArgs"]]
         '</VB2PHP>
 
-        Dim Obj As GARDENIA_GRID = sender
+        Dim Obj As AEC_GRID = sender
         ' Characters from position 11 of "GridofPile0" or "GridofPile1" give 0 for the first grid
         ' and 1 for the second.
         Dim Index As Integer = Val(Mid$(Obj.Name, 11))
@@ -415,7 +415,7 @@ Partial Public Class FrmMain
         '[引数の型.対象クラス名:"FrmMain",関数名:"GridofPile0_CellEndEdit",引数:["GARDENIA.VisualStyle.Controls.GARDENIA_GRID","System.Windows.Forms.DataGridViewCellEventArgs"]]
         '</VB2PHP>
 
-        Dim Obj As GARDENIA_GRID = sender
+        Dim Obj As AEC_GRID = sender
         Dim Index As Integer = Val(Mid$(Obj.Name, 11))
 
         If Index = 0 Then
@@ -458,7 +458,7 @@ Partial Public Class FrmMain
         '[引数の型.対象クラス名:"FrmMain",関数名:"GridofPile0_CellEnter",引数:["GARDENIA.VisualStyle.Controls.GARDENIA_GRID","System.Windows.Forms.DataGridViewCellEventArgs"]]
         '</VB2PHP>
 
-        Dim Obj As GARDENIA_GRID = sender
+        Dim Obj As AEC_GRID = sender
         Dim Index As Integer = Val(Mid$(Obj.Name, 11))
 
         ' The block is drawn before the dimension for the current row, and both calls share
@@ -510,7 +510,7 @@ Partial Public Class FrmMain
         '[引数の型.対象クラス名:"FrmMain",関数名:"GridofPile0_CellLeave",引数:["GARDENIA.VisualStyle.Controls.GARDENIA_GRID","System.Windows.Forms.DataGridViewCellEventArgs"]]
         '</VB2PHP>
 
-        Dim Obj As GARDENIA_GRID = sender
+        Dim Obj As AEC_GRID = sender
         Dim Index As Integer = Val(Mid$(Obj.Name, 11))
 
         If Kui_P(Index) <> 0 Then

@@ -16,7 +16,7 @@ Partial Public Class FrmR_KntJkn
     ''' case. m_Index is a plain Integer and starts at 0, which is a valid first index. It is not a
     ''' marker for "not set".
     ''' </summary>
-    Public Cn() As Result_Combo_Number
+    Public Cn() As frmRslt.Result_Combo_Number
 
     ''' <summary>
     ''' Every array declared without bounds below is Nothing until code assigns or ReDims it.

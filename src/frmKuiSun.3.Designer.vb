@@ -23,8 +23,8 @@ Partial Class frmKuiSun
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents GridofHkyo0 As Wellerex.GARDENIA_GRID
-    Friend WithEvents GridofHkyo1 As Wellerex.GARDENIA_GRID
+    Friend WithEvents GridofHkyo0 As Wellerex.AEC_GRID
+    Friend WithEvents GridofHkyo1 As Wellerex.AEC_GRID
     Friend WithEvents Cmb_gm02 As System.Windows.Forms.ComboBox
     Friend WithEvents Txt_gm16 As System.Windows.Forms.TextBox
     Friend WithEvents Txt_gm24 As System.Windows.Forms.TextBox

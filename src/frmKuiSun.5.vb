@@ -11,7 +11,7 @@ Partial Public Class frmKuiSun
     '***************************************************************************************************
     '   スタッド寸法数量設定（全鋼種用）
     '***************************************************************************************************
-    Private Sub Set_Grid_Hkyo_C(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Hkyo_C(ByVal Grid As AEC_GRID)
 
         ' Lays out the stud grid (tiers, and studs per tier, for the top and bottom parts) and
         ' sizes the control to the sum of its header and cell sizes.
@@ -19,7 +19,7 @@ Partial Public Class frmKuiSun
         Dim Ret As Single
         Dim retH As Single
 
-        Grid.GARDENIA_LineMenuFlag = True '共通オリジナル選択メニューの表示を有効にする
+        Grid.AEC_LineMenuFlag = True '共通オリジナル選択メニューの表示を有効にする
 
         Grid.Set_GridofRowCount_TxtAll(2)
         Grid.AllowUserToAddRows = False
@@ -75,10 +75,10 @@ Partial Public Class frmKuiSun
         '**********************************
         ' ヘルプメッセージの設定
         '**********************************
-        Grid.set_GARDENIA_HelpMsgTxt(0, 0, "スタッドに関する諸元を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(1, 0, "スタッドに関する諸元を入力します")
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgTxt(0, 0) = "スタッドに関する諸元を入力します"
+        Grid.AEC_HelpMsgTxt(1, 0) = "スタッドに関する諸元を入力します"
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
         For I = 0 To Grid.Columns.Count - 1
             Call Grid.Set_KetaMoji(I, "##0", True)
@@ -98,7 +98,7 @@ Partial Public Class frmKuiSun
     '***************************************************************************************************
     '    杭コード別データセット
     '***************************************************************************************************
-    Private Sub Set_Grid_Hkyo_C_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Hkyo_C_Data(ByVal Grid As AEC_GRID)
 
         ' Fills the stud grid from row Pil_Ret of the head data.
         Dim I As Integer
@@ -114,7 +114,7 @@ Partial Public Class frmKuiSun
     '***************************************************************************************************
     '    杭コード別データ取込
     '***************************************************************************************************
-    Private Sub Get_Grid_Hkyo_C_Data(ByVal Grid As GARDENIA_GRID, ByVal p As Integer)
+    Private Sub Get_Grid_Hkyo_C_Data(ByVal Grid As AEC_GRID, ByVal p As Integer)
 
         ' Stores the stud grid into row p, which can differ from the row that was loaded.
         Dim I As Integer
@@ -133,7 +133,7 @@ Partial Public Class frmKuiSun
     '***************************************************************************************************
     '   スリット寸法数量設定（全鋼種用）
     '***************************************************************************************************
-    Private Sub Set_Grid_Hkyo_S(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Hkyo_S(ByVal Grid As AEC_GRID)
 
         ' Lays out the slit grid (count, length and width for the top and bottom parts) and sizes
         ' it the same way as the stud grid.
@@ -141,7 +141,7 @@ Partial Public Class frmKuiSun
         Dim Ret As Single
         Dim retH As Single
 
-        Grid.GARDENIA_LineMenuFlag = True '共通オリジナル選択メニューの表示を有効にする
+        Grid.AEC_LineMenuFlag = True '共通オリジナル選択メニューの表示を有効にする
 
         Grid.Set_GridofRowCount_TxtAll(2)
         Grid.AllowUserToAddRows = False
@@ -194,10 +194,10 @@ Partial Public Class frmKuiSun
         '**********************************
         ' ヘルプメッセージの設定
         '**********************************
-        Grid.set_GARDENIA_HelpMsgTxt(0, 0, "スリットに関する諸元を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(1, 0, "スリットに関する諸元を入力します")
-        Grid.GARDENIA_HelpMsgCtl = ToolStripStatusLabel1
-        Grid.GARDENIA_HelpMsgFlag = True
+        Grid.AEC_HelpMsgTxt(0, 0) = "スリットに関する諸元を入力します"
+        Grid.AEC_HelpMsgTxt(1, 0) = "スリットに関する諸元を入力します"
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
 
         For I = 0 To Grid.Columns.Count - 1
             Call Grid.Set_KetaMoji(I, "##0", True)
@@ -215,7 +215,7 @@ Partial Public Class frmKuiSun
     '***************************************************************************************************
     '    杭コード別データセット
     '***************************************************************************************************
-    Private Sub Set_Grid_Hkyo_S_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Hkyo_S_Data(ByVal Grid As AEC_GRID)
 
         ' Fills the slit grid from row Pil_Ret. The slit cells use the same whole-number format as
         ' the stud cells.
@@ -231,7 +231,7 @@ Partial Public Class frmKuiSun
     '***************************************************************************************************
     '    杭コード別データ取込
     '***************************************************************************************************
-    Private Sub Get_Grid_Hkyo_S_Data(ByVal Grid As GARDENIA_GRID, ByVal p As Integer)
+    Private Sub Get_Grid_Hkyo_S_Data(ByVal Grid As AEC_GRID, ByVal p As Integer)
 
         Dim I As Integer
 

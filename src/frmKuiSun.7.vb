@@ -375,7 +375,7 @@ Partial Public Class frmKuiSun
     End Sub
     
     Private Sub GridofTgt_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTgt.CellEndEdit
-        Dim Grid As GARDENIA_GRID = DirectCast(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID = DirectCast(sender, AEC_GRID)
         Dim p As Integer
         Dim q As Integer
         Dim B As Integer
@@ -429,7 +429,7 @@ Partial Public Class frmKuiSun
     ''' current. Keep this calculation identical to the one in CellLeave.
     ''' </summary>
     Private Sub GridofTgt_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTgt.CellEnter
-        Dim Grid As GARDENIA_GRID = DirectCast(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID = DirectCast(sender, AEC_GRID)
         Dim xxx As Double
         If Sel_Number = 0 Then
             If KUm_Number = 0 Then
@@ -451,7 +451,7 @@ Partial Public Class frmKuiSun
     End Sub
     
     Private Sub GridofTgt_CellLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofTgt.CellLeave
-        Dim Grid As GARDENIA_GRID = DirectCast(sender, GARDENIA_GRID)
+        Dim Grid As AEC_GRID = DirectCast(sender, AEC_GRID)
         Dim xxx As Double
         '
         If Sel_Number = 0 Then
@@ -470,8 +470,8 @@ Partial Public Class frmKuiSun
     
 #Region "コンポーネント処理"
     
-    Private Sub Set_Grid_KuiSgn(Grid As GARDENIA_GRID)
-        Grid.GARDENIA_LineMenuFlag = True
+    Private Sub Set_Grid_KuiSgn(Grid As AEC_GRID)
+        Grid.AEC_LineMenuFlag = True
         Grid.Set_GridofRowCount_TxtAll(1)
         '
         Grid.AllowUserToAddRows = False
@@ -521,7 +521,7 @@ Partial Public Class frmKuiSun
         End Try
     End Sub
     
-    Private Sub Set_Grid_KuiSgnKKS_Data(Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_KuiSgnKKS_Data(Grid As AEC_GRID)
         ' Rows 0 to 4 must stay in the order of the row headers set in Set_Grid_KuiSgn: width,
         ' height, A, I, I'. Values are read from row Pil_Ret and only element 0 of each array is
         ' shown.
@@ -536,7 +536,7 @@ Partial Public Class frmKuiSun
     ''' This writes into row p, which can differ from the Pil_Ret row that was displayed. Values are
     ''' parsed from the grid text, so they are stored at the one-decimal precision shown.
     ''' </summary>
-    Private Sub Get_Grid_KuiSgnKKS_Data(Grid As GARDENIA_GRID, p As Integer)
+    Private Sub Get_Grid_KuiSgnKKS_Data(Grid As AEC_GRID, p As Integer)
         Pile(KuHNum(0)).KRow(p).Kui.KKS.m_dD = Val(Grid.Rows(0).Cells(0).Value)
         Pile(KuHNum(0)).KRow(p).Kui.KKS.m_dt = Val(Grid.Rows(1).Cells(0).Value)
         Pile(KuHNum(0)).KRow(p).Kui.KKS.m_dAs(0) = Val(Grid.Rows(2).Cells(0).Value)
@@ -544,8 +544,8 @@ Partial Public Class frmKuiSun
         Pile(KuHNum(0)).KRow(p).Kui.KKS.m_dI2(0) = Val(Grid.Rows(4).Cells(0).Value)
     End Sub
     
-    Private Sub Set_Grid_TgtKKS(Grid As GARDENIA_GRID)
-        Grid.GARDENIA_LineMenuFlag = True
+    Private Sub Set_Grid_TgtKKS(Grid As AEC_GRID)
+        Grid.AEC_LineMenuFlag = True
         Grid.Set_GridofRowCount_TxtAll(6)
         '
         If KUI_S_FLG = 0 Then
@@ -600,12 +600,12 @@ Partial Public Class frmKuiSun
         ' leave room for the vertical scroll bar that the 10 rows in a 3-row window need.
         Grid.Width = Wid + 17
         Grid.Height = Hgt
-        Grid.GARDENIA_HelpMsgTxt(0, 0) = "継手位置の標高を入力します"
-        Grid.GARDENIA_HelpMsgTxt(1, 0) = "継手位置以降の鋼材の材質を指定します"
-        Grid.GARDENIA_HelpMsgTxt(2, 0) = "継手位置以降の断面積を入力します"
-        Grid.GARDENIA_HelpMsgTxt(3, 0) = "継手位置以降の断面二次モーメント（面内）を入力します"
-        Grid.GARDENIA_HelpMsgTxt(4, 0) = "継手位置以降の断面二次モーメント（面外）を入力します"
-        Grid.GARDENIA_HelpMsgTxt(5, 0) = "継手位置低減率を入力します"
+        Grid.AEC_HelpMsgTxt(0, 0) = "継手位置の標高を入力します"
+        Grid.AEC_HelpMsgTxt(1, 0) = "継手位置以降の鋼材の材質を指定します"
+        Grid.AEC_HelpMsgTxt(2, 0) = "継手位置以降の断面積を入力します"
+        Grid.AEC_HelpMsgTxt(3, 0) = "継手位置以降の断面二次モーメント（面内）を入力します"
+        Grid.AEC_HelpMsgTxt(4, 0) = "継手位置以降の断面二次モーメント（面外）を入力します"
+        Grid.AEC_HelpMsgTxt(5, 0) = "継手位置低減率を入力します"
         Grid.Columns(0).HeaderText = "継手位置(m)"
         Grid.Columns(1).HeaderText = "杭種"
         Grid.Columns(2).HeaderText = "A(cm2)"

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Partial Public Class frmKuiSun
 	Inherits System.Windows.Forms.Form
 
-    Private Sub Set_Grid_TgtKKS_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TgtKKS_Data(ByVal Grid As AEC_GRID)
 
         Dim i As Integer
         Dim bs As BindingSource
@@ -30,7 +30,7 @@ Partial Public Class frmKuiSun
         End With
 
     End Sub
-    Private Sub Get_Grid_TgtKKS_Data(ByVal Grid As GARDENIA_GRID, ByVal p As Integer)
+    Private Sub Get_Grid_TgtKKS_Data(ByVal Grid As AEC_GRID, ByVal p As Integer)
 
         Dim i As Integer
         Dim j As Integer

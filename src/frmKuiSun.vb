@@ -10,7 +10,7 @@ Partial Public Class frmKuiSun
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents GridofJuten As GARDENIA_GRID
+    Friend WithEvents GridofJuten As AEC_GRID
     Friend WithEvents Label6 As Label
     Friend WithEvents Txt_gm10 As TextBox
     Friend WithEvents Txt_gm11 As TextBox
@@ -54,22 +54,22 @@ Partial Public Class frmKuiSun
     Friend WithEvents Txt_gm33 As TextBox
     Friend WithEvents Opt_gm06 As RadioButton
     Friend WithEvents Label44 As Label
-    Friend WithEvents GridofTgt As GARDENIA_GRID
+    Friend WithEvents GridofTgt As AEC_GRID
     Friend WithEvents Gpb_gm10 As GroupBox
     Friend WithEvents Pnl_gm12 As Panel
     Friend WithEvents Chk_gm02 As CheckBox
     Friend WithEvents Gpb_gm11 As GroupBox
-    Friend WithEvents GridofKuiSgn As GARDENIA_GRID
+    Friend WithEvents GridofKuiSgn As AEC_GRID
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents Opt_gm21 As RadioButton
     Friend WithEvents Opt_gm20 As RadioButton
     Friend WithEvents Cmb_gm30 As ComboBox
     Friend WithEvents Label45 As Label
     Friend WithEvents Gpb_gm12 As GroupBox
-    Friend WithEvents GridofKuiTgtSgn As GARDENIA_GRID
-    Friend WithEvents Cmb_gm20 As GARDENIA_ComboBox
-    Friend WithEvents Cmb_gm21 As GARDENIA_ComboBox
-    Friend WithEvents Cmb_gm22 As GARDENIA_ComboBox
+    Friend WithEvents GridofKuiTgtSgn As AEC_GRID
+    Friend WithEvents Cmb_gm20 As AEC_ComboBox
+    Friend WithEvents Cmb_gm21 As AEC_ComboBox
+    Friend WithEvents Cmb_gm22 As AEC_ComboBox
     Friend WithEvents Opt_gm12 As RadioButton
     Friend WithEvents Opt_gm11 As RadioButton
     Friend WithEvents Opt_gm10 As RadioButton

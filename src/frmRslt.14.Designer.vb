@@ -1,7 +1,7 @@
 Partial Class frmRslt
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents GridofRslt00 As GARDENIA_GRID
+    Friend WithEvents GridofRslt00 As AEC_GRID
     Friend WithEvents Btn_OK As Button
     Friend WithEvents Panel18 As Panel
     Friend WithEvents Lbl_gm0018 As Label

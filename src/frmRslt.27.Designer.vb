@@ -14,7 +14,7 @@ Partial Class frmRslt
     Friend WithEvents Btn_gm317 As Button
     Friend WithEvents Btn_gm316 As Button
     Friend WithEvents Cmb_gm304 As ComboBox
-    Friend WithEvents GridofRslt03 As GARDENIA_GRID
+    Friend WithEvents GridofRslt03 As AEC_GRID
     Friend WithEvents Panel9 As Panel
     Friend WithEvents Btn_gm023 As Button
     Friend WithEvents Btn_gm022 As Button

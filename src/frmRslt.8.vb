@@ -4,9 +4,6 @@ Partial Public Class frmRslt
 	Inherits System.Windows.Forms.Form
 #Region " Windows フォーム デザイナーで生成されたコード "
 
-	Structure Result_Combo_Number
-		Dim p() As Integer
-	End Structure
 
 
 	'''**************************************************************************
@@ -17,7 +14,7 @@ Partial Public Class frmRslt
 	'　戻り値：
 	'　備　考：
 	'**************************************************************************
-	Private Function Set_Grid_Rslt_Height(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer) As Single
+	Private Function Set_Grid_Rslt_Height(ByVal Grid As AEC_GRID, ByVal sw As Integer) As Single
 		Dim i As Integer '行縦
 		Dim j As Integer '端縦
 		Dim sp As Single '幅の合計用
@@ -93,7 +90,7 @@ Partial Public Class frmRslt
 	'　戻り値：
 	'　備　考：
 	'**************************************************************************
-	Private Sub Set_Grid_Rslt_Data(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer)
+	Private Sub Set_Grid_Rslt_Data(ByVal Grid As AEC_GRID, ByVal sw As Integer)
 		Dim i As Integer
 		Dim j As Integer
 		Dim v As Integer
@@ -237,7 +234,7 @@ Partial Public Class frmRslt
 	'　戻り値：
 	'　備　考：
 	'**************************************************************************
-	Private Sub Set_Grid_Rslt_Cell_Disp(ByVal Grid As GARDENIA_GRID, ByVal i As Integer, ByVal j As Integer, ByVal sw As Integer)
+	Private Sub Set_Grid_Rslt_Cell_Disp(ByVal Grid As AEC_GRID, ByVal i As Integer, ByVal j As Integer, ByVal sw As Integer)
 		' 0 means no failures (○), a positive count means at least one failure (×), and a negative
 		' value means not checked (─).
 		If sw = 0 Then
@@ -470,7 +467,7 @@ Partial Public Class frmRslt
 	'　戻り値：
 	'　備　考：
 	'**************************************************************************
-	Private Sub Set_Grid_Rslt_PST(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer)
+	Private Sub Set_Grid_Rslt_PST(ByVal Grid As AEC_GRID, ByVal sw As Integer)
 		'フォント設定
 		Dim Fnt As New Font("ＭＳ ゴシック", 11)
 		'=================================================================================================
@@ -512,7 +509,7 @@ Partial Public Class frmRslt
 	'　戻り値：
 	'　備　考：
 	'**************************************************************************
-	Private Sub Set_Grid_Rslt_PST_Height(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer)
+	Private Sub Set_Grid_Rslt_PST_Height(ByVal Grid As AEC_GRID, ByVal sw As Integer)
 		Dim i As Integer '行縦
 		Dim sp As Single '幅の合計用
 		Dim sg As Single '高さの合計用
@@ -556,7 +553,7 @@ Partial Public Class frmRslt
 
 	End Sub
 
-	Private Sub Set_Grid_Rslt_PST_Data(ByVal Grid As GARDENIA_GRID, ByVal sw As Integer)
+	Private Sub Set_Grid_Rslt_PST_Data(ByVal Grid As AEC_GRID, ByVal sw As Integer)
 		Dim k As Integer
 		Dim i As Integer
 		Dim j As Integer
@@ -612,7 +609,7 @@ Partial Public Class frmRslt
 	End Sub
 
 	Private Sub GridofRslt_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridofRslt00.CellDoubleClick, GridofRslt01.CellDoubleClick, GridofRslt02.CellDoubleClick, GridofRslt03.CellDoubleClick
-		Dim Gd As GARDENIA_GRID = sender
+		Dim Gd As AEC_GRID = sender
 		Dim swx As Integer
 		Dim i As Integer
 		Dim j As Integer

@@ -21,6 +21,10 @@ Partial Public Class frmRslt
         ''' 設定値
         ''' </summary>
         Dim M() As Integer
+        ''' <summary>
+        ''' 杭番号・荷重状態の番号
+        ''' </summary>
+        Dim p() As Integer
     End Structure
     ''' <summary>
     ''' Cn holds Nothing until it is dimensioned. In each element, G0 and G1 start at 0 and M holds
