@@ -490,18 +490,18 @@ Module Draw_BK
             ' labels.
             If Include.Kui_P(1) > 1 Then
                 For Vi = 1 To Include.Kui_P(1)                                          '縦寸法を表示　
-                    Pic_bm.DrawLine(Pens.White, P1 + Include.Y_Pos(Vi) * Scl, Q2 + 7, P1 + Include.Y_Pos(Vi) * Scl, Q2 + 53)   '一般部上面図（詳細）杭間隔を表す線
+                    Pic_bm.DrawLine(Pens.White, P1 + CSng(Include.Y_Pos(Vi)) * Scl, Q2 + 7, P1 + CSng(Include.Y_Pos(Vi)) * Scl, Q2 + 53)   '一般部上面図（詳細）杭間隔を表す線
                     ' Arrowheads on a tick are drawn only toward sides where the neighbouring
                     ' position differs, so coinciding piles share one tick without inward arrows.
                     If Include.Y_Pos(Vi - 1) <> Include.Y_Pos(Vi) Then
-                        Pic_bm.DrawLine(Pens.White, P1 + Include.Y_Pos(Vi) * Scl, Q2 + 47, P1 + Include.Y_Pos(Vi) * Scl - ay, Q2 + 47 + ax) '方向を示す矢印線
-                        Pic_bm.DrawLine(Pens.White, P1 + Include.Y_Pos(Vi) * Scl, Q2 + 47, P1 + Include.Y_Pos(Vi) * Scl - ay, Q2 + 47 - ax) '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 + CSng(Include.Y_Pos(Vi)) * Scl, Q2 + 47, P1 + CSng(Include.Y_Pos(Vi)) * Scl - ay, Q2 + 47 + ax) '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 + CSng(Include.Y_Pos(Vi)) * Scl, Q2 + 47, P1 + CSng(Include.Y_Pos(Vi)) * Scl - ay, Q2 + 47 - ax) '方向を示す矢印線
                     End If
                     ' Reads Y_Pos(Vi + 1) at the last column, so Y_Pos must have at least Kui_P(1)
                     ' + 2 elements.
                     If Include.Y_Pos(Vi) <> Include.Y_Pos(Vi + 1) Then
-                        Pic_bm.DrawLine(Pens.White, P1 + Include.Y_Pos(Vi) * Scl, Q2 + 47, P1 + Include.Y_Pos(Vi) * Scl + ay, Q2 + 47 + ax) '方向を示す矢印線
-                        Pic_bm.DrawLine(Pens.White, P1 + Include.Y_Pos(Vi) * Scl, Q2 + 47, P1 + Include.Y_Pos(Vi) * Scl + ay, Q2 + 47 - ax) '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 + CSng(Include.Y_Pos(Vi)) * Scl, Q2 + 47, P1 + CSng(Include.Y_Pos(Vi)) * Scl + ay, Q2 + 47 + ax) '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 + CSng(Include.Y_Pos(Vi)) * Scl, Q2 + 47, P1 + CSng(Include.Y_Pos(Vi)) * Scl + ay, Q2 + 47 - ax) '方向を示す矢印線
                     End If
                     ' The label is the gap to the previous position. Example: Y_Pos 0, 2.5, 7.5
                     ' gives "2.500" and then "5.000".
@@ -559,14 +559,14 @@ Module Draw_BK
 
             If Include.Kui_P(0) > 1 Then
                 For Hi = 1 To Include.Kui_P(0)                                                  '横寸法を表示　
-                    Pic_bm.DrawLine(Pens.White, P1 - 40, Q1 + Include.T_Pos(Hi) * Scl, P1 - 7, Q1 + Include.T_Pos(Hi) * Scl)   '一般部上面図（詳細）杭間隔を表す線
+                    Pic_bm.DrawLine(Pens.White, P1 - 40, Q1 + CSng(Include.T_Pos(Hi)) * Scl, P1 - 7, Q1 + CSng(Include.T_Pos(Hi)) * Scl)   '一般部上面図（詳細）杭間隔を表す線
                     If Include.T_Pos(Hi - 1) <> Include.T_Pos(Hi) Then
-                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + Include.T_Pos(Hi) * Scl, P1 - 33 + ax, Q1 + Include.T_Pos(Hi) * Scl - ay)     '方向を示す矢印線
-                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + Include.T_Pos(Hi) * Scl, P1 - 33 - ax, Q1 + Include.T_Pos(Hi) * Scl - ay)     '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(Include.T_Pos(Hi)) * Scl, P1 - 33 + ax, Q1 + CSng(Include.T_Pos(Hi)) * Scl - ay)     '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(Include.T_Pos(Hi)) * Scl, P1 - 33 - ax, Q1 + CSng(Include.T_Pos(Hi)) * Scl - ay)     '方向を示す矢印線
                     End If
                     If Include.T_Pos(Hi) <> Include.T_Pos(Hi + 1) Then
-                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + Include.T_Pos(Hi) * Scl, P1 - 33 + ax, Q1 + Include.T_Pos(Hi) * Scl + ay)     '方向を示す矢印線
-                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + Include.T_Pos(Hi) * Scl, P1 - 33 - ax, Q1 + Include.T_Pos(Hi) * Scl + ay)     '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(Include.T_Pos(Hi)) * Scl, P1 - 33 + ax, Q1 + CSng(Include.T_Pos(Hi)) * Scl + ay)     '方向を示す矢印線
+                        Pic_bm.DrawLine(Pens.White, P1 - 33, Q1 + CSng(Include.T_Pos(Hi)) * Scl, P1 - 33 - ax, Q1 + CSng(Include.T_Pos(Hi)) * Scl + ay)     '方向を示す矢印線
                     End If
 
                     ' Row labels always sit at x = P1 - 28, vertically centred on the gap. Unlike

@@ -365,14 +365,12 @@ Module Draw_EK
         Dim x0p, y0p, x1p, y1p As Integer
 
         jj = n
-        kikan = eTK.get_tkpNp(VH, SF, 0, 1)                     '単位荷重の載荷区間数の取得
+        kikan = eTK.tkpNp(VH, SF, 0, 1)                     '単位荷重の載荷区間数の取得
         lng = eTK.tkpLng
 
         For i = 0 To kikan - 1
 
-            eTK.get_TkpNt(VH, jj, 0, i, 1)
-            itten1 = eTK.get_TkpQp(VH, jj, 0, i, 1)
-            eTK.get_TkpRp(VH, jj, 0, i, 1)
+            itten1 = eTK.TkpQp(VH, jj, 0, i, 1)
             ' Each range starts at get_TkpQp's position and is tkpLng long.
             itten2 = itten1 + lng
 
@@ -429,7 +427,7 @@ Module Draw_EK
             sgn = 1
         End If
 
-        kikan = eTK.get_tkpNp(VH, SF, 0, 1)            '単位荷重の載荷区間数の取得
+        kikan = eTK.tkpNp(VH, SF, 0, 1)            '単位荷重の載荷区間数の取得
         Dim itten1, itten2 As Double
         itten = eTK.tkpLng
         ily = 0.0#
@@ -439,10 +437,9 @@ Module Draw_EK
         If frmTKList.TGyo < kikan Then
 
             i = m
-            ia = eTK.get_TkpNt(VH, jj, 0, i, 1)
+            ia = eTK.TkpNt(VH, jj, 0, i, 1)
 
-            itten1 = eTK.get_TkpQp(VH, jj, 0, i, 1)
-            eTK.get_TkpRp(VH, jj, 0, i, 1)
+            itten1 = eTK.TkpQp(VH, jj, 0, i, 1)
 
             itten2 = itten1 + itten
 
@@ -453,7 +450,7 @@ Module Draw_EK
             ily = 0.0#
             ' ily is the sum of the range's point values, shown only in the highlight label.
             For ja = 0 To ia - 1
-                ily += eTK.get_TkpDpp(VH, jj, 0, i, ja, 1)
+                ily += eTK.TkpDpp(VH, jj, 0, i, ja, 1)
             Next
 
             szo = funCal_lsoto(x_sp, y_sp, x_ep, y_sp, x_min, y_min, x_max, y_max)
@@ -481,7 +478,7 @@ Module Draw_EK
 
             For ja = 0 To ia - 1
 
-                x_sp = eTK.get_TkpDxx(VH, jj, 0, i, ja, 1)
+                x_sp = eTK.TkpDxx(VH, jj, 0, i, ja, 1)
                 y_sp = 0.0#
 
                 szo = funCal_lsoto(x_sp, y_sp, x_sp, y_sp, x_min, y_min, x_max, y_max)

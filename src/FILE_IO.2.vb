@@ -400,7 +400,7 @@ Partial Module FILE_IO
 
                             Next GP_co2
 
-                            wrStr = ValToStr(Blgdata.Kt_Kui(GP_co).a.Item(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).Im.Item(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).z.Item(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).r.Item(GP_co2), "#0.0")
+                            wrStr = ValToStr(Blgdata.Kt_Kui(GP_co).a(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).Im(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).z(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).r(GP_co2), "#0.0")
                             writer.WriteLine(wrStr)
 
                             ' With Tgtsw = 0 a second row is written for the lower thickness
@@ -416,7 +416,7 @@ Partial Module FILE_IO
 
                                 Next GP_co2
 
-                                wrStr = ValToStr(Blgdata.Kt_Kui(GP_co).a.Item(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).Im.Item(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).z.Item(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).r.Item(GP_co2), "#0.0")
+                                wrStr = ValToStr(Blgdata.Kt_Kui(GP_co).a(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).Im(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).z(GP_co2), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co).r(GP_co2), "#0.0")
                                 writer.WriteLine(wrStr)
 
                             Else
@@ -438,7 +438,7 @@ Partial Module FILE_IO
 
                                     Next GP_co3
 
-                                    wrStr = ValToStr(Blgdata.Kt_Kui(GP_co2).a.Item(GP_co3), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co2).Im.Item(GP_co3), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co2).z.Item(GP_co3), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co2).r.Item(GP_co3), "#0.0")
+                                    wrStr = ValToStr(Blgdata.Kt_Kui(GP_co2).a(GP_co3), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co2).Im(GP_co3), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co2).z(GP_co3), "#0.0") & ValToStr(Blgdata.Kt_Kui(GP_co2).r(GP_co3), "#0.0")
                                     writer.WriteLine(wrStr)
 
                                 Next GP_co
@@ -652,7 +652,7 @@ Partial Module FILE_IO
                         ' HoTP is indexed by the HoH value plus one, and its Num is written minus
                         ' one. For example, HoH = 2 reads HoTP(3), and if its Num is 5 the line
                         ' holds 4.
-                        wrStr = ValToStr(Blgdata.Kihon.HoH.Item(GP_co), "#0") & ValToStr(HoTP(Blgdata.Kihon.HoH.Item(GP_co) + 1).Num - 1, "#0") & ValToStr(HoTP(Blgdata.Kihon.HoH.Item(GP_co) + 1).Jufuku, "#0") & ValToStr(Blgdata.Num(1), "#0") & "     $法線平行方向の検討位置"
+                        wrStr = ValToStr(Blgdata.Kihon.HoH(GP_co), "#0") & ValToStr(HoTP(Blgdata.Kihon.HoH(GP_co) + 1).Num - 1, "#0") & ValToStr(HoTP(Blgdata.Kihon.HoH(GP_co) + 1).Jufuku, "#0") & ValToStr(Blgdata.Num(1), "#0") & "     $法線平行方向の検討位置"
                         writer.WriteLine(wrStr)
 
                         ' 位置インデックス
@@ -672,7 +672,7 @@ Partial Module FILE_IO
                     End If
 
                     If Blgdata.Kihon.KuiCount(1) <> 0 Then
-                        wrStr = ValToStr(Blgdata.Kihon.HoT.Item(GP_co), "#0") & ValToStr(HoHP(Blgdata.Kihon.HoT.Item(GP_co) + 1).Num - 1, "#0") & ValToStr(HoHP(Blgdata.Kihon.HoT.Item(GP_co) + 1).Jufuku, "#0") & ValToStr(Blgdata.Num(0), "#0") & "     $法線直角方向の検討位置"
+                        wrStr = ValToStr(Blgdata.Kihon.HoT(GP_co), "#0") & ValToStr(HoHP(Blgdata.Kihon.HoT(GP_co) + 1).Num - 1, "#0") & ValToStr(HoHP(Blgdata.Kihon.HoT(GP_co) + 1).Jufuku, "#0") & ValToStr(Blgdata.Num(0), "#0") & "     $法線直角方向の検討位置"
                         writer.WriteLine(wrStr)
 
                         ' 位置インデックス
@@ -1250,43 +1250,43 @@ Partial Module FILE_IO
 
                         For GP_co3 = 0 To 2
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).BeT.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).BeT(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Pft.Item(GP_co3), "#0.0000000")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Pft(GP_co3), "#0.0000000")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gko.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ako.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Mko.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Vko.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gko(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ako(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Mko(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Vko(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).GKh.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).AKh.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).MKh.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).VKh.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).GKh(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).AKh(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).MKh(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).VKh(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).GPk.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).APk.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).MPk.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).VPk.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).GPk(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).APk(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).MPk(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).VPk(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gqk.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gqk(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gak.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gak(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).GPs.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).GPs(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gc0.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gc0(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gn0.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gn0(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gh1.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gh2.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gh1(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Gh2(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga1.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga2.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga1(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga2(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
-                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga3.Item(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga4.Item(GP_co3), "#0.00")
+                            wrStr = ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga3(GP_co3), "#0.00") & ValToStr(Blgdata.BK(GP_co).Gn(GP_co2).Ga4(GP_co3), "#0.00")
                             writer.WriteLine(wrStr)
 
                         Next GP_co3
@@ -1300,19 +1300,19 @@ Partial Module FILE_IO
 
                     For GP_co3 = 0 To 2
 
-                        wrStr = ValToStr(Blgdata.KK(GP_co).Gko.Item(GP_co3), "#0.00")
+                        wrStr = ValToStr(Blgdata.KK(GP_co).Gko(GP_co3), "#0.00")
                         writer.WriteLine(wrStr)
 
-                        wrStr = ValToStr(Blgdata.KK(GP_co).GKh.Item(GP_co3), "#0.00")
+                        wrStr = ValToStr(Blgdata.KK(GP_co).GKh(GP_co3), "#0.00")
                         writer.WriteLine(wrStr)
 
-                        wrStr = ValToStr(Blgdata.KK(GP_co).GPk.Item(GP_co3), "#0.00")
+                        wrStr = ValToStr(Blgdata.KK(GP_co).GPk(GP_co3), "#0.00")
                         writer.WriteLine(wrStr)
 
-                        wrStr = ValToStr(Blgdata.KK(GP_co).Gqk.Item(GP_co3), "#0.00")
+                        wrStr = ValToStr(Blgdata.KK(GP_co).Gqk(GP_co3), "#0.00")
                         writer.WriteLine(wrStr)
 
-                        wrStr = ValToStr(Blgdata.KK(GP_co).Gak.Item(GP_co3), "#0.00")
+                        wrStr = ValToStr(Blgdata.KK(GP_co).Gak(GP_co3), "#0.00")
                         writer.WriteLine(wrStr)
 
                     Next GP_co3
@@ -1323,10 +1323,10 @@ Partial Module FILE_IO
                 ' all.
                 For GP_co3 = 0 To 2
 
-                    wrStr = ValToStr(Blgdata.MK(0).Gsc.Item(GP_co3), "#0.00")
+                    wrStr = ValToStr(Blgdata.MK(0).Gsc(GP_co3), "#0.00")
                     writer.WriteLine(wrStr)
 
-                    wrStr = ValToStr(Blgdata.MK(1).Gsc.Item(GP_co3), "#0.00")
+                    wrStr = ValToStr(Blgdata.MK(1).Gsc(GP_co3), "#0.00")
                     writer.WriteLine(wrStr)
 
                 Next GP_co3

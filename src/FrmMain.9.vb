@@ -612,7 +612,7 @@ Partial Public Class FrmMain
 
         If st1 <> "" Then
             ' Text over 60 is cut back, and focus leaves the box with the cut text shown.
-            If Char_Length(st1) > 60 Then
+            If LenB(st1) > 60 Then
                 st1 = LeftB(st1, 60)
                 Txt_gm0000.Text = st1
                 Exit Sub

@@ -6,6 +6,13 @@ Imports System.Reflection
 
 
 Module Include
+    ''' <summary>
+    ''' 杭の方向（HH:法線平行方向　HT:法線直角方向）
+    ''' </summary>
+    Enum Define
+        HH = 0
+        HT = 1
+    End Enum
     Sub Er_fg_Clear()
         Er_fg = Nothing
     End Sub

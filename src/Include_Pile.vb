@@ -315,6 +315,12 @@ Module Include_Pile
     ''' another leaves both sharing the same arrays. The Copy_ methods below Clone each array so
     ''' that later edits stay with one pile.
     ''' </summary>
+    ''' <summary>
+    ''' Set_Pile_Array の指定（None:全項目を初期化して配列を確保）
+    ''' </summary>
+    Enum Pile_Shgn_Data_Item
+        None = 0
+    End Enum
     Structure Pile_Shgn_Data
         Dim Hnt%, X0#, Y0#, Z0#
         Dim Kui As KuiSun, Hky As Hokyo, Seko As KuiSeko
