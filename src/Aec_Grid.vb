@@ -2376,6 +2376,15 @@ Public Class AEC_GRID : Inherits DataGridView
         End If
     End Sub
 
+    ''' <summary>
+    ''' Set_DisableButtonEnabled / Set_DisabledComboBoxEnabled で Img_Value に記録した有効状態を返す
+    ''' </summary>
+    Public ReadOnly Property AEC_Grid_DisableButton(ByVal iRow As Integer, ByVal iCol As Integer) As Boolean
+        Get
+            Return Img_Value(iCol, iRow)
+        End Get
+    End Property
+
 
     ''' <summary>
     ''' Set_CellEditData calls this for every combo column, and plain combo cells are ignored. The

@@ -377,7 +377,7 @@ Partial Public Class FrmM_JbkDat_PC
     Private Sub Set_Grid_HoroLen_Width(ByVal Grid As AEC_GRID)
 
         ' HGyo is 1-based, so subtract 1 to get the grid row.
-        Grid.CurrentCell = Grid(0, HGyo - 1)
+        Grid.CurrentCell = Grid.Item(0, HGyo - 1)
         ' Columns 12 and 13 appear only while Chk_gm0200 is checked, which gives 14 columns
         ' instead of 12.
         Grid.Columns(12).Visible = Chk_gm0200.Checked

@@ -220,7 +220,7 @@ Partial Public Class FrmM_KuiDos
         Grid.Set_GridofCellEditData()
         Grid.ClearSelection()
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception

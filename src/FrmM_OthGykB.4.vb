@@ -538,7 +538,7 @@ NEXTj:
         If e.RowIndex >= 0 And e.ColumnIndex >= 0 Then
             Select Case e.ColumnIndex
                 Case 6
-                    If CType(grid.Item(e.RowIndex, e.ColumnIndex), Boolean) Then
+                    If CType(grid(e.RowIndex, e.ColumnIndex), Boolean) Then
                         '   杭データ
                         TK_nsw = B_Index
                         TK_Joken = GNum(TK_nsw)

@@ -463,7 +463,7 @@ Public Class FrmM_OthGykP
         ' Sets the current cell to place the grid at its start, then clears the highlight so
         ' nothing looks selected. Any exception here is ignored.
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception

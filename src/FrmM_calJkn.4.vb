@@ -200,7 +200,7 @@ Partial Public Class FrmM_CalJkn
 
         Try
             '(2)選択状態の初期化(CurrentCellのSelected変更／既定値の適用後に実施)
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False       '現在のセルを未選択状態に
             Grid.CurrentRow.Selected = False        '現在のセルがある行を未選択状態に
         Catch ex As Exception

@@ -283,7 +283,7 @@ Partial Public Class FrmMain
             ' Any exception while clearing the selection is ignored, so the redraw and the checks
             ' below still run.
             Try
-                GridofPile(Index).CurrentCell = GridofPile(Index)(0, 0)
+                GridofPile(Index).CurrentCell = GridofPile(Index).Item(0, 0)
                 GridofPile(Index).CurrentCell.Selected = False
                 GridofPile(Index).CurrentRow.Selected = False
             Catch f As Exception

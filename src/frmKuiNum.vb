@@ -62,7 +62,7 @@ Public Class frmKuiNum
         '選択時のセルカラー
         Grid.Set_CellColorSelected(Color.White, Color.Navy)
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception

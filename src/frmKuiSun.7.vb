@@ -514,7 +514,7 @@ Partial Public Class frmKuiSun
         ' setting the current cell is ignored, which leaves the grid usable without a current
         ' cell.
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception

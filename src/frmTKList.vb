@@ -196,7 +196,7 @@ Public Class frmTKList
 
         ' Setting a current cell and then clearing the selection leaves no cell highlighted when
         ' the grid first shows.
-        Grid.CurrentCell = Grid(0, 0)
+        Grid.CurrentCell = Grid.Item(0, 0)
         Grid.CurrentCell.Selected = False
         Grid.CurrentRow.Selected = False
         Grid.AEC_LineNoFlag = True
@@ -275,7 +275,7 @@ Public Class frmTKList
         Grid.Width = Gw + 0
         Grid.Height = Gh + 0
 
-        Grid.CurrentCell = Grid(0, 0)
+        Grid.CurrentCell = Grid.Item(0, 0)
         Grid.CurrentCell.Selected = False
         Grid.CurrentRow.Selected = False
         Grid.AEC_LineNoFlag = True
@@ -358,7 +358,7 @@ Public Class frmTKList
         Grid.Width = Gw + 0
         Grid.Height = Gh + 0
 
-        Grid.CurrentCell = Grid(0, 0)
+        Grid.CurrentCell = Grid.Item(0, 0)
         Grid.CurrentCell.Selected = False
         Grid.CurrentRow.Selected = False
         Grid.AEC_LineNoFlag = True
