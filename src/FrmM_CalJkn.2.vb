@@ -237,6 +237,45 @@ Partial Public Class FrmM_CalJkn
     End Sub
 
     ''' <summary>
+    ''' Fills the grid from the Blgdata.Cal arrays; the reverse of Get_Grid_CalJoken_Data, with the
+    ''' same sidx table from grid row to data slot.
+    ''' </summary>
+    Public Sub Set_Grid_CalJoken_Data(ByVal Grid As AEC_GRID)
+
+        Dim ct As Integer
+        Dim sidx(3) As Integer
+        sidx(0) = 1
+        sidx(1) = 3
+        sidx(2) = 0
+        sidx(3) = 2
+
+        For ct = 0 To 3
+
+            If Blgdata.Cal.SW_NK(sidx(ct)) = 0 Then
+                Grid.Rows(ct).Cells(0).Value = "上部工を杭列毎に分担して検討"                 '上部工の分担杭
+            Else
+                Grid.Rows(ct).Cells(0).Value = "上部工全体で検討"
+            End If
+
+            '杭本数の変更（画像セル）と本数設定ボタン
+            Grid.AEC_Img_Value(ct, 1) = (Blgdata.Cal.sw_KuiNum(sidx(ct)) <> 0)
+            Grid.AEC_Set_Image(ct, 1)
+            Grid.Set_DisableButtonEnabled(ct, 2, Grid.AEC_Img_Value(ct, 1))
+
+            If Blgdata.Cal.sw_Jsn(sidx(ct)) = 0 Then
+                Grid.Rows(ct).Cells(3).Value = "直接入力"
+            Else
+                Grid.Rows(ct).Cells(3).Value = "加速度応答スペクトルより計算"
+            End If
+            Grid.Rows(ct).Cells(4).Value = Format(Blgdata.Cal.Jsn2007(sidx(ct)), "#0.000")   '地震時設計震度(性能2007)
+
+        Next
+
+        Grid.Set_GridofCellEditData()
+
+    End Sub
+
+    ''' <summary>
     ''' Grid rows and data slots are in different orders; sidx maps each grid row to its slot in the
     ''' Blgdata.Cal arrays.
     ''' </summary>
