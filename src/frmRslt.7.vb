@@ -23,12 +23,11 @@ Partial Public Class frmRslt
     ''' or red (fail) colour, and labels 2 and 5 carry the relation sign.
     ''' </summary>
     Private Sub Set_Result_Data_Nre(ByVal sw As Integer, ByVal m As Integer, ByVal n As Integer, ByVal Index As Integer)
-        With FILE_IO_RT
             ' ΣβLｅ ﾗﾍﾞﾙ 設定                ' 2021/08/11 追加 %%%
             Lbl_gmNrL(sw).Text = ""       ' 2021/08/11 追加 %%%
 
             Lbl_gmNrn(sw, 0).Text = "ΣβL= "   '追加　2021/08/20 %%%
-            If .kek(sw).sw_Nr = 0 Then
+            If FILE_IO_RT.kek(sw).sw_Nr = 0 Then
                 Lbl_gmNrn(sw, 0).Visible = False
             Else
                 Lbl_gmNrn(sw, 0).Visible = True
@@ -37,14 +36,14 @@ Partial Public Class frmRslt
             Dim Lmx As Integer
             Dim Rmx As Integer
             ' ktgt = 0 means a single side: panel 1 is hidden and only side 0 is filled.
-            If .kek(sw).Pil(m).ktgt = 0 Then
+            If FILE_IO_RT.kek(sw).Pil(m).ktgt = 0 Then
                 Pnl_gmNre(sw, 1).Visible = False
                 Rmx = 1
             Else
                 Pnl_gmNre(sw, 1).Visible = True
                 Rmx = 2
                 Lbl_gmNrn(sw, 2).Text = "ΣβL= "   '追加　2021/08/20 %%%
-                If .kek(sw).sw_Nr = 0 Then
+                If FILE_IO_RT.kek(sw).sw_Nr = 0 Then
                     Lbl_gmNrn(sw, 2).Visible = False
                 Else
                     Lbl_gmNrn(sw, 2).Visible = True
@@ -53,7 +52,7 @@ Partial Public Class frmRslt
             ' When a second side exists and Tgt_Nr is set, the loop fills side 0 only. Side 1 is
             ' then filled below with the M2ULen check instead of a βL check.
             Dim NrL_Vis As Integer = 0               '2022/05/19
-            If Rmx = 2 AndAlso .kek(sw).Tgt_Nr <> 0 Then
+            If Rmx = 2 AndAlso FILE_IO_RT.kek(sw).Tgt_Nr <> 0 Then
                 NrL_Vis = 1                          '2022/05/19
                 Rmx = 1
             End If
@@ -64,14 +63,14 @@ Partial Public Class frmRslt
                 For a = 0 To 5            '追加 2021/08/20 %%%
                     Lbl_gmNre(sw, a + 6 * Lmx).Visible = True
                 Next
-                Lbl_gmNre(sw, 0 + 6 * Lmx).Text = Format(.kek(sw).Pil(m).BLnr(Lmx), "#0.000")
-                Lbl_gmNre(sw, 1 + 6 * Lmx).Text = Format(.kek(sw).Pil(m).ULen(Lmx), "#0.000")
+                Lbl_gmNre(sw, 0 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Pil(m).BLnr(Lmx), "#0.000")
+                Lbl_gmNre(sw, 1 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Pil(m).ULen(Lmx), "#0.000")
                 ' With sw_Nr = 0 the pass test is BLnr against ULen, and the βL values are shown
                 ' only as "/β" text. Labels 1 and 4 still get the colour from that one test.
-                If .kek(sw).sw_Nr = 0 Then
-                    Lbl_gmNre(sw, 3 + 6 * Lmx).Text = Format(.kek(sw).Xb_Nr(Lmx), "#0.00") & "/β"     ' 2021/08/11 βL=．．．を分割表記 %%%
-                    Lbl_gmNre(sw, 4 + 6 * Lmx).Text = Format(.kek(sw).Pil(m).BetL(Lmx), "#0.00") & "/β"     ' 2021/08/11 βL=．．．を分割表記 %%%
-                    If .kek(sw).Pil(m).BLnr(Lmx) <= .kek(sw).Pil(m).ULen(Lmx) Then
+                If FILE_IO_RT.kek(sw).sw_Nr = 0 Then
+                    Lbl_gmNre(sw, 3 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Xb_Nr(Lmx), "#0.00") & "/β"     ' 2021/08/11 βL=．．．を分割表記 %%%
+                    Lbl_gmNre(sw, 4 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Pil(m).BetL(Lmx), "#0.00") & "/β"     ' 2021/08/11 βL=．．．を分割表記 %%%
+                    If FILE_IO_RT.kek(sw).Pil(m).BLnr(Lmx) <= FILE_IO_RT.kek(sw).Pil(m).ULen(Lmx) Then
                         Lbl_gmNre(sw, 2 + 6 * Lmx).Text = "≦"
                         Lbl_gmNre(sw, 1 + 6 * Lmx).ForeColor = Color.Blue
                         Lbl_gmNre(sw, 5 + 6 * Lmx).Text = "≦"
@@ -83,12 +82,12 @@ Partial Public Class frmRslt
                         Lbl_gmNre(sw, 4 + 6 * Lmx).ForeColor = Color.Red
                     End If
                 Else
-                    Lbl_gmNre(sw, 3 + 6 * Lmx).Text = Format(.kek(sw).Xb_Nr(Lmx), "#0.000")         ' 2021/08/11 βL=．．．を分割表記 %%%
-                    Lbl_gmNre(sw, 4 + 6 * Lmx).Text = Format(.kek(sw).Pil(m).BetL(Lmx), "#0.000")         ' 2021/08/11 βL=．．．を分割表記 %%%
+                    Lbl_gmNre(sw, 3 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Xb_Nr(Lmx), "#0.000")         ' 2021/08/11 βL=．．．を分割表記 %%%
+                    Lbl_gmNre(sw, 4 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Pil(m).BetL(Lmx), "#0.000")         ' 2021/08/11 βL=．．．を分割表記 %%%
                     ' With sw_Nr set, the test is on the βL values themselves, Xb_Nr against BetL.
                     ' The colours stay on labels 1 and 4 even though the compared values sit in
                     ' labels 3 and 4.
-                    If .kek(sw).Xb_Nr(Lmx) <= .kek(sw).Pil(m).BetL(Lmx) Then
+                    If FILE_IO_RT.kek(sw).Xb_Nr(Lmx) <= FILE_IO_RT.kek(sw).Pil(m).BetL(Lmx) Then
                         Lbl_gmNre(sw, 2 + 6 * Lmx).Text = "≦"
                         Lbl_gmNre(sw, 1 + 6 * Lmx).ForeColor = Color.Blue
                         Lbl_gmNre(sw, 5 + 6 * Lmx).Text = "≦"
@@ -112,10 +111,10 @@ Partial Public Class frmRslt
                 Lbl_gmNrn(sw, 2).Visible = False                  ' 2021/08/20 a = 3 to 5 後に追加 %%%(左右分割時　常に"ΣβLｎ"をOFFする) 2021/08/20 %%%
                 ' A non-positive M2ULen means there is nothing to check, so the whole side-1 panel
                 ' is hidden. This overrides the Visible = True set above for ktgt <> 0.
-                If .kek(sw).Pil(m).M2ULen > 0 Then
-                    Lbl_gmNre(sw, 0 + 6 * Lmx).Text = Format(.kek(sw).Pil(m).M2ULen, "#0.000")
-                    Lbl_gmNre(sw, 1 + 6 * Lmx).Text = Format(.kek(sw).Pil(m).ULen(Lmx), "#0.000")
-                    If .kek(sw).Pil(m).M2ULen <= .kek(sw).Pil(m).ULen(Lmx) Then
+                If FILE_IO_RT.kek(sw).Pil(m).M2ULen > 0 Then
+                    Lbl_gmNre(sw, 0 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Pil(m).M2ULen, "#0.000")
+                    Lbl_gmNre(sw, 1 + 6 * Lmx).Text = Format(FILE_IO_RT.kek(sw).Pil(m).ULen(Lmx), "#0.000")
+                    If FILE_IO_RT.kek(sw).Pil(m).M2ULen <= FILE_IO_RT.kek(sw).Pil(m).ULen(Lmx) Then
                         Lbl_gmNre(sw, 2 + 6 * Lmx).Text = "≦"
                         Lbl_gmNre(sw, 1 + 6 * Lmx).ForeColor = Color.Blue
                     Else
@@ -127,7 +126,7 @@ Partial Public Class frmRslt
                     Pnl_gmNre(sw, 1).Visible = False    ' 2021/08/11
                 End If
             End If
-        End With                      ' 2021/08/11 With FILE_IO_RT To End With の囲いを追加 %%%
+                              ' 2021/08/11 With FILE_IO_RT To End With の囲いを追加 %%%
 
     End Sub
 
@@ -197,17 +196,15 @@ Partial Public Class frmRslt
         ' count Set_Grid_Rslt uses for its row count, so stepping covers exactly the listed piles.
         ' m must be at least 1, or "last" and the wrap give j = -1.
         m = 0
-        With FILE_IO_RT
             ' The outer bound K_Jfk is inclusive, which gives K_Jfk + 1 groups.
-            For a = 0 To .kek(sw).K_Jfk
-                For b = 0 To .kek(sw).K_Cnt - 1
-                    c = a * .kek(sw).K_Cnt + b
+            For a = 0 To FILE_IO_RT.kek(sw).K_Jfk
+                For b = 0 To FILE_IO_RT.kek(sw).K_Cnt - 1
+                    c = a * FILE_IO_RT.kek(sw).K_Cnt + b
                     If FILE_IO_RT.kek(sw).Pil(c).m_ipJKN = 0 Then
                         m += 1
                     End If
                 Next
             Next
-        End With
 
         ' Previous and next wrap around, so next from the last item goes to 0 and previous from 0
         ' goes to m - 1.
@@ -403,7 +400,6 @@ Partial Public Class frmRslt
 
         Lbl_gmFsL(sw).Visible = False        ' 2021/08/12 追加
         Dim a As Integer
-        With FILE_IO_RT
             If FILE_IO_RT.kek(sw).Pil(m).i_fv = 0 Then
                 For a = 0 To 5
                     Lbl_gmFsm(sw, a).Visible = True
@@ -417,20 +413,20 @@ Partial Public Class frmRslt
                 ' Fsn row. The other branch instead colours labels 1 and 4. The colour of the
                 ' labels not judged in a branch is reset, because the same labels may still hold a
                 ' colour from the other branch.
-                If .kek(sw).Sekki = 3 Then
+                If FILE_IO_RT.kek(sw).Sekki = 3 Then
 
-                    Lbl_gmFsm(sw, 0).Text = Format(.kek(sw).Pil(m).d_R1, "####0.000")
-                    Lbl_gmFsm(sw, 3).Text = Format(.kek(sw).Pil(m).d_R2, "####0.000")
+                    Lbl_gmFsm(sw, 0).Text = Format(FILE_IO_RT.kek(sw).Pil(m).d_R1, "####0.000")
+                    Lbl_gmFsm(sw, 3).Text = Format(FILE_IO_RT.kek(sw).Pil(m).d_R2, "####0.000")
                     Lbl_gmFsm(sw, 1).Text = Format(1, "#0.000")     ' 2021/08/12 n = 1 固定
                     Lbl_gmFsm(sw, 4).Text = Format(1, "#0.000")     ' 2021/08/12 n = 1 固定
-                    If .kek(sw).Pil(m).d_R1 <= 1 Then
+                    If FILE_IO_RT.kek(sw).Pil(m).d_R1 <= 1 Then
                         Lbl_gmFsm(sw, 2).Text = "≦"
                         Lbl_gmFsm(sw, 0).ForeColor = Color.Blue
                     Else
                         Lbl_gmFsm(sw, 2).Text = "＞"
                         Lbl_gmFsm(sw, 0).ForeColor = Color.Red
                     End If
-                    If .kek(sw).Pil(m).d_R2 <= 1 Then
+                    If FILE_IO_RT.kek(sw).Pil(m).d_R2 <= 1 Then
                         Lbl_gmFsm(sw, 5).Text = "≦"
                         Lbl_gmFsm(sw, 3).ForeColor = Color.Blue
                     Else
@@ -448,18 +444,18 @@ Partial Public Class frmRslt
                 Else
                     ' Both rows compare the same Ru (d_Nd) against the two resistances d_R1 and
                     ' d_R2.
-                    Lbl_gmFsm(sw, 0).Text = "Ru = " & Format(.kek(sw).Pil(m).d_Nd, "####0.000")
-                    Lbl_gmFsm(sw, 3).Text = "Ru = " & Format(.kek(sw).Pil(m).d_Nd, "####0.000")
-                    Lbl_gmFsm(sw, 1).Text = Format(.kek(sw).Pil(m).d_R1, "####0.000")
-                    Lbl_gmFsm(sw, 4).Text = Format(.kek(sw).Pil(m).d_R2, "####0.000")
-                    If .kek(sw).Pil(m).d_Nd <= .kek(sw).Pil(m).d_R1 Then
+                    Lbl_gmFsm(sw, 0).Text = "Ru = " & Format(FILE_IO_RT.kek(sw).Pil(m).d_Nd, "####0.000")
+                    Lbl_gmFsm(sw, 3).Text = "Ru = " & Format(FILE_IO_RT.kek(sw).Pil(m).d_Nd, "####0.000")
+                    Lbl_gmFsm(sw, 1).Text = Format(FILE_IO_RT.kek(sw).Pil(m).d_R1, "####0.000")
+                    Lbl_gmFsm(sw, 4).Text = Format(FILE_IO_RT.kek(sw).Pil(m).d_R2, "####0.000")
+                    If FILE_IO_RT.kek(sw).Pil(m).d_Nd <= FILE_IO_RT.kek(sw).Pil(m).d_R1 Then
                         Lbl_gmFsm(sw, 2).Text = "≦"
                         Lbl_gmFsm(sw, 1).ForeColor = Color.Blue
                     Else
                         Lbl_gmFsm(sw, 2).Text = "＞"
                         Lbl_gmFsm(sw, 1).ForeColor = Color.Red
                     End If
-                    If .kek(sw).Pil(m).d_Nd <= .kek(sw).Pil(m).d_R2 Then
+                    If FILE_IO_RT.kek(sw).Pil(m).d_Nd <= FILE_IO_RT.kek(sw).Pil(m).d_R2 Then
                         Lbl_gmFsm(sw, 5).Text = "≦"
                         Lbl_gmFsm(sw, 4).ForeColor = Color.Blue
                     Else
@@ -472,7 +468,7 @@ Partial Public Class frmRslt
 
                     ' Only Sekki = 2 shows the judged values in Fsn labels 1 and 4. Other values
                     ' show only the formula captions.
-                    If .kek(sw).Sekki = 2 Then
+                    If FILE_IO_RT.kek(sw).Sekki = 2 Then
                         Lbl_gmFsn(sw, 0).Text = "γ   ・Rp - Rnf,max      ="
                         Lbl_gmFsn(sw, 1).Visible = True
                         Lbl_gmFsn(sw, 3).Text = "γ   ・σf・Ae - Rnf,max ="
@@ -494,7 +490,6 @@ Partial Public Class frmRslt
                     Lbl_gmFsn(sw, a).Visible = False
                 Next
             End If
-        End With
     End Sub
 
     ''' <summary>
@@ -504,45 +499,43 @@ Partial Public Class frmRslt
     Private Sub Set_Result_Data_HkC(ByVal sw As Integer, ByVal m As Integer, ByVal n As Integer, ByVal Index As Integer)
         Dim a As Integer
 
-        With FILE_IO_RT
-            Lbl_gmCHL(sw).Text = .kek(sw).PName(n)        ' 2021/08/11 追加 %%%
+            Lbl_gmCHL(sw).Text = FILE_IO_RT.kek(sw).PName(n)        ' 2021/08/11 追加 %%%
 
             ' The count is shown one-based. Example: n = 0 with k_Num = 4 shows "1/4".
-            Lbl_gmLst(sw, Index).Text = (n + 1) & "/" & .kek(sw).k_Num       ' 2021/08/20 追加 %%%
+            Lbl_gmLst(sw, Index).Text = (n + 1) & "/" & FILE_IO_RT.kek(sw).k_Num       ' 2021/08/20 追加 %%%
 
-            With Cal_Hky
-                If .HKhn(sw).Pil(m).sw_Hky = 1 Then
+                If HKhn(sw).Pil(m).sw_Hky = 1 Then
                     ' When jsw is non-zero every allowable value in the long-term checks is raised
                     ' by 1.5. Example: a Sgcl of 140 becomes a limit of 210. The shown limit and
                     ' the comparison both use the raised value.
                     Dim Cdy As Double = 1.0
-                    If .HKhn(sw).Pil(m).Hky(n).jsw <> 0 Then Cdy = 1.5
+                    If HKhn(sw).Pil(m).Hky(n).jsw <> 0 Then Cdy = 1.5
 
-                    Cmb_gmTKK(sw).SelectedIndex = .HKhn(sw).Pil(m).TKK      ' 2021/08/19 杭強度選択コンボ
+                    Cmb_gmTKK(sw).SelectedIndex = HKhn(sw).Pil(m).TKK      ' 2021/08/19 杭強度選択コンボ
 
-                    If .HKhn(sw).Sekkei = 0 Then                            '长期设计
+                    If HKhn(sw).Sekkei = 0 Then                            '长期设计
                         Pnl_gmCHk(sw, 0).Visible = True
                         Pnl_gmCHk(sw, 1).Visible = False
                         Pnl_gmCHk(sw, 2).Visible = True
                         ' csw = 0 runs both the compression and the shear check. Otherwise only
                         ' the tension check is shown, with abs(md_eg) against Mrr, and panel 4 is
                         ' hidden.
-                        If .HKhn(sw).Pil(m).Hky(n).Kyy.csw = 0 Then
+                        If HKhn(sw).Pil(m).Hky(n).Kyy.csw = 0 Then
                             Pnl_gmCHk(sw, 3).Visible = True
                             Pnl_gmCHk(sw, 4).Visible = True
                             Lbl_gmCHk(sw, 18).Text = "圧縮 "
-                            Lbl_gmCHk(sw, 0).Text = Format(.HKhn(sw).Pil(m).Hky(n).Kyy.Sgc, "##0.000")
-                            Lbl_gmCHk(sw, 1).Text = Format(.HKhn(sw).Pil(m).Hky(n).Kyy.Sgcl * Cdy, "##0.000")
-                            If .HKhn(sw).Pil(m).Hky(n).Kyy.Sgc <= .HKhn(sw).Pil(m).Hky(n).Kyy.Sgcl * Cdy Then
+                            Lbl_gmCHk(sw, 0).Text = Format(HKhn(sw).Pil(m).Hky(n).Kyy.Sgc, "##0.000")
+                            Lbl_gmCHk(sw, 1).Text = Format(HKhn(sw).Pil(m).Hky(n).Kyy.Sgcl * Cdy, "##0.000")
+                            If HKhn(sw).Pil(m).Hky(n).Kyy.Sgc <= HKhn(sw).Pil(m).Hky(n).Kyy.Sgcl * Cdy Then
                                 Lbl_gmCHk(sw, 0).ForeColor = Color.Blue
                                 Lbl_gmCHk(sw, 2).Text = "≦"
                             Else
                                 Lbl_gmCHk(sw, 0).ForeColor = Color.Red
                                 Lbl_gmCHk(sw, 2).Text = "＞"
                             End If
-                            Lbl_gmCHk(sw, 3).Text = Format(.HKhn(sw).Pil(m).Hky(n).Kyy.Sgs, "##0.000")
-                            Lbl_gmCHk(sw, 4).Text = Format(.HKhn(sw).Sgsa * Cdy, "##0.000")
-                            If .HKhn(sw).Pil(m).Hky(n).Kyy.Sgs <= .HKhn(sw).Sgsa * Cdy Then
+                            Lbl_gmCHk(sw, 3).Text = Format(HKhn(sw).Pil(m).Hky(n).Kyy.Sgs, "##0.000")
+                            Lbl_gmCHk(sw, 4).Text = Format(HKhn(sw).Sgsa * Cdy, "##0.000")
+                            If HKhn(sw).Pil(m).Hky(n).Kyy.Sgs <= HKhn(sw).Sgsa * Cdy Then
                                 Lbl_gmCHk(sw, 3).ForeColor = Color.Blue
                                 Lbl_gmCHk(sw, 5).Text = "≦"
                             Else
@@ -553,9 +546,9 @@ Partial Public Class frmRslt
                             Pnl_gmCHk(sw, 3).Visible = True
                             Pnl_gmCHk(sw, 4).Visible = False
                             Lbl_gmCHk(sw, 18).Text = "引張 "
-                            Lbl_gmCHk(sw, 0).Text = Format(System.Math.Abs(.HKhn(sw).Pil(m).Hky(n).md_eg), "##0.000")
-                            Lbl_gmCHk(sw, 1).Text = Format(.HKhn(sw).Pil(m).Mrr * Cdy, "##0.000")
-                            If System.Math.Abs(.HKhn(sw).Pil(m).Hky(n).md_eg) <= .HKhn(sw).Pil(m).Mrr * Cdy Then
+                            Lbl_gmCHk(sw, 0).Text = Format(System.Math.Abs(HKhn(sw).Pil(m).Hky(n).md_eg), "##0.000")
+                            Lbl_gmCHk(sw, 1).Text = Format(HKhn(sw).Pil(m).Mrr * Cdy, "##0.000")
+                            If System.Math.Abs(HKhn(sw).Pil(m).Hky(n).md_eg) <= HKhn(sw).Pil(m).Mrr * Cdy Then
                                 Lbl_gmCHk(sw, 0).ForeColor = Color.Blue
                                 Lbl_gmCHk(sw, 2).Text = "≦"
                             Else
@@ -565,9 +558,9 @@ Partial Public Class frmRslt
                         End If
                         ' Two count checks use labels 12 to 14 for a = 0 and 15 to 17 for a = 1.
                         For a = 0 To 1
-                            Lbl_gmCHk(sw, a * 3 + 12).Text = Format(.HKhn(sw).Pil(m).Hky(n).Kyy.Num_std(a), "##0")
-                            Lbl_gmCHk(sw, a * 3 + 13).Text = Format(.HKhn(sw).Pil(m).STDNum(a), "##0")
-                            If .HKhn(sw).Pil(m).Hky(n).Kyy.Num_std(a) <= .HKhn(sw).Pil(m).STDNum(a) Then
+                            Lbl_gmCHk(sw, a * 3 + 12).Text = Format(HKhn(sw).Pil(m).Hky(n).Kyy.Num_std(a), "##0")
+                            Lbl_gmCHk(sw, a * 3 + 13).Text = Format(HKhn(sw).Pil(m).STDNum(a), "##0")
+                            If HKhn(sw).Pil(m).Hky(n).Kyy.Num_std(a) <= HKhn(sw).Pil(m).STDNum(a) Then
                                 Lbl_gmCHk(sw, a * 3 + 12).ForeColor = Color.Blue
                                 Lbl_gmCHk(sw, a * 3 + 14).Text = "≦"
                             Else
@@ -578,7 +571,7 @@ Partial Public Class frmRslt
                     Else                '短期设计
                         ' The short-term checks are ratios: each passes at 1 or below, against a
                         ' shown "1.000". Only the captions differ when Sekkei = 3.
-                        If .HKhn(sw).Sekkei = 3 Then
+                        If HKhn(sw).Sekkei = 3 Then
                             Lbl_gmCHk(sw, 19).Text = "断面破壊"
                             Lbl_gmCHk(sw, 20).Text = " 使用性 "
                         Else
@@ -589,18 +582,18 @@ Partial Public Class frmRslt
                         Pnl_gmCHk(sw, 0).Visible = False
                         Pnl_gmCHk(sw, 1).Visible = True
                         Pnl_gmCHk(sw, 2).Visible = True
-                        Lbl_gmCHk(sw, 6).Text = Format(.HKhn(sw).Pil(m).Hky(n).Gnk.giMdMud, "#0.000")
+                        Lbl_gmCHk(sw, 6).Text = Format(HKhn(sw).Pil(m).Hky(n).Gnk.giMdMud, "#0.000")
                         Lbl_gmCHk(sw, 7).Text = "1.000"
-                        If .HKhn(sw).Pil(m).Hky(n).Gnk.giMdMud <= 1 Then
+                        If HKhn(sw).Pil(m).Hky(n).Gnk.giMdMud <= 1 Then
                             Lbl_gmCHk(sw, 6).ForeColor = Color.Blue
                             Lbl_gmCHk(sw, 8).Text = "≦"
                         Else
                             Lbl_gmCHk(sw, 6).ForeColor = Color.Red
                             Lbl_gmCHk(sw, 8).Text = "＞"
                         End If
-                        Lbl_gmCHk(sw, 9).Text = Format(.HKhn(sw).Pil(m).Hky(n).Gnk.giWWlim, "#0.000")
+                        Lbl_gmCHk(sw, 9).Text = Format(HKhn(sw).Pil(m).Hky(n).Gnk.giWWlim, "#0.000")
                         Lbl_gmCHk(sw, 10).Text = "1.000"
-                        If .HKhn(sw).Pil(m).Hky(n).Gnk.giWWlim <= 1 Then
+                        If HKhn(sw).Pil(m).Hky(n).Gnk.giWWlim <= 1 Then
                             Lbl_gmCHk(sw, 9).ForeColor = Color.Blue
                             Lbl_gmCHk(sw, 11).Text = "≦"
                         Else
@@ -608,9 +601,9 @@ Partial Public Class frmRslt
                             Lbl_gmCHk(sw, 11).Text = "＞"
                         End If
                         For a = 0 To 1
-                            Lbl_gmCHk(sw, a * 3 + 12).Text = Format(.HKhn(sw).Pil(m).Hky(n).Gnk.Num_std(a), "##0")
-                            Lbl_gmCHk(sw, a * 3 + 13).Text = Format(.HKhn(sw).Pil(m).STDNum(a), "##0")
-                            If .HKhn(sw).Pil(m).Hky(n).Gnk.Num_std(a) <= .HKhn(sw).Pil(m).STDNum(a) Then
+                            Lbl_gmCHk(sw, a * 3 + 12).Text = Format(HKhn(sw).Pil(m).Hky(n).Gnk.Num_std(a), "##0")
+                            Lbl_gmCHk(sw, a * 3 + 13).Text = Format(HKhn(sw).Pil(m).STDNum(a), "##0")
+                            If HKhn(sw).Pil(m).Hky(n).Gnk.Num_std(a) <= HKhn(sw).Pil(m).STDNum(a) Then
                                 Lbl_gmCHk(sw, a * 3 + 12).ForeColor = Color.Blue
                                 Lbl_gmCHk(sw, a * 3 + 14).Text = "≦"
                             Else
@@ -624,8 +617,6 @@ Partial Public Class frmRslt
                         Pnl_gmCHk(sw, a).Visible = False
                     Next
                 End If
-            End With
-        End With
     End Sub
 
 #End Region
@@ -640,11 +631,10 @@ Partial Public Class frmRslt
         Dim a As Integer
         Dim b As Integer
         Dim Fnt As New Font("ＭＳ ゴシック", 11)
-        With FILE_IO_RT
             Dim c As Integer = 0
-            For LL = 0 To .kek(sw).K_Jfk
-                For a = 0 To .kek(sw).K_Cnt - 1
-                    b = LL * .kek(sw).K_Cnt + a
+            For LL = 0 To FILE_IO_RT.kek(sw).K_Jfk
+                For a = 0 To FILE_IO_RT.kek(sw).K_Cnt - 1
+                    b = LL * FILE_IO_RT.kek(sw).K_Cnt + a
                     If FILE_IO_RT.kek(sw).Pil(b).m_ipJKN = 0 Then
                         c += 1
                     End If
@@ -675,7 +665,7 @@ Partial Public Class frmRslt
             Grid.Columns(3).HeaderCell.Value = "根入れ長"
             ' Only the headers of columns 4, 5 and 8 change with Sekki = 0. The other columns keep
             ' the same meaning.
-            If .kek(sw).Sekki = 0 Then
+            If FILE_IO_RT.kek(sw).Sekki = 0 Then
                 Grid.Columns(4).HeaderCell.Value = "押込み力"
                 Grid.Columns(5).HeaderCell.Value = "引抜き力"
                 Grid.Columns(6).HeaderCell.Value = "軸方向力"
@@ -692,7 +682,6 @@ Partial Public Class frmRslt
             Grid.Columns(9).HeaderCell.Value = "ｺﾝｸﾘｰﾄ被覆"
             Grid.Columns(10).HeaderCell.Value = "鉄板  被覆"
 
-        End With
     End Sub
 
 #End Region
