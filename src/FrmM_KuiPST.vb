@@ -639,6 +639,32 @@ Public Class FrmM_KuiPST
     End Sub
 
     ''' <summary>
+    ''' 表示文字テーブル
+    ''' 1311：腐食グリッドの列見出し（0～3、20）とヘルプメッセージ（4～7、21）
+    ''' （FrmM_KuiSun の腐食グリッドも同じ文字を使う）
+    ''' </summary>
+    ''' <param name="id">テーブル番号</param>
+    ''' <param name="item">項目番号</param>
+    Friend Shared Function msgTbl(ByVal id As Integer, ByVal item As Integer) As String
+        msgTbl = ""
+        Select Case id
+            Case 1311
+                Select Case item
+                    Case 0 : msgTbl = "範囲上限の" & vbCr & "指定方法"
+                    Case 1 : msgTbl = "範囲上限" & vbCr & "(m)"
+                    Case 2 : msgTbl = "腐食量" & vbCr & "(mm)"
+                    Case 3 : msgTbl = "防食方法"
+                    Case 4 : msgTbl = "腐食範囲上限の標高の指定方法を選択します"
+                    Case 5 : msgTbl = "腐食範囲上限の標高を入力します"
+                    Case 6 : msgTbl = "腐食量を入力します"
+                    Case 7 : msgTbl = "防食方法を選択します"
+                    Case 20 : msgTbl = "腐食速度" & vbCr & "(mm/年)"
+                    Case 21 : msgTbl = "腐食速度を入力します"
+                End Select
+        End Select
+    End Function
+
+    ''' <summary>
     ''' 格点不動沈下量表示入力Gridの設定
     ''' </summary>
     ''' <param name="Grid">Grid変数名</param>

@@ -463,13 +463,108 @@ Public Class FrmM_OthGykP
         ' Sets the current cell to place the grid at its start, then clears the highlight so
         ' nothing looks selected. Any exception here is ignored.
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception
 
         End Try
         '
+    End Sub
+
+    '-------------------------------------------------------------------
+    '   複数データ表示グリッドへ杭外力データをセット
+    '       Grid        対象グリッド
+    '       Index       0：法線直角方向(GHT)　1：法線平行方向(GHH)
+    '       n           荷重条件番号（GKNm）
+    '-------------------------------------------------------------------
+    Friend Sub Set_Grid_GPow_Pil_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal n As Integer)
+        Dim I As Integer, J As Integer
+        Dim GK As Kui_Gairyk_Data
+        Dim Np As Integer = 0
+        '--- 杭が選ばれていない時（-1）は空欄 -------------------------------
+        If KuHNum(7 + Index) >= 0 And kuiNum(7 + Index) >= 0 Then
+            If Index = 0 Then
+                GK = Pile(KuHNum(7 + Index)).KRow(kuiNum(7 + Index)).GHT.GK(n)
+            Else
+                GK = Pile(KuHNum(7 + Index)).KRow(kuiNum(7 + Index)).GHH.GK(n)
+            End If
+            Np = GK.np
+        End If
+        '
+        For I = 0 To Np - 1
+            Grid.Rows(I).HeaderCell.Value = Format(I + 1, "")
+            If GK.si(I) = 0 Then                                       '作用位置上限の指定方法
+                Grid.Rows(I).Cells(0).Value = "直接入力"
+            Else
+                Grid.Rows(I).Cells(0).Value = "上部工下端"
+            End If
+            Grid.Rows(I).Cells(1).Value = Format(GK.xi(I), "#0.000")   '作用位置上限標高
+            Grid.Rows(I).Cells(2).Value = Format(GK.qi(I), "#0.000")   '荷重上限
+            If GK.sj(I) = 0 Then                                       '作用位置下限の指定方法
+                Grid.Rows(I).Cells(3).Value = "直接入力"
+            Else
+                Grid.Rows(I).Cells(3).Value = "仮想地表面"
+            End If
+            Grid.Rows(I).Cells(4).Value = Format(GK.xj(I), "#0.000")   '作用位置下限標高
+            Grid.Rows(I).Cells(5).Value = Format(GK.qj(I), "#0.000")   '荷重下限
+        Next I
+        '--- 残りの行はクリア --------------------------------------------
+        For I = Np To Grid.Rows.Count - 1
+            Grid.Rows(I).HeaderCell.Value = ""
+            For J = 0 To Grid.Columns.Count - 1
+                Grid.Rows(I).Cells(J).Value = ""
+            Next J
+        Next I
+        '
+        Grid.AEC_RowCount = Np
+        Grid.Set_GridofCellEditData()
+    End Sub
+
+    '-------------------------------------------------------------------
+    '   複数データ表示グリッドから杭外力データを取得
+    '       （引数は Set_Grid_GPow_Pil_Data と同じ）
+    '-------------------------------------------------------------------
+    Friend Sub Get_Grid_GPow_Pil_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal n As Integer)
+        Dim I As Integer
+        Dim Np As Integer = 0
+        '
+        Grid.EndEdit()
+        If KuHNum(7 + Index) < 0 Or kuiNum(7 + Index) < 0 Then Exit Sub
+        '--- 作用位置（上限・下限）が揃っている行を先頭から数える -----------
+        For I = 0 To Grid.Rows.Count - 1
+            If Grid.Rows(I).Cells(0).Value <> "" And Grid.Rows(I).Cells(1).Value <> "" And Grid.Rows(I).Cells(3).Value <> "" And Grid.Rows(I).Cells(4).Value <> "" Then
+                Np = Np + 1
+            Else
+                Exit For
+            End If
+        Next I
+        '
+        If Index = 0 Then
+            With Pile(KuHNum(7 + Index)).KRow(kuiNum(7 + Index)).GHT.GK(n)
+                .np = Np
+                For I = 0 To Np - 1
+                    If Grid.Rows(I).Cells(0).Value = "上部工下端" Then .si(I) = 1 Else .si(I) = 0
+                    .xi(I) = Val(Grid.Rows(I).Cells(1).Value)
+                    .qi(I) = Val(Grid.Rows(I).Cells(2).Value)
+                    If Grid.Rows(I).Cells(3).Value = "仮想地表面" Then .sj(I) = 1 Else .sj(I) = 0
+                    .xj(I) = Val(Grid.Rows(I).Cells(4).Value)
+                    .qj(I) = Val(Grid.Rows(I).Cells(5).Value)
+                Next I
+            End With
+        Else
+            With Pile(KuHNum(7 + Index)).KRow(kuiNum(7 + Index)).GHH.GK(n)
+                .np = Np
+                For I = 0 To Np - 1
+                    If Grid.Rows(I).Cells(0).Value = "上部工下端" Then .si(I) = 1 Else .si(I) = 0
+                    .xi(I) = Val(Grid.Rows(I).Cells(1).Value)
+                    .qi(I) = Val(Grid.Rows(I).Cells(2).Value)
+                    If Grid.Rows(I).Cells(3).Value = "仮想地表面" Then .sj(I) = 1 Else .sj(I) = 0
+                    .xj(I) = Val(Grid.Rows(I).Cells(4).Value)
+                    .qj(I) = Val(Grid.Rows(I).Cells(5).Value)
+                Next I
+            End With
+        End If
     End Sub
 
 

@@ -283,7 +283,7 @@ Partial Public Class FrmMain
             ' Any exception while clearing the selection is ignored, so the redraw and the checks
             ' below still run.
             Try
-                GridofPile(Index).CurrentCell = GridofPile(Index)(0, 0)
+                GridofPile(Index).CurrentCell = GridofPile(Index).Item(0, 0)
                 GridofPile(Index).CurrentCell.Selected = False
                 GridofPile(Index).CurrentRow.Selected = False
             Catch f As Exception
@@ -383,6 +383,63 @@ Partial Public Class FrmMain
         GridofPile(Index).HighlightGridErrorBackColor()
 
         Chk_Wellerex_Tab_Data()
+
+    End Sub
+
+    ''' <summary>
+    ''' 計算検討箇所（検討位置）の設定
+    ''' 杭位置 T_Pos / Y_Pos から同じ位置の杭（重複杭）をまとめた検討位置表 HoHP / HoTP を作り、
+    ''' 検討位置コンボボックス Cmb_gm00(0～3) に項目を加える。
+    ''' n = 0：データ読込み時（選択は呼び出し側で Blgdata.Kihon.HoH / HoT から行う）
+    ''' n = 1：杭本数・杭間隔の変更後（変更前の選択を残す）
+    ''' </summary>
+    Public Sub Set_Knt_Pos(ByVal n As Integer)
+        Dim J, K, Sel As Integer
+
+        '法線平行方向の検討位置 ← 法線直角方向の杭列（Y_Pos）
+        Call Set_Knt_Pos_List(HoTP, Y_Pos, Kui_P(1))
+        '法線直角方向の検討位置 ← 法線平行方向の杭列（T_Pos）
+        Call Set_Knt_Pos_List(HoHP, T_Pos, Kui_P(0))
+
+        For J = 0 To 3
+            Sel = Cmb_gm00(J).SelectedIndex
+            Cmb_gm00(J).Items.Clear()
+            If J < 2 Then
+                For K = 1 To HoTP.Length - 1
+                    Cmb_gm00(J).Items.Add("法線直角方向 杭" & StrTool.ValToStr(HoTP(K).Num, "#0", 4) & "列目")
+                Next
+            Else
+                For K = 1 To HoHP.Length - 1
+                    Cmb_gm00(J).Items.Add("法線平行方向 杭" & StrTool.ValToStr(HoHP(K).Num, "#0", 4) & "列目")
+                Next
+            End If
+            If n <> 0 And Cmb_gm00(J).Items.Count > 0 Then
+                If Sel < 0 Or Sel >= Cmb_gm00(J).Items.Count Then Sel = 0
+                Cmb_gm00(J).SelectedIndex = Sel
+            End If
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' 検討位置表の作成（1 起点）。前の杭と同じ位置の杭は前の検討位置の重複数（Jufuku）に数える。
+    ''' Num は検討位置の先頭の杭番号。
+    ''' </summary>
+    Private Sub Set_Knt_Pos_List(ByRef KP() As KentoPos, ByVal Pos() As Double, ByVal KNum As Integer)
+        Dim I, M As Integer
+
+        ReDim KP(KNum)
+        M = 0
+        For I = 1 To KNum
+            If I > 1 AndAlso Pos(I) = Pos(I - 1) Then
+                KP(M).Jufuku += 1
+            Else
+                M += 1
+                KP(M).Num = I
+                KP(M).Jufuku = 0
+            End If
+        Next
+        ReDim Preserve KP(M)
 
     End Sub
 

@@ -339,7 +339,7 @@ Partial Public Class frmKuiSun
         Grid.AEC_EnterFlg = True
 
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception
@@ -543,7 +543,7 @@ Partial Public Class frmKuiSun
 
 
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception
@@ -646,7 +646,7 @@ Partial Public Class frmKuiSun
         Grid.ClearSelection()
 
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception

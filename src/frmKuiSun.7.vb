@@ -119,6 +119,49 @@ Partial Public Class frmKuiSun
         Chk_gm_Ktlog_Click(Chk_gm00.Checked)
     End Sub
     
+    '***************************************************************
+    '   機能：カタログ値を用いる（有りorなし）
+    '  引数：True     : 有りの場合（杭径・杭厚さをカタログのコンボボックスで選ぶ）
+    '                   False    : なしの場合（杭径・杭厚さを直接入力する）
+    ' 戻り値：
+    '***************************************************************
+    Private Sub Chk_gm_Ktlog_Click(ByVal B As Boolean)
+        Dim Tr As Integer, Tc As Integer
+        If B = True Then
+            For Tr = 0 To 2
+                Txt_Kz(Tr).Visible = False : Txt_Kz(Tr).Enabled = False    '杭径・杭厚さ１・杭厚さ２
+                Cmb_Kz(Tr).Visible = True : Cmb_Kz(Tr).Enabled = True
+            Next
+            Call Set_Cmb_Kuikei(Cmb_Kz(0))
+            For Tc = 0 To Cmb_Kz(0).Items.Count - 1
+                If KMj = Cmb_Kz(0).Items(Tc) Then
+                    Cmb_Kz(0).Text = Cmb_Kz(0).Items(Tc)
+                    Exit For
+                End If
+            Next Tc
+            For Tr = 1 To 2
+                Call Set_Cmb_Atsusa(Cmb_Kz(Tr), Cmb_Kz(0).Text)
+                For Tc = 0 To Cmb_Kz(Tr).Items.Count - 1
+                    If AMj(Tr - 1) = Cmb_Kz(Tr).Items(Tc) Then
+                        Cmb_Kz(Tr).Text = Cmb_Kz(Tr).Items(Tc)
+                        Exit For
+                    End If
+                Next Tc
+            Next Tr
+            Exit Sub
+        End If
+        '選択していた値を残す（再びチェックした時に戻す）
+        KMj = Cmb_Kz(0).Text
+        AMj(0) = Cmb_Kz(1).Text
+        AMj(1) = Cmb_Kz(2).Text
+        '
+        For Tr = 0 To 2
+            Txt_Kz(Tr).Visible = True : Txt_Kz(Tr).Enabled = True
+            Cmb_Kz(Tr).Visible = False : Cmb_Kz(Tr).Enabled = False
+        Next Tr
+
+    End Sub
+    
     Private Sub Opt_gm00_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Opt_gm01.CheckedChanged, Opt_gm00.CheckedChanged
         ' This handler is attached to both option buttons, so Txt_gm09 is enabled exactly while
         ' Opt_gm01 is checked.
@@ -514,7 +557,7 @@ Partial Public Class frmKuiSun
         ' setting the current cell is ignored, which leaves the grid usable without a current
         ' cell.
         Try
-            Grid.CurrentCell = Grid(0, 0)
+            Grid.CurrentCell = Grid.Item(0, 0)
             Grid.CurrentCell.Selected = False
             Grid.CurrentRow.Selected = False
         Catch ex As Exception
