@@ -1512,12 +1512,22 @@ Module Include
     Declare Function OpenProcess Lib "kernel32" (ByVal dwDesiredAccess As Long, ByVal bInheritHandle As Long, ByVal dwProcessId As Long) As Long
     Declare Function GetExitCodeProcess Lib "kernel32" (ByVal hProcess As Long, ByVal lpExitCode As Long) As Long
 
-    Declare Function GetDesktopWindow Lib "user32" () As Integer
+    ''' <summary>user32 の GetDesktopWindow の代わり: 親にするデスクトップのウィンドウはないので 0。</summary>
+    Public Function GetDesktopWindow() As Integer
+        Return 0
+    End Function
     ''' <summary>
-    ''' The "A" entry point takes ANSI strings, so .NET strings are converted to the system code
-    ''' page when passed.
+    ''' shell32 の ShellExecute の代わり: ファイルや URL を関連付けのプログラム xdg-open（Debian の
+    ''' xdg-utils）で開く。起動できれば 33、できなければ 31（SE_ERR_NOASSOC）を返す。
     ''' </summary>
-    Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Public Function ShellExecute(ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+        Try
+            Process.Start("xdg-open", """" & lpFile & """")
+        Catch ex As Exception
+            Return 31
+        End Try
+        Return 33
+    End Function
 
     Public Structure Error_Event_Custom
         Dim ErTabIdx As Integer

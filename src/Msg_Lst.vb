@@ -34,8 +34,11 @@ Module Msg_Lst
     ''' lpDirectory is passed as Nothing, so a relative fileName is resolved against the current
     ''' directory. Set_HelpName sets that directory to PIR_PATH.
     ''' </summary>
-    <DllImport("shell32.dll", EntryPoint:="FindExecutable")>
     Private Function FindExecutable(ByVal lpFile As String, ByVal lpDirectory As String, ByVal lpResult As StringBuilder) As Integer
+        ' shell32 の FindExecutable の代わり: ファイルを開くプログラムは xdg-open（Debian の xdg-utils）。
+        ' それがないときは 31（SE_ERR_NOASSOC）を返す。
+        lpResult.Append("/usr/bin/xdg-open")
+        Return If(System.IO.File.Exists(lpResult.ToString()), 42, 31)
     End Function
 
     'JPEGビュアー

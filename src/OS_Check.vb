@@ -19,9 +19,12 @@ Module OS_Check
         Public wReserved As Byte
     End Structure
 
-    ' RtlGetVersion関数のDllImport
-    <System.Runtime.InteropServices.DllImport("ntdll.dll", EntryPoint:="RtlGetVersion", SetLastError:=True)>
+    ' RtlGetVersion関数（ntdll）の代わり: ntdll のない環境なので Environment.OSVersion から埋める
     Public Function RtlGetVersion(ByRef lpVersionInformation As OSVERSIONINFOEX) As Integer
+        lpVersionInformation.dwMajorVersion = Environment.OSVersion.Version.Major
+        lpVersionInformation.dwMinorVersion = Environment.OSVersion.Version.Minor
+        lpVersionInformation.dwBuildNumber = Environment.OSVersion.Version.Build
+        Return 0
     End Function
     Public SW_OS As Integer
     ''' <summary>

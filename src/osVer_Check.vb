@@ -16,8 +16,12 @@ Module osVer_Check
     ''' RtlGetVersion reports the real OS version even when the executable has no compatibility
     ''' manifest.
     ''' </summary>
-    <DllImport("ntdll.dll", EntryPoint:="RtlGetVersion", CharSet:=CharSet.Auto)>
     Public Function RtlGetVersion(ByRef lpVersionInformation As OSVERSIONINFOEX) As Integer
+        ' ntdll の RtlGetVersion の代わり: ntdll のない環境なので Environment.OSVersion から埋める。
+        lpVersionInformation.dwMajorVersion = CUInt(Environment.OSVersion.Version.Major)
+        lpVersionInformation.dwMinorVersion = CUInt(Environment.OSVersion.Version.Minor)
+        lpVersionInformation.dwBuildNumber = CUInt(Environment.OSVersion.Version.Build)
+        Return 0
     End Function
 
     Public Function OS_Version_Chk() As Integer
