@@ -16,7 +16,7 @@ Public Class StartTests
         Get_SystemVer()
         Get_SysVerNum()
 
-        Dim f As FrmMain = Wellerex.My.MyProject.Forms.FrmMain
+        Dim f As FrmMain = Global.Wellerex.My.MyProject.Forms.FrmMain     ' 既定インスタンス（起動時のメインフォームと同じ）
         ' Load 中のモーダルなメッセージ（評価版の通知など）はタイマーで閉じる
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
