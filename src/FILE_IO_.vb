@@ -60,10 +60,10 @@ Partial Module FILE_IO
             Exit Sub
         End If
 
-        ' Scans backwards for the last "\". If there is none, i ends at 0, so FPath is empty and
-        ' FName is the whole string.
+        ' Scans backwards for the last "\" (or "/", as in Mono paths). If there is none, i ends at
+        ' 0, so FPath is empty and FName is the whole string.
         For i = Len(Moji) To 1 Step -1
-            If Mid(Moji, i, 1) = "\" Then Exit For
+            If Mid(Moji, i, 1) = "\" Or Mid(Moji, i, 1) = "/" Then Exit For
         Next
         ' FPath keeps the trailing "\". For example, "C:\D\a.prz" gives "C:\D\" and "a.prz".
         FPath = Mid(Moji, 1, i)
@@ -515,14 +515,14 @@ Partial Module FILE_IO
         If GetSetting(ThisApp, ThisKey, "RecentFile1", "") = Nothing Then
             Exit Sub
         Else
-            ' GetAllSettings gives rows of key and value, and column 1 is the path. Menu order
-            ' follows the order of the returned rows, and more than four rows would index past the
-            ' menu items.
+            ' GetAllSettings gives rows of key and value, and column 1 is the path. The menu slot
+            ' comes from the key name (RecentFile1..4), because Mono's registry does not return the
+            ' rows in the order they were written.
             Buffer = GetAllSettings(ThisApp, ThisKey)
             AbAray = UBound((Buffer))
             For i = 0 To AbAray
-                RecentFile(i + 1).Text = Buffer(i, 1)
-                RecentFile(i + 1).Visible = True
+                RecentFile(CInt(Mid(Buffer(i, 0), 11))).Text = Buffer(i, 1)
+                RecentFile(CInt(Mid(Buffer(i, 0), 11))).Visible = True
             Next
         End If
     End Sub
