@@ -10,10 +10,10 @@ Module StrTool
         Return Strings.Format(value, fmt).PadLeft(width)
     End Function
     ''' <summary>
-    ''' CSV の1項目（書式化した値と区切りのカンマ）を返します。
+    ''' 1項目（書式化した値と区切りの半角空白1個）を返します。読込み側（OpenFile_Hky）は1個の空白で分けます。
     ''' </summary>
     Public Function ValToStrB(ByVal value As Object, ByVal fmt As String) As String
-        Return Strings.Format(value, fmt) & ","
+        Return Strings.Format(value, fmt) & " "
     End Function
     ''' <summary>
     ''' Shift-JIS でのバイト長を返します。

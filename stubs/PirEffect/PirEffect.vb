@@ -15,7 +15,7 @@ Friend Module PirEffect
         Dim tk() As String = File.ReadAllLines("TK_Data.csv", Enc)
         Dim cal() As String = File.ReadAllLines("PIR_WIN.CAL", Enc)
 
-        '支点（杭）位置：法線直角方向の検討は法線平行方向の杭間隔、法線平行方向の検討は法線直角方向の杭間隔
+        '支点（杭）位置：法線直角方向の検討は法線平行方向の杭間隔、法線平行方向の検討は法線直角方向の杭間隔の欄（本体は端からの位置を書く）
         Dim sp As New List(Of Double)
         Dim p As Integer = Array.FindIndex(cal, Function(s) s.EndsWith(If(d >= 2, "$法線平行方向の杭間隔", "$法線直角方向の杭間隔"))) + 1
         Do While Not cal(p).Contains("$")
@@ -25,7 +25,7 @@ Friend Module PirEffect
         Dim np As Integer = sp.Count - 1
         Dim x(np) As Double                         'x(0..np-1) = 支点、x(np) = 全長
         For q As Integer = 0 To np
-            x(q) = sp.Take(q + 1).Sum()
+            x(q) = sp(q)
         Next q
 
         '車輪列 th(VH + 2·Rp)：Rp = 1 は向きを反転
