@@ -400,6 +400,10 @@ Partial Public Class FrmMain
         Call Set_Knt_Pos_List(HoTP, Y_Pos, Kui_P(1))
         '法線直角方向の検討位置 ← 法線平行方向の杭列（T_Pos）
         Call Set_Knt_Pos_List(HoHP, T_Pos, Kui_P(0))
+        '模式図（杭１本ずつ）の検討位置 ← 杭番号
+        ReDim zkHoHP(Kui_P(0)), zkHoTP(Kui_P(1))
+        For K = 1 To Kui_P(0) : zkHoHP(K).Num = K : Next
+        For K = 1 To Kui_P(1) : zkHoTP(K).Num = K : Next
 
         For J = 0 To 3
             Sel = Cmb_gm00(J).SelectedIndex
