@@ -914,7 +914,8 @@ Public Class AEC_GRID : Inherits DataGridView
 
     Private Sub AEC_GRID_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Me.CellEnter
         If Me.CurrentCell.ColumnIndex >= 0 And Me.CurrentCell.RowIndex >= 0 Then
-            If HelpFlg = True Then
+            ' Mono raises CellEnter for the first added row before RowsAdded sizes HelpMsg_Txt.
+            If HelpFlg = True And Not IsNothing(HelpMsg_Txt) Then
                 If Not IsNothing(HelpLabel) Then
                     HelpLabel.Text = HelpMsg_Txt(Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex)
                 End If
@@ -980,7 +981,7 @@ Public Class AEC_GRID : Inherits DataGridView
         If Not Me.CurrentCell Is Nothing Then
 
             If Me.CurrentCell.ColumnIndex >= 0 And Me.CurrentCell.RowIndex >= 0 Then
-                If HelpFlg = True Then
+                If HelpFlg = True And Not IsNothing(HelpMsg_Txt) Then
                     If Not IsNothing(HelpLabel) Then
                         HelpLabel.Text = HelpMsg_Txt(Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex)
                     End If

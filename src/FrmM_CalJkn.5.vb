@@ -316,18 +316,19 @@ Partial Public Class FrmM_CalJkn
     End Sub
 
     Public Sub SetTabData_Cal()
-        ' Maps each sw_Cal index to a grid row. sw_Cal(0) drives row 1, (1) row 3, (2) row 0 and
-        ' (3) row 2. The grid needs at least four rows.
+        ' Maps each grid row to its sw_Cal index, as sidx in Set_Grid_CalJoken_Data: row 0 shows
+        ' sw_Cal(1), row 1 sw_Cal(3), row 2 sw_Cal(0) and row 3 sw_Cal(2). The grid needs at least
+        ' four rows.
         Dim swURow(3) As Integer
         swURow(0) = 1
         swURow(1) = 3
         swURow(2) = 0
         swURow(3) = 2
         For i = 0 To 3
-            If Blgdata.Kihon.sw_Cal(i) <> 0 Then
-                GridofCalJoken.Rows(swURow(i)).Visible = True
+            If Blgdata.Kihon.sw_Cal(swURow(i)) <> 0 Then
+                GridofCalJoken.Rows(i).Visible = True
             Else
-                GridofCalJoken.Rows(swURow(i)).Visible = False
+                GridofCalJoken.Rows(i).Visible = False
             End If
         Next
         Call Set_Grid_CalJoken_Data(GridofCalJoken)

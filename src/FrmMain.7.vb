@@ -306,6 +306,12 @@ Partial Public Class FrmMain
                     PKui(M).Set_Pile_Array(1)
                 Next
 
+                ' 杭本数の設定 (frmKuiNum) の行数：ファイルを開いた時 (OpenFileAs_KuiPos) と同じく杭本数に合わせる
+                Blgdata.Cal.KNHH = Blgdata.Kihon.KuiCount(0)
+                Blgdata.Cal.KNHT = Blgdata.Kihon.KuiCount(1)
+                ReDim Preserve Blgdata.Cal.KSHH(1, Blgdata.Cal.KNHH)
+                ReDim Preserve Blgdata.Cal.KSHT(1, Blgdata.Cal.KNHT)
+
                 sw_Pile_KRow = 1
 
                 ' If the width count shrinks, stored pile references beyond it are reset to 0. For

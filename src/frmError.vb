@@ -220,6 +220,8 @@ Public Class frmError
     'CB_Exit クリックイベント
     Private Sub CB_Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB_Exit.Click
 
+        ' Mono は ShowDialog で止めたフォームを FormClosed でしか戻さないので、Dispose の前に閉じる
+        Me.Close()
         Me.Dispose()
 
     End Sub

@@ -135,11 +135,14 @@ Public Class frmHoroList
             Blgdata.Jobuko.PC.Horo_T.Copy(Horo_C, 0, 0)
             Call DrawHoro(FrmM_JbkDat_PC.Cmb_gm0200.SelectedIndex, FrmM_JbkDat_PC.Pic_bm(1), FrmM_JbkDat_PC.Pic_gm(1), FrmM_JbkDat_PC.Cmb_gm0200, 0)
         End If
+        ' Mono は ShowDialog で止めたフォームを FormClosed でしか戻さないので、Dispose の前に閉じる
+        Me.Close()
         Me.Dispose()
 
     End Sub
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -143,12 +143,15 @@ Public Class frmKuiNum
     Private Sub Bt_OK_Click(sender As Object, e As EventArgs) Handles Bt_OK.Click
         Get_Grid_KuiNum_Data(GridofKuiNum)
         ' Edits are stored before the form is disposed; Cancel discards them.
+        ' Mono は ShowDialog で止めたフォームを FormClosed でしか戻さないので、Dispose の前に閉じる
+        Me.Close()
         Me.Dispose()
 
     End Sub
 
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -159,6 +159,8 @@ Public Class frmPYat
         Call Get_Grid_PYat_Data(GridofPYat)
 
         ' 終了処理*************
+        ' Mono は ShowDialog で止めたフォームを FormClosed でしか戻さないので、Dispose の前に閉じる
+        Me.Close()
         Me.Dispose()
 
     End Sub
@@ -168,6 +170,7 @@ Public Class frmPYat
     Private Sub Bt_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Cancel.Click
 
         'キャンセルボタン
+        Me.Close()
         Me.Dispose()
 
     End Sub

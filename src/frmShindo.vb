@@ -239,6 +239,8 @@ Public Class frmShindo
                 Call Set_Shindo_Data(Snd)
             End If
         End With
+        ' Mono は ShowDialog で止めたフォームを FormClosed でしか戻さないので、Dispose の前に閉じる
+        Me.Close()
         Me.Dispose()
 
     End Sub
@@ -269,6 +271,7 @@ Public Class frmShindo
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
         Blgdata.Spc(S_R_Index).Copy(cSpc)
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -16,6 +16,9 @@ Public Class DialogTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "shindo_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PirERES.exe"), Path.Combine(dir, "PirERES.exe"))
+        ' 計算条件画面 (GridofCalJoken) は FrmMain の New が組み立てる。New はデータファイルを PIR_PATH から読む
+        PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        Dim m = Global.Wellerex.My.MyProject.Forms.FrmMain
         PIR_PATH = dir
         PIR_FPath = dir
         Blgdata.Init()
@@ -58,10 +61,14 @@ Public Class DialogTests
     ''' </summary>
     <Fact>
     Public Sub HoroList_AddedGirderAppearsInPage2List()
+        ' 上部工画面は FrmMain の New が組み立てる (FrmM_JbkDat.Set_Control_Jbk)。New はデータファイルを PIR_PATH から読む
+        PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        Dim m = Global.Wellerex.My.MyProject.Forms.FrmMain
         Blgdata.Init()
         Horo_C.Init()
         HoroNumber = 1
         HoroCstmNm = 0
+        Blgdata.Jobuko.PC.Horo = Nothing                ' Blgdata.Init は桁の一覧を残すので、前に読んだ桁 (Np) を持ち込まない
         Blgdata.Set_Horo_Array(1)
         Blgdata.Jobuko.PC.Horo(0).Name = "標準桁"
         Blgdata.Jobuko.PC.Horo(0).Set_PCK(0)
