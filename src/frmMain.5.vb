@@ -112,11 +112,6 @@ Partial Public Class FrmMain
         For i = 1 To Blgdata.Kihon.KuiCount(1) + 1
             Blgdata.Kihon.Y_Kui(i) = Y_Pos(i)
         Next
-        ' 杭本数の設定（計算条件）の行数も杭本数に合わせる（読込み時の OpenFileAs_KuiPos と同じ）。
-        Blgdata.Cal.KNHH = Blgdata.Kihon.KuiCount(0)
-        Blgdata.Cal.KNHT = Blgdata.Kihon.KuiCount(1)
-        ReDim Preserve Blgdata.Cal.KSHH(1, Blgdata.Cal.KNHH)
-        ReDim Preserve Blgdata.Cal.KSHT(1, Blgdata.Cal.KNHT)
 
         Call My.Forms.FrmM_JbkDat_PC.Get_GLength_Dn_AB()
 
