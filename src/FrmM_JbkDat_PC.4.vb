@@ -425,6 +425,8 @@ Partial Public Class FrmM_JbkDat_PC
     End Sub
 
     Private Sub GridofHoroLen_CurrentCellChanged(sender As Object, e As EventArgs) Handles GridofHoroLen.CurrentCellChanged
+        ' The current cell is cleared (Nothing) when the grid is emptied or, under Mono, when its handle is made.
+        If GridofHoroLen.CurrentCell Is Nothing Then Exit Sub
 
         HGyo = GridofHoroLen.CurrentCell.RowIndex + 1
         HRet = GridofHoroLen.CurrentCell.ColumnIndex + 1

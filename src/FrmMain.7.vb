@@ -305,6 +305,11 @@ Partial Public Class FrmMain
                 For M = 0 To Blgdata.Kihon.KuiCount(1)
                     PKui(M).Set_Pile_Array(1)
                 Next
+                '杭本数の係数（計算条件）も杭の列数に合わせる（読込み時の OpenFileAs_KuiPos と同じ）
+                Blgdata.Cal.KNHH = Blgdata.Kihon.KuiCount(0)
+                Blgdata.Cal.KNHT = Blgdata.Kihon.KuiCount(1)
+                ReDim Preserve Blgdata.Cal.KSHH(1, Blgdata.Cal.KNHH)
+                ReDim Preserve Blgdata.Cal.KSHT(1, Blgdata.Cal.KNHT)
 
                 sw_Pile_KRow = 1
 
@@ -400,6 +405,9 @@ Partial Public Class FrmMain
         Call Set_Knt_Pos_List(HoTP, Y_Pos, Kui_P(1))
         '法線直角方向の検討位置 ← 法線平行方向の杭列（T_Pos）
         Call Set_Knt_Pos_List(HoHP, T_Pos, Kui_P(0))
+        '杭の列数（重複杭は１列）：上部工（PC）の受梁の数、断面図の列数
+        Blgdata.Num(0) = HoHP.Length - 1
+        Blgdata.Num(1) = HoTP.Length - 1
 
         For J = 0 To 3
             Sel = Cmb_gm00(J).SelectedIndex

@@ -17,6 +17,7 @@ Public Class StartTests
         Get_SysVerNum()
 
         Dim f As FrmMain = Global.Wellerex.My.MyProject.Forms.FrmMain     ' 既定インスタンス（起動時のメインフォームと同じ）
+        Dim shown As Boolean = f.Visible                                  ' 他のテストが先に表示していれば Load は済んでいる
         ' Load 中のモーダルなメッセージ（評価版の通知など）はタイマーで閉じる
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
@@ -28,6 +29,7 @@ Public Class StartTests
         f.Show()
         Application.DoEvents()
         t.Stop()
+        If shown Then SelPtnB = -1 : f.ToolStripButton1.PerformClick()   ' そのときは新規作成で NewFile.npw を読み直す
 
         ' NewFile.npw 8 行目: 上部工コンクリートの設計基準強度 24.0 N/mm2 → 基本条件ページの Txt_gm00(18)
         Assert.Equal(24.0, Blgdata.Kihon.Fck)
