@@ -305,8 +305,7 @@ Partial Public Class FrmMain
                 For M = 0 To Blgdata.Kihon.KuiCount(1)
                     PKui(M).Set_Pile_Array(1)
                 Next
-
-                ' 杭本数の設定 (frmKuiNum) の行数：ファイルを開いた時 (OpenFileAs_KuiPos) と同じく杭本数に合わせる
+                '杭本数の係数（計算条件）も杭の列数に合わせる（読込み時の OpenFileAs_KuiPos と同じ）
                 Blgdata.Cal.KNHH = Blgdata.Kihon.KuiCount(0)
                 Blgdata.Cal.KNHT = Blgdata.Kihon.KuiCount(1)
                 ReDim Preserve Blgdata.Cal.KSHH(1, Blgdata.Cal.KNHH)
@@ -410,6 +409,9 @@ Partial Public Class FrmMain
         ReDim zkHoHP(Kui_P(0)), zkHoTP(Kui_P(1))
         For K = 1 To Kui_P(0) : zkHoHP(K).Num = K : Next
         For K = 1 To Kui_P(1) : zkHoTP(K).Num = K : Next
+        '杭の列数（重複杭は１列）：上部工（PC）の受梁の数、断面図の列数
+        Blgdata.Num(0) = HoHP.Length - 1
+        Blgdata.Num(1) = HoTP.Length - 1
 
         For J = 0 To 3
             Sel = Cmb_gm00(J).SelectedIndex
