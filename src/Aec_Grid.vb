@@ -1063,6 +1063,9 @@ Public Class AEC_GRID : Inherits DataGridView
         ReDim Img_Val_False(Me.ColumnCount - 1)
         ReDim Img_Enb_False(Me.ColumnCount - 1)
         ReDim HelpMsg_ColTxt(Me.ColumnCount - 1)
+        ' Mono enters the first cell of an empty grid before RowsAdded runs, so the cell help
+        ' array must already exist here.
+        ReDim HelpMsg_Txt(Me.ColumnCount - 1, Math.Max(Me.RowCount - 1, 0))
     End Sub
     Private Sub AEC_GRID_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles Me.RowsAdded
 

@@ -14,11 +14,11 @@ Public Class frmChinka
         ' The amount is in metres.
         Call FrmMain.Set_Cal_Chinka(Val(Txt_gm.Text))
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

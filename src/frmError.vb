@@ -220,7 +220,7 @@ Public Class frmError
     'CB_Exit クリックイベント
     Private Sub CB_Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB_Exit.Click
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
