@@ -236,6 +236,8 @@ Public Class FileJobsTests
         Blgdata.Kihon.F_Suishin = -7.5
         Blgdata.Cal.jg_Cskd = 6.5
         Blgdata.Cal.KSHH(0, 1) = 2
+        frm.Tool_Bt02.PerformClick()                                  '上部工のページを開いてから保存（ホロー桁の横桁数が決まる）
+        frm.Tool_Bt00.PerformClick()
         Dim a As String = Path.Combine(dir, "a.txt"), b As String = Path.Combine(dir, "b.txt")
         FILE_IO.SaveFileAs(a, 0)
 
