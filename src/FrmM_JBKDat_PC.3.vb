@@ -134,7 +134,7 @@ Partial Public Class FrmM_JbkDat_PC
 
         'ホロー桁：受梁の列の間（桁数 = 列数 - 1）、桁長 SL = 杭の列の間隔
         Dim KP() As KentoPos = IIf(Blgdata.Kihon.UkehariPos = 0, HoHP, HoTP)
-        Dim Pos() As Double = IIf(Blgdata.Kihon.UkehariPos = 0, Blgdata.Kihon.T_Kui, Blgdata.Kihon.Y_Kui)
+        Dim Pos() As Double = IIf(Blgdata.Kihon.UkehariPos = 0, T_Pos, Y_Pos)
         Blgdata.HNum = Math.Max(Num - 1, 0)
         ReDim Preserve Blgdata.Horo(Blgdata.HNum)
         For i As Integer = 1 To Blgdata.HNum

@@ -412,6 +412,8 @@ Partial Public Class FrmMain
         '杭の列数（重複杭は１列）：上部工（PC）の受梁の数、断面図の列数
         Blgdata.Num(0) = HoHP.Length - 1
         Blgdata.Num(1) = HoTP.Length - 1
+        '上部工（PC）の受梁・ホロー桁の表も列数に合わせる（模式図が読む）
+        Call My.Forms.FrmM_JbkDat_PC.Get_GLength_Dn_AB()
 
         For J = 0 To 3
             Sel = Cmb_gm00(J).SelectedIndex

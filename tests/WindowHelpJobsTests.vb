@@ -121,6 +121,27 @@ Public Class WindowHelpJobsTests
         AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
+    ''' <summary>
+    ''' 新しい PC 桟橋: 基本条件ページで杭の列数 3 × 2 を入れたところ（上部工ページはまだ）で模式図を開くと、
+    ''' 受梁・ホロー桁の表が杭の列数に合っていて（桁 2 本）、模式図は落ちずに描かれる。
+    ''' </summary>
+    <Fact>
+    Public Sub Schematic_NewPcPierBeforeSuperstructurePage()
+        Dim f = NewPier(piles:=False)
+        f.Opt_gm0001.Checked = True                             ' PC桟橋
+        f.ChkPirData()
+        For Each kv In {({10, 3}), ({11, 2})}
+            f.Txt_gm00(kv(0)).Text = CStr(kv(1))
+            Run(f, "Txt_gm_Leave", f.Txt_gm00(kv(0)))
+        Next
+        f.Tool_Ds01.PerformClick()
+        Assert.Equal(1, frmMSK_Flg)
+        Assert.Equal(2, Blgdata.HNum)
+        Assert.Equal(3, Blgdata.Jobuko.PC.Ukehari.Dn.Length - 1)
+        f.Tool_Ds01.PerformClick()
+        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
+    End Sub
+
     ''' <summary>検討模式図の 3D 表示: 桟橋のデータから pir_si.js を書き、index.html を開かせる。</summary>
     <Fact>
     Public Sub View3D_WritesSceneScriptOfThePier()
