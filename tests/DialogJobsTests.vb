@@ -11,18 +11,12 @@ Public Class DialogJobsTests
     Implements IDisposable
 
     ''' <summary>
-    ''' 起動と同じくメイン画面を表示し（実行ファイルが無い旨の frmError は閉じる）、新規データ (File_Open_New と基本条件ページの表示 SetTabData(0)、「新規作成」と同じ) から
+    ''' 起動してメイン画面で「新規作成」を押し (TestStart.Started)、
     ''' 基本条件ページで延長・幅と杭の列数 3 × 3 を入力した状態にする（テキストボックスの Leave と同じ処理）。
     ''' FrmMain の New が各入力画面を組み立てる。
     ''' </summary>
     Private Shared Function NewWith3x3Piles() As FrmMain
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Ok
-        Include.PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        Directory.SetCurrentDirectory(Include.PIR_PATH)
-        Dim m As FrmMain = Global.Wellerex.My.MyProject.Forms.FrmMain
-        If Not m.Visible Then OnDialog(Of frmError)(AddressOf m.Show, Sub(f) f.CB_Exit.PerformClick())
-        FILE_IO.File_Open_New()
-        Invoke(m, "SetTabData", 0)
+        Dim m As FrmMain = Started()
         Dim leave As MethodInfo = GetType(FrmMain).GetMethod("Txt_gm_Leave", BindingFlags.Instance Or BindingFlags.NonPublic)
         For Each t In {(m.Txt_gm0001, "20"), (m.Txt_gm0002, "10"), (m.Txt_gm0010, "3"), (m.Txt_gm0011, "3")}
             t.Item1.Text = t.Item2
@@ -50,7 +44,7 @@ Public Class DialogJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
+        Finished()
     End Sub
 
     ''' <summary>杭寸法ページの一覧をダブルクリック → 2 列目の杭の寸法を入力して OK → 杭データと一覧に入る</summary>

@@ -6,6 +6,11 @@ Imports Wellerex
 ''' 画面は既定のインスタンス（呼び出し側と同じ）を使う。
 ''' </summary>
 Public Class DialogTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finished()
+    End Sub
 
     ''' <summary>
     ''' 波形ファイル → wave.dat (FILE_IO_WV) → PirERES.exe の応答スペクトル → グラフ (Draw_SGraph)
@@ -16,12 +21,10 @@ Public Class DialogTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "shindo_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PirERES.exe"), Path.Combine(dir, "PirERES.exe"))
-        ' 計算条件画面 (GridofCalJoken) は FrmMain の New が組み立てる。New はデータファイルを PIR_PATH から読む
-        PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        Dim m = Global.Wellerex.My.MyProject.Forms.FrmMain
+        ' 計算条件画面 (GridofCalJoken) は FrmMain の New が組み立てる。新規作成のデータから
+        Started()
         PIR_PATH = dir
         PIR_FPath = dir
-        Blgdata.Init()
         Blgdata.Kihon.S_Sekkei = 2
         Blgdata.Kihon.sw_Cal(1) = 1
         Blgdata.Cal.sw_Jsn(1) = 1
@@ -61,9 +64,8 @@ Public Class DialogTests
     ''' </summary>
     <Fact>
     Public Sub HoroList_AddedGirderAppearsInPage2List()
-        ' 上部工画面は FrmMain の New が組み立てる (FrmM_JbkDat.Set_Control_Jbk)。New はデータファイルを PIR_PATH から読む
-        PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        Dim m = Global.Wellerex.My.MyProject.Forms.FrmMain
+        ' 上部工画面は FrmMain の New が組み立てる (FrmM_JbkDat.Set_Control_Jbk)
+        Started()
         Blgdata.Init()
         Horo_C.Init()
         HoroNumber = 1

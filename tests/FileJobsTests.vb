@@ -14,37 +14,15 @@ Public Class FileJobsTests
     Private ReadOnly recent As String(,)
 
     Public Sub New()
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Ok
-        ' 起動時 (MyApplication_Startup) と同じ準備
-        Include.PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        Include.PIR_CPATH = Include.PIR_PATH & "\CAL\"
-        Directory.SetCurrentDirectory(Include.PIR_PATH)
-        Zip_Process.Delete_File(Include.PIR_PATH & "\ZIPData.zip")
-        FILE_IO_SUB.DeleteFolder(Include.PIR_CPATH)
-        Get_SystemVer()
-        Get_SysVerNum()
-        frm = Global.Wellerex.My.MyProject.Forms.FrmMain
-        If Not frm.Visible Then
-            Dim t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each fm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If fm IsNot frm AndAlso fm.Modal Then fm.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            frm.Show()
-            Application.DoEvents()
-            t.Stop()
-        End If
+        frm = Started()
         dir = Path.Combine(Path.GetTempPath(), "filejobs_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         recent = GetAllSettings(FILE_IO.ThisApp, FILE_IO.ThisKey)
     End Sub
 
-    ''' <summary>新規の状態と、最近のファイルの一覧（レジストリ）をテスト前に戻す。</summary>
+    ''' <summary>最近のファイルの一覧（レジストリ）をテスト前に戻す。</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Invoke("MenuItem_New_Click", frm, EventArgs.Empty)
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
+        Finished()
         If GetSetting(FILE_IO.ThisApp, FILE_IO.ThisKey, "RecentFile1", "") <> "" Then DeleteSetting(FILE_IO.ThisApp, FILE_IO.ThisKey)
         For i As Integer = 0 To If(recent Is Nothing, -1, recent.GetUpperBound(0))
             SaveSetting(FILE_IO.ThisApp, FILE_IO.ThisKey, recent(i, 0), recent(i, 1))

@@ -7,14 +7,12 @@ Imports Wellerex
 ''' 印刷と計算実行はそれぞれのチェックで止まる。
 ''' </summary>
 Public Class LicenceTests
+    Implements IDisposable
 
-    Private ReadOnly frm As FrmMain
+    Private ReadOnly frm As FrmMain = Started()             'basMenuCheck が操作する既定のインスタンス。評価版の通知 (AS_MSG) は OK
 
-    Public Sub New()
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Ok        '評価版の通知 (AS_MSG) を出さずに OK
-        Include.PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        Directory.SetCurrentDirectory(Include.PIR_PATH)
-        frm = Global.Wellerex.My.MyProject.Forms.FrmMain        'basMenuCheck が操作する既定のインスタンス
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finished()
     End Sub
 
     Private Sub RunHandler(name As String)

@@ -12,39 +12,8 @@ Public Class PageJobsTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
+        Finished()
     End Sub
-
-    ''' <summary>メインフォームを（まだなら起動時と同じく）表示し、「新規作成」を押す。</summary>
-    Private Shared Function NewPier() As FrmMain
-        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
-        PIR_PATH = Directory.GetCurrentDirectory()
-        PIR_CPATH = PIR_PATH & "\CAL\"
-        FILE_IO_SUB.DeleteFolder(PIR_CPATH)             ' 起動時と同じく作業フォルダを空にする
-        Get_SystemVer()
-        Get_SysVerNum()
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Ok  ' 他のテストが残した条件で出る注意（AS_MSG）は OK で閉じる
-        Dim f As FrmMain = Global.Wellerex.My.MyProject.Forms.FrmMain
-        If Not f.Visible Then
-            ' Load 中のモーダルな通知（評価版など）はタイマーで閉じる
-            Dim t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each fm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If fm IsNot f AndAlso fm.Modal Then fm.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            f.Show()
-            Application.DoEvents()
-            t.Stop()
-        End If
-        ' ホロー桁の一覧は起動時（FrmMain.New）に読むもの。他のテストが替えていても起動時の状態に戻す
-        Horo_C.Init()
-        Read_Horo_Data_PCK(PIR_PATH & "\HoroData.hro3")
-        SelPtnB = -1                                    ' 画面にあるのは前のテストの値：取り込まずに
-        f.ToolStripButton1.PerformClick()               ' 新規作成
-        Return f
-    End Function
 
     ''' <summary>入力してからフォーカスを外したのと同じ（Leave の処理が走る）。</summary>
     Private Shared Sub Typed(box As TextBox, text As String)
@@ -62,7 +31,7 @@ Public Class PageJobsTests
 
     <Fact>
     Public Sub Page0_BasicConditions_RoundTrip()
-        Dim f = NewPier()
+        Dim f = Started()
         Dims(f)
         Typed(f.Txt_gm00(0), "TEST-PIER")
         Typed(f.Txt_gm00(3), "5")                       ' 上部工天端高
@@ -83,7 +52,7 @@ Public Class PageJobsTests
     ''' </summary>
     <Fact>
     Public Sub Page2_Superstructure_PC_And_RC_RoundTrip()
-        Dim f = NewPier()
+        Dim f = Started()
         Dims(f)
         Dim pc = Global.Wellerex.My.MyProject.Forms.FrmM_JbkDat_PC
         f.Tool_Bt02.PerformClick()
@@ -112,7 +81,7 @@ Public Class PageJobsTests
 
     <Fact>
     Public Sub Page4_SoilLayers_RoundTrip()
-        Dim f = NewPier()
+        Dim f = Started()
         Dims(f)
         f.Tool_Bt04.PerformClick()
         Dim d = Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos
@@ -136,7 +105,7 @@ Public Class PageJobsTests
 
     <Fact>
     Public Sub Page8_LimitStates_RoundTrip()
-        Dim f = NewPier()
+        Dim f = Started()
         Dim gk = Global.Wellerex.My.MyProject.Forms.FrmM_GnkJkn
         f.Tool_Bt08.PerformClick()
         Typed(gk.Txt_gm8F(0, 0), "1.15")                ' 荷重係数 自重（断面破壊）
@@ -154,7 +123,7 @@ Public Class PageJobsTests
     ''' </summary>
     <Fact>
     Public Sub OpenedFile_ShowsOnPages()
-        Dim f = NewPier()
+        Dim f = Started()
         Dims(f)
         Typed(f.Txt_gm00(0), "OPEN-TEST")
         f.Tool_Bt04.PerformClick()
@@ -187,7 +156,7 @@ Public Class PageJobsTests
     ''' </summary>
     <Fact>
     Public Sub PageSwitching_ToolbarAndMenu_Page8FollowsDesignMethod()
-        Dim f = NewPier()
+        Dim f = Started()
         Assert.False(f.Tool_Bt04.Enabled)
         Assert.False(f.MenuItem_Input004.Enabled)
         f.MenuItem_Input008.PerformClick()
@@ -215,7 +184,7 @@ Public Class PageJobsTests
     ''' </summary>
     <Fact>
     Public Sub Page4_SoilXmlFileDrop_IsRead()
-        Dim f = NewPier()
+        Dim f = Started()
         Dims(f)
         f.Tool_Bt04.PerformClick()
         Dim xml As String = Path.Combine(Path.GetTempPath(), "soil_" & Guid.NewGuid().ToString("N") & ".xml")

@@ -6,6 +6,11 @@ Imports Wellerex
 ''' エラー一覧、ヘルプ（説明書・履歴・更新・バージョン）、部分係数ファイル。
 ''' </summary>
 Public Class WindowHelpJobsTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finished()
+    End Sub
 
     ''' <summary>画面の Private な手続き（イベントハンドラーなら sender と e を付けて）を呼ぶ。</summary>
     Private Shared Sub Run(f As Object, name As String, Optional sender As Object = Nothing)
@@ -54,19 +59,7 @@ Public Class WindowHelpJobsTests
     ''' 前面海底 -5.0 m、杭 3 列 × 2 列（piles が False なら杭本数なし）の桟橋を作る（各欄の Leave を通す）。
     ''' </summary>
     Private Shared Function NewPier(Optional piles As Boolean = True) As FrmMain
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Ok
-        PIR_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        PIR_CPATH = PIR_PATH & "\CAL\"
-        Directory.SetCurrentDirectory(PIR_PATH)
-        Directory.CreateDirectory("CAL")
-        Set_HelpName()                                          ' 起動時と同じく説明書の場所を PIR_PATH から作る
-        Dim f As FrmMain = Global.Wellerex.My.MyProject.Forms.FrmMain
-        If Not f.Visible Then
-            Get_SystemVer()
-            Get_SysVerNum()
-            f.Show()
-        End If
-        Run(f, "MenuItem_New_Click")
+        Dim f As FrmMain = Started()
         f.Opt_gm0000.Checked = True                             ' RC桟橋
         For Each kv In {({1, 20.0}), ({2, 10.0}), ({3, 3.0}), ({4, 2.0}), ({6, -5.0}), ({10, 3.0}), ({11, 2.0})}
             If piles Or kv(0) < 10 Then
@@ -98,7 +91,6 @@ Public Class WindowHelpJobsTests
         Assert.Equal(1.5, Blgdata.Kihon.Jobu_Dw, 6)
         Assert.Equal(-5.5, Blgdata.Kihon.F_Suishin, 6)
         Assert.Equal("2.500", f.Txt_gm00(3).Text)
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
     ''' <summary>杭配置図と検討模式図の窓: ツールボタンで開閉し、メニューで選んだ辺に付く。</summary>
@@ -118,7 +110,6 @@ Public Class WindowHelpJobsTests
         f.Tool_Ds01.PerformClick()
         Assert.Equal(0, frmBKDsp_Flg)
         Assert.Equal(0, frmMSK_Flg)
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
     ''' <summary>検討模式図の 3D 表示: 桟橋のデータから pir_si.js を書き、index.html を開かせる。</summary>
@@ -135,7 +126,6 @@ Public Class WindowHelpJobsTests
         Assert.Equal(6, js.Split({"set_create_pile("}, StringSplitOptions.None).Length - 1)
         Assert.Contains("  1950.000,    250.000,    950.000);", js)    ' 3 列目の 2 本目（x 19.5 m, y 9.5 m）
         Assert.EndsWith("}", js.TrimEnd())
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
     ''' <summary>
@@ -157,7 +147,6 @@ Public Class WindowHelpJobsTests
         er.CB_Exit.PerformClick()
         Assert.Equal(0, frmErr_Flg)
         Assert.False(er.Visible)
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
     ''' <summary>
@@ -180,7 +169,6 @@ Public Class WindowHelpJobsTests
         Assert.Contains(got, Function(s) s.EndsWith("/faq.htm"))
         Assert.Contains(got, Function(s) s.EndsWith("/login.jsp"))
         Assert.Contains(got, Function(s) s.Contains("操作説明.pdf#page="))
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
     ''' <summary>
@@ -205,7 +193,6 @@ Public Class WindowHelpJobsTests
                          End Sub)
         Run(f, "MenuItem_HelpV_Click")
         Assert.Equal("Ver" & SYSTEM_VER, ver)
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
     ''' <summary>
@@ -231,7 +218,6 @@ Public Class WindowHelpJobsTests
                         End Sub
         roundTrip(20, "2007", Sub(fn) Gaibu_Input.Save_B_KS_2007(fn), Sub(fn) Gaibu_Input.Open_B_KS_2007(fn, 0))
         roundTrip(52, "2018", Sub(fn) Gaibu_Input.Save_B_KS_2018(fn), Sub(fn) Gaibu_Input.Open_B_KS_2018(fn, 0))
-        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
     End Sub
 
 End Class
