@@ -70,7 +70,7 @@ Module Msg_Lst
         '条件の表示
         HlpPathM = "file:\\\" + PIR_PATH + "\操作説明.pdf"
         ' The file URL form is, for example, PIR_PATH "C:\Pier Tool" giving
-        ' "file:\\\C:\Pier%20Tool\商品概説.pdf" after the %20 replacement. Page links then append
+        ' "file:///C:/Pier%20Tool/商品概説.pdf" after the %20 and "/" replacements. Page links then append
         ' "#page=N".
         HlpPathN = "file:\\\" + PIR_PATH + "\商品概説.pdf"
 
@@ -90,17 +90,17 @@ Module Msg_Lst
         HlpPathE = PIR_PATH + "\Error.pdf"
 
         '空白が存在した場合、ファイルパス表示ができないため'20081202追加
-        HlpPathM = HlpPathM.Replace(" ", "%20")
+        HlpPathM = HlpPathM.Replace(" ", "%20").Replace("\", "/")
         ' Only the file: URL forms are escaped. HlpPathMp, HlpPathNp and HlpPathE are left with
         ' their spaces.
-        HlpPathN = HlpPathN.Replace(" ", "%20")
+        HlpPathN = HlpPathN.Replace(" ", "%20").Replace("\", "/")
 
 
         'エラーメッセージの表示
         For i = 0 To HlpPathEp.Length - 1
             ' The loop runs over the array's length, so an entry added to HlpPathEp is escaped
             ' without further changes.
-            HlpPathEp(i) = HlpPathEp(i).Replace(" ", "%20")
+            HlpPathEp(i) = HlpPathEp(i).Replace(" ", "%20").Replace("\", "/")
         Next
 
 

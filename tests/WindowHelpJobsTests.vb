@@ -172,7 +172,7 @@ Public Class WindowHelpJobsTests
 
     ''' <summary>
     ''' ヘルプ: 操作説明・商品概説・よくある質問・ユーザーページ・更新履歴（AutoVerUp.inf の 7 行目）と
-    ''' 画面のヘルプボタンが、開くものを関連付けのプログラムに渡す。
+    ''' 画面のヘルプボタン（在る説明書のページのアドレス）が、開くものを関連付けのプログラムに渡す。
     ''' </summary>
     <Fact>
     Public Sub HelpMenu_PassesManualsPagesAndHistoryToOpener()
@@ -189,7 +189,8 @@ Public Class WindowHelpJobsTests
         Assert.Contains("History.txt", got)
         Assert.Contains(got, Function(s) s.EndsWith("/faq.htm"))
         Assert.Contains(got, Function(s) s.EndsWith("/login.jsp"))
-        Assert.Contains(got, Function(s) s.Contains("操作説明.pdf#page="))
+        Dim page As String = got.Single(Function(s) s.Contains("操作説明.pdf#page="))
+        Assert.True(File.Exists(page.Replace("file://", "").Split("#"c)(0)), page)   ' ヘルプボタンの渡すアドレスは在る説明書を指す
     End Sub
 
     ''' <summary>
