@@ -310,6 +310,9 @@ Partial Public Class FrmMain
                 Blgdata.Cal.KNHT = Blgdata.Kihon.KuiCount(1)
                 ReDim Preserve Blgdata.Cal.KSHH(1, Blgdata.Cal.KNHH)
                 ReDim Preserve Blgdata.Cal.KSHT(1, Blgdata.Cal.KNHT)
+                '揚圧力の係数のスパン数（杭列の間の数、杭は最大２０本なので PYhh / PYht の２２スパンに収まる）
+                Blgdata.GPw.yHH = Blgdata.Kihon.KuiCount(0) - 1
+                Blgdata.GPw.yHT = Blgdata.Kihon.KuiCount(1) - 1
 
                 sw_Pile_KRow = 1
 

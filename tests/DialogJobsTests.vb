@@ -159,24 +159,27 @@ Public Class DialogJobsTests
 
     ''' <summary>
     ''' 他外力（法線平行方向1）の揚圧力「設定」→ スパンごとの係数 k を入力して OK → Blgdata.GPw.PYhh に入る。
-    ''' スパン数はデータファイルから読まれる値で、ここではファイルを開いた時のように 2 にする。
+    ''' スパン数は基本条件ページの杭の列数から決まる：法線平行方向 3 列・法線直角方向 2 列なら法線平行方向は 2 スパン。
     ''' </summary>
     <Fact>
     Public Sub PYat_FromPage5_OkStoresUpliftCoefficients()
-        NewWith3x3Piles()
-        Blgdata.GPw.yHH = 2
+        Dim m As FrmMain = NewWith3x3Piles()
+        m.Txt_gm0011.Text = "2"
+        Invoke(m, "Txt_gm_Leave", m.Txt_gm0011, EventArgs.Empty)
         Dim pg As FrmM_OthGykB = Global.Wellerex.My.MyProject.Forms.FrmM_OthGyk.frmGB(1)
 
-        Dim title As String = ""
+        Dim title As String = "", rows As Integer
         OnDialog(Of frmPYat)(Sub() Invoke(pg, "Btn_gm0505_Click", pg.Btn_gm0505, EventArgs.Empty),
                              Sub(f)
                                  title = f.Lbl_gm.Text
+                                 rows = f.GridofPYat.Rows.GetRowCount(DataGridViewElementStates.Visible)
                                  f.GridofPYat.Rows(0).Cells(0).Value = "1.2"
                                  f.GridofPYat.Rows(1).Cells(0).Value = "0.8"
                                  f.Bt_OK.PerformClick()
                              End Sub)
 
         Assert.Equal("法線平行方向１", title)
+        Assert.Equal(2, rows)
         Assert.Equal(1.2, Blgdata.GPw.PYhh(0, 0))
         Assert.Equal(0.8, Blgdata.GPw.PYhh(0, 1))
         Assert.True(Global.Wellerex.My.MyProject.Forms.FrmMain.Enabled)   '閉じた後、ShowDialog が止めた画面は戻る
