@@ -103,6 +103,20 @@ Friend Module ASSoilData_DragEvent
                         Console.WriteLine($"      サンプルID: {soilSample.SampleID}, 層上限: {soilSample.ElevationTop}m, 土質: {soilSample.SoilType}")
                     Next
                 Next
+
+                ' 先頭のデータセットのサンプルを土質条件のグリッドへ 1 層 1 行で入れ（支持地盤の列はそのまま）、
+                ' その次の行を空けて層の終わりとし、入力と同じく画面から土層データに取り込んで表示し直す
+                Dim ds As SoilDataset = soilData.Datasets(0)
+                Dim Grid As AEC_GRID = FrmM_KuiDos.GridofDoso
+                For k As Integer = 0 To Math.Min(ds.Samples.Count, Grid.RowCount) - 1
+                    With ds.Samples(k)
+                        Grid.Rows(k).SetValues(CStr(.ElevationTop), .Cohesion_Co.ToString, .Cohesion_Gradient_K.ToString, .Cohesion_ReferenceElevation.ToString,
+                                               Grid.Rows(k).Cells(4).Value, .Kh_CalcMethod, .Nvalue.ToString, .Kh.ToString, .E0.ToString)
+                    End With
+                Next
+                If ds.Samples.Count < Grid.RowCount Then Grid.Rows(ds.Samples.Count).Cells(0).Value = ""
+                FrmM_KuiDos.GetTabData_Dos()
+                FrmM_KuiDos.SetTabData_Dos()
             End Using
 
         Catch ex As Exception

@@ -180,21 +180,25 @@ Public Class PageJobsTests
 
     ''' <summary>
     ''' 土質条件のグリッドに ASSoilData の XML ファイルをドロップすると読み込まれ（内容を一覧に
-    ''' 書き出す）、受け取りのメッセージが出る。
+    ''' 書き出す）、受け取りのメッセージが出て、層がグリッドの行と選んでいる杭の土層データに入る。
     ''' </summary>
     <Fact>
-    Public Sub Page4_SoilXmlFileDrop_IsRead()
+    Public Sub Page4_SoilXmlFileDrop_FillsSoilLayers()
         Dim f = Started()
         Dims(f)
         f.Tool_Bt04.PerformClick()
+        Dim d = Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos
+        d.Btn_gm0420.PerformClick()                     ' 地表面計算：グリッドが使えるようになる
         Dim xml As String = Path.Combine(Path.GetTempPath(), "soil_" & Guid.NewGuid().ToString("N") & ".xml")
         File.WriteAllText(xml,
             "<?xml version=""1.0"" encoding=""utf-8""?>" & vbLf &
             "<ASSoilData schemaVersion=""1.0"" xmlns=""http://example.com/ASSoilData"">" & vbLf &
             "  <Project><ProjectName>試験桟橋</ProjectName><ProjectId>P-01</ProjectId><Author>test</Author></Project>" & vbLf &
             "  <Datasets><Dataset><Name>BOR-1</Name><Samples>" & vbLf &
-            "    <Sample><SampleID>S1</SampleID><ElevationTop>-2.5</ElevationTop><SoilType>粘性土</SoilType><Nvalue>4</Nvalue></Sample>" & vbLf &
-            "    <Sample><SampleID>S2</SampleID><ElevationTop>-8</ElevationTop><SoilType>砂質土</SoilType><Nvalue>25</Nvalue></Sample>" & vbLf &
+            "    <Sample><SampleID>S1</SampleID><ElevationTop>-2.5</ElevationTop><SoilType>粘性土</SoilType>" &
+            "<Cohesion_Co>30</Cohesion_Co><Kh_CalcMethod>1</Kh_CalcMethod><Nvalue>4</Nvalue><Kh>5000</Kh></Sample>" & vbLf &
+            "    <Sample><SampleID>S2</SampleID><ElevationTop>-8</ElevationTop><SoilType>砂質土</SoilType>" &
+            "<Kh_CalcMethod>5</Kh_CalcMethod><Nvalue>25</Nvalue><E0>14000</E0></Sample>" & vbLf &
             "  </Samples></Dataset></Datasets>" & vbLf &
             "</ASSoilData>", New System.Text.UTF8Encoding(False))
 
@@ -212,7 +216,7 @@ Public Class PageJobsTests
         Try
             Dim data As New DataObject(DataFormats.FileDrop, New String() {xml})
             GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
-                Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos.GridofDoso, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                d.GridofDoso, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
         Finally
             t.Stop()
             Console.SetOut(console0)
@@ -222,6 +226,14 @@ Public Class PageJobsTests
         Assert.Contains("成功", shown)
         Assert.Contains("プロジェクト名: 試験桟橋", out.ToString())
         Assert.Contains("サンプルID: S2, 層上限: -8m, 土質: 砂質土", out.ToString())
+        Assert.Equal("-8.000", d.GridofDoso.Rows(1).Cells(0).Value)
+        Assert.Equal("25.0", d.GridofDoso.Rows(1).Cells(6).Value)
+        Assert.Equal("", d.GridofDoso.Rows(2).Cells(0).Value)
+        With Pile(KuHNum(3)).KRow(kuiNum(3)).Doso
+            Assert.Equal(2, .Np)
+            Assert.Equal({-2.5, 30.0, 1.0, 4.0, 5000.0}, {.Hyoko(1), .C0(1), .khCal(1), .N0(1), .KH(1)})
+            Assert.Equal({-8.0, 5.0, 25.0, 14000.0}, {.Hyoko(2), .khCal(2), .N0(2), .E0(2)})
+        End With
     End Sub
 
 End Class
