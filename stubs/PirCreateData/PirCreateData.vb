@@ -111,12 +111,12 @@ Friend Module PirCreateData
         For jj As Integer = 0 To jfk
             For kk As Integer = 0 To cnt - 1
                 Dim a As Integer = If(hei, kk + 1, idx + 1 + jj), b As Integer = If(hei, idx + 1 + jj, kk + 1)
-                If a > kc0 Or b > kc1 OrElse F(Find("杭全長", hdr(a, b)), 0) <= 0 Then
+                If a > kc0 Or b > kc1 OrElse F(Find("杭全長", hdr(Cpy("杭寸法", a), b)), 0) <= 0 Then
                     pil.Add("1")                        '杭なし
                     Continue For
                 End If
-                Dim h0 As Integer = hdr(a, b)
-                Dim D As Double = F(Find("杭径", h0), 0), t As Double = F(Find("肉厚（接合より上）", h0), 0)
+                Dim h0 As Integer = hdr(Cpy("杭補強・補修", a), b), hs As Integer = hdr(Cpy("杭寸法", a), b)
+                Dim D As Double = F(Find("杭径", hs), 0), t As Double = F(Find("肉厚（接合より上）", hs), 0)
                 Dim As0 As Double = Math.PI / 4 * (D ^ 2 - (D - 2 * t) ^ 2) / 100.0        'cm2
                 Dim Is0 As Double = Math.PI / 64 * (D ^ 4 - (D - 2 * t) ^ 4) / 10000.0     'cm4
                 If any IsNot Nothing Then
@@ -134,7 +134,7 @@ Friend Module PirCreateData
                 End If
 
                 '土質条件（第1層上端 = 海底面）
-                Dim ds As Integer = Find("土質条件", h0)
+                Dim ds As Integer = Find("土質条件", hdr(Cpy("土質条件－法線平行方向", a), Cpy("土質条件－法線直角方向", b)))
                 Dim np As Integer = CInt(F(ds + 1, 0))
                 Dim el(np + 1) As Double, nv(np + 1) As Double, kh As Double = 0
                 For g As Integer = 1 To np
@@ -144,8 +144,8 @@ Friend Module PirCreateData
                     If g = 1 Then kh = F(Find("地盤反力係数", ds), 0, 21)
                 Next g
                 If kh <= 0 And np > 0 Then kh = 1500.0 * nv(1)     'kh = 0.15N（kgf/cm3）
-                Dim ume As Double = F(Find("埋め込み長＆突出長", h0), 0)
-                Dim tip As Double = dw + ume - F(Find("杭全長", h0), 0)
+                Dim ume As Double = F(Find("埋め込み長＆突出長", hdr(Cpy("杭頭部", a), b)), 0)
+                Dim tip As Double = dw + ume - F(Find("杭全長", hs), 0)
                 Dim gl As Double = If(np > 0, el(1), dw)
                 '先端の N 値と根入れ区間の平均 N 値（層厚の重み付き）
                 Dim ntp As Double = 0, sn As Double = 0, sl As Double = 0
@@ -160,7 +160,7 @@ Friend Module PirCreateData
                 If chk(1) = 0 And np = 0 Then chk(1) = 1 : det(1) = Det_Str(0, a, b)
                 If chk(1) = 0 And np > 0 And kh <= 0 Then chk(1) = 4 : det(1) = Det_Str(0, a, b)
 
-                pil.Add(Ln(0, F(Find("杭種類（接合より上）", h0), 0), D, t, F(Find("鋼管杭のヤング係数", h0), 0), As0, Is0,
+                pil.Add(Ln(0, F(Find("杭種類（接合より上）", hs), 0), D, t, F(Find("鋼管杭のヤング係数", hs), 0), As0, Is0,
                            Math.Max(dw - gl, 0), gl - tip, kh, ntp, If(sl > 0, sn / sl, 0), F(Find("補強の有無", h0), 0), dw + ume,
                            F(Find("補強位置　上限", h0), 0), F(Find("補強位置　下限", h0), 0), F(Find("版厚　コンクリート", h0), 0),
                            F(Find("補強材のヤング係数", h0), 0), F(Find("鉄筋本数*", h0), 0), F(Find("有効かぶり*", h0), 0),
@@ -226,6 +226,12 @@ Friend Module PirCreateData
         Dim t As String = s.Substring(p + 1)
         Dim q As Integer = t.IndexOf(" "c)
         Return If(q < 0, t, t.Substring(0, q))
+    End Function
+
+    ''' <summary>コピーのスイッチ k が 0 なら全杭が使う列番号（番号 + 1）、それ以外は n</summary>
+    Private Function Cpy(ByVal k As String, ByVal n As Integer) As Integer
+        Dim c As Integer = Find(k)
+        Return If(F(c, 0) = 0, CInt(F(c, 1)) + 1, n)
     End Function
 
     ''' <summary>st 行目以降でラベルが k の最初の行（末尾 "*" は前方一致）。見つからなければ例外。</summary>
