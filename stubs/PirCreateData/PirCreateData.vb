@@ -121,10 +121,10 @@ Friend Module PirCreateData
                 Dim Is0 As Double = Math.PI / 64 * (D ^ 4 - (D - 2 * t) ^ 4) / 10000.0     'cm4
                 If any IsNot Nothing Then
                     '任意断面：杭幅と最上段の断面積・断面二次モーメント（面内）
-                    Dim sv() As String = L
+                    Dim sv() As String = L, ca As Integer = Cpy("杭寸法", a)
                     L = any
                     Dim q As Integer = Find("杭　平", 0)
-                    For r As Integer = 2 To (a - 1) * kc1 + b
+                    For r As Integer = 2 To (ca - 1) * kc1 + b
                         q = Find("杭　平", q + 1)
                     Next r
                     D = F(Find("杭幅(mm)", q), 0)
