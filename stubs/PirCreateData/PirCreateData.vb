@@ -111,17 +111,18 @@ Friend Module PirCreateData
         For jj As Integer = 0 To jfk
             For kk As Integer = 0 To cnt - 1
                 Dim a As Integer = If(hei, kk + 1, idx + 1 + jj), b As Integer = If(hei, idx + 1 + jj, kk + 1)
-                If a > kc0 Or b > kc1 OrElse F(Find("杭全長", hdr(Cpy("杭寸法", a), b)), 0) <= 0 Then
+                Dim ca As Integer = Cpy("杭寸法", a)          '杭寸法（任意断面も）を取る行
+                If a > kc0 Or b > kc1 OrElse F(Find("杭全長", hdr(ca, b)), 0) <= 0 Then
                     pil.Add("1")                        '杭なし
                     Continue For
                 End If
-                Dim h0 As Integer = hdr(Cpy("杭補強・補修", a), b), hs As Integer = hdr(Cpy("杭寸法", a), b)
+                Dim h0 As Integer = hdr(Cpy("杭補強・補修", a), b), hs As Integer = hdr(ca, b)
                 Dim D As Double = F(Find("杭径", hs), 0), t As Double = F(Find("肉厚（接合より上）", hs), 0)
                 Dim As0 As Double = Math.PI / 4 * (D ^ 2 - (D - 2 * t) ^ 2) / 100.0        'cm2
                 Dim Is0 As Double = Math.PI / 64 * (D ^ 4 - (D - 2 * t) ^ 4) / 10000.0     'cm4
                 If any IsNot Nothing Then
                     '任意断面：杭幅と最上段の断面積・断面二次モーメント（面内）
-                    Dim sv() As String = L, ca As Integer = Cpy("杭寸法", a)
+                    Dim sv() As String = L
                     L = any
                     Dim q As Integer = Find("杭　平", 0)
                     For r As Integer = 2 To (ca - 1) * kc1 + b
