@@ -89,7 +89,8 @@ Namespace Global.AS_MSGBOX
                 frm.AcceptButton = Dft
                 AddHandler frm.Shown, Sub() Dft.Focus()
 
-                frm.Controls.AddRange(New Control() {pic, lbl, pnl})
+                If pic.Image IsNot Nothing Then frm.Controls.Add(pic)                'アイコンが無ければ空の箱で文字を隠さない
+                frm.Controls.AddRange(New Control() {lbl, pnl})
                 frm.ShowDialog()
             End Using
 
