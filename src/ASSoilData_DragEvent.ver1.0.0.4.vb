@@ -46,9 +46,11 @@ Friend Module ASSoilData_DragEvent
                     ' Only the first dropped file is read, and any others are ignored.
                     Dim filePath As String = files(0)
                     If Not String.IsNullOrEmpty(filePath) AndAlso Path.GetExtension(filePath).Equals(".xml", StringComparison.OrdinalIgnoreCase) Then
-                        ' ReadAllText still follows a byte order mark, so UTF-16 files that
-                        ' carry one also read correctly.
-                        xmlData = File.ReadAllText(filePath, System.Text.Encoding.UTF8)
+                        ' XmlDocument follows a byte order mark or the encoding declared in the
+                        ' XML header, so files in other encodings also read correctly.
+                        Dim doc As New System.Xml.XmlDocument() With {.PreserveWhitespace = True}
+                        doc.Load(filePath)
+                        xmlData = doc.OuterXml
                     Else
                         MessageBox.Show("XMLファイル（.xml）をドロップしてください。", "警告", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Return
@@ -69,8 +71,8 @@ Friend Module ASSoilData_DragEvent
             ' XMLデータが取得できた場合の処理
             If Not String.IsNullOrEmpty(xmlData) Then
                 ProcessXmlData(xmlData)
-                ' ProcessXmlData catches its own errors, so this message appears for any
-                ' non-empty text, even text that fails to deserialize.
+                ' ProcessXmlData rethrows its errors, so this message appears only for
+                ' text that deserializes.
                 MessageBox.Show("XMLデータを正常に受け取りました。", "成功", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("XMLデータが空です。", "警告", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -121,6 +123,7 @@ Friend Module ASSoilData_DragEvent
 
         Catch ex As Exception
             Console.WriteLine($"XMLデシリアライズエラー: {ex.Message}")
+            Throw
         End Try
     End Sub
 End Module
