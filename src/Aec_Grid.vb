@@ -936,7 +936,7 @@ Public Class AEC_GRID : Inherits DataGridView
                         If TypeOf Me.Columns(colIndex) Is DataGridViewImageColumn Then
                             Continue For
                         End If
-                        If Me.Rows(e.RowIndex - 1).Cells(colIndex).Value <> "" Then
+                        If Convert.ToString(Me.Rows(e.RowIndex - 1).Cells(colIndex).Value) <> "" Then
                             nCount = nCount + 1
                         End If
                     Next
@@ -1004,10 +1004,10 @@ Public Class AEC_GRID : Inherits DataGridView
 
                 Dim nCount As Integer = 0
                 For colIndex As Integer = 0 To Me.ColumnCount - 1
-                    If TypeOf Rows(Row0 - 1).Cells(colIndex) Is DataGridViewButtonCell Then
+                    If TypeOf Rows(Row0 - 1).Cells(colIndex) Is DataGridViewButtonCell OrElse TypeOf Rows(Row0 - 1).Cells(colIndex) Is DataGridViewImageCell Then
                         Continue For
                     End If
-                    If Rows(Row0 - 1).Cells(colIndex).Value <> "" Then
+                    If Convert.ToString(Rows(Row0 - 1).Cells(colIndex).Value) <> "" Then
                         nCount = nCount + 1
                     End If
                 Next
@@ -1432,6 +1432,7 @@ Public Class AEC_GRID : Inherits DataGridView
                 End If
             Else
                 Me.Rows(vRow).Cells(cdx).ReadOnly = False
+                If Me.Rows(vRow).Cells(cdx).Style.ForeColor = NotEdit_FrColor Then Me.Rows(vRow).Cells(cdx).Style.ForeColor = Color.Empty
                 Me.Rows(vRow).Cells(cdx).Style.SelectionForeColor = Selected_FrColor
                 If TypeOf Me.Columns(cdx) Is DataGridViewCheckBoxColumn Then
                     If Me.Rows(vRow).Cells(cdx).Value = True Then
@@ -1536,7 +1537,9 @@ Public Class AEC_GRID : Inherits DataGridView
         Next
 
         For cdx = 0 To Me.ColumnCount - 1
-            If Me.Item(cdx, vRow).Value = Nothing Then
+            If TypeOf Me.Columns(cdx) Is DataGridViewImageColumn Then
+                Moji = Img_Value(cdx, vRow).ToString
+            ElseIf Me.Item(cdx, vRow).Value = Nothing Then
                 Moji = ""
             ElseIf TypeOf Me.Item(cdx, vRow).Value Is Boolean Then
                 Moji = Me.Item(cdx, vRow).Value.ToString
@@ -1568,7 +1571,7 @@ Public Class AEC_GRID : Inherits DataGridView
 
         If nCellOnCount < Gyo_Nmax Then  'チェックできる状態の時
             For i = 0 To Me.ColumnCount - 1
-                If Me.Rows(vRow).Cells(vCChk(i)).Visible And Me.Rows(vRow).Cells(vCChk(i)).Value = False And Not bFlg(i) Then
+                If TypeOf Me.Columns(i) Is DataGridViewCheckBoxColumn AndAlso (Me.Rows(vRow).Cells(i).Visible And Me.Rows(vRow).Cells(i).Value = False And Not bFlg(i)) Then
                     Me.Rows(vRow).Cells(i).ReadOnly = False
                     Me.Rows(vRow).Cells(i).Style.SelectionForeColor = Selected_FrColor
                     If TypeOf Me.Columns(i) Is DataGridViewCheckBoxColumn Then
@@ -1673,7 +1676,7 @@ Public Class AEC_GRID : Inherits DataGridView
         nCellOnCount = 0
         For i = 0 To nImgCount - 1
             If Me.Rows(vRow).Cells(vCImg(i)).Visible Then
-                If Img_Value(i, vRow) Then
+                If Img_Value(vCImg(i), vRow) Then
                     nCellOnCount = nCellOnCount + 1
                 End If
             End If
@@ -1927,7 +1930,7 @@ Public Class AEC_GRID : Inherits DataGridView
                     Next
                     ReDim Preserve strTitle(ll - 2)
                     ll = strTitle.Length
-                    zz = zIdx
+                    zz = zz - 1
                 Else
                     zIdx = zz
                 End If
@@ -1945,7 +1948,7 @@ Public Class AEC_GRID : Inherits DataGridView
                 zIdx = 0
                 For cdx = 0 To aa1.Length - 1 '列数ループ
                     If (Col_SLCT + cdx) < Me.ColumnCount Then
-                        rdx = Col_SLCT + cdx
+                        rdx = Col_SLCT + cdx + zIdx
                         ' Hidden columns are skipped. zIdx counts the hidden columns passed so far
                         ' on this line, so later fields shift right with them. For example,
                         ' pasting at column 1 with column 2 hidden puts the fields into columns 1,
@@ -1957,6 +1960,7 @@ Public Class AEC_GRID : Inherits DataGridView
                             End If
                             zIdx += 1
                         Next
+                        If rdx > Me.ColumnCount - 1 OrElse Not Me.Columns(rdx).Visible Then Exit For
                         ' With AEC_CellPst_ReadOnlyFlg off, values also go into read-only cells,
                         ' because setting Value from code is not blocked by ReadOnly.
                         If Not CellPst_ReadOnlyFlg Then
@@ -2090,7 +2094,7 @@ Public Class AEC_GRID : Inherits DataGridView
                     Next
                     ReDim Preserve strTitle(ll - 2)
                     ll = strTitle.Length
-                    zz = zIdx
+                    zz = zz - 1
                 Else
                     zIdx = zz
                 End If
@@ -2216,9 +2220,9 @@ Public Class AEC_GRID : Inherits DataGridView
                 If (rdx + GyoCount) <= (mbInpRowCount - 1) Then
                     Me.Rows(rdx).Cells(cdx).Value = Me.Rows(rdx + GyoCount).Cells(cdx).Value
                 Else
-                    ' Cleared checkboxes get Nothing and button cells keep their value. All other
-                    ' cells get "".
-                    If TypeOf Me.Columns(cdx) Is DataGridViewCheckBoxColumn Then
+                    ' Cleared checkboxes and image cells get Nothing and button cells keep their
+                    ' value. All other cells get "".
+                    If TypeOf Me.Columns(cdx) Is DataGridViewCheckBoxColumn OrElse TypeOf Me.Columns(cdx) Is DataGridViewImageColumn Then
                         Me.Rows(rdx).Cells(cdx).Value = Nothing
                     ElseIf TypeOf Me.Columns(cdx) Is DataGridViewButtonColumn Then
                     Else
@@ -2277,7 +2281,7 @@ Public Class AEC_GRID : Inherits DataGridView
                     If TypeOf Me.Columns(colIndex) Is DataGridViewImageColumn Then
                         Continue For
                     End If
-                    If Me.Rows(e.RowIndex - 1).Cells(colIndex).Value <> "" Then
+                    If Convert.ToString(Me.Rows(e.RowIndex - 1).Cells(colIndex).Value) <> "" Then
                         nCount = nCount + 1
                     End If
                 Next
