@@ -655,7 +655,7 @@ Module Cal_Hky
                 Std_kd = (Uki(2) + (Uki(1) - Uki(2)) * (Std_jk - Rc_d(2)) / (Rc_d(1) - Rc_d(2))) * k_red
             ElseIf Std_jk = Rc_d(3) Or Math.Abs(Std_jk - Rc_d(3)) < 0.000001 Then
                 If Std_tk >= Tc_max(3) Then
-                    Std_kd = Uki(3) + (Uki(2) - Uki(3)) * (Std_tk - Tc_max(3)) / (Tc_max(2) - Tc_max(3))
+                    Std_kd = Uki(3) + (Uki(2) - Uki(3)) * (Math.Min(Std_tk, Tc_max(2)) - Tc_max(3)) / (Tc_max(2) - Tc_max(3))
                 Else
                     k_red = Std_tk / Tc_max(3)
                     Std_kd = Uki(3) * k_red
@@ -668,7 +668,7 @@ Module Cal_Hky
                 End If
                 Std_kd = (Uki(4) + (Uki(3) - Uki(4)) * (Std_jk - Rc_d(4)) / (Rc_d(3) - Rc_d(4))) * k_red
             ElseIf (Std_jk >= Rc_d(5)) Then
-                If Std_tk >= Tc_max(4) Then
+                If Std_tk >= Tc_max(5) Then
                     k_red = 1
                 Else
                     k_red = Std_tk / Tc_max(5)
@@ -686,9 +686,9 @@ Module Cal_Hky
             Stdksd = Std_kd / 3.0
         End Sub
         Public Sub Set_Std_Kyd_Gnk(ByVal sw As Integer)
-            ' The ratio is floored at 4.
+            ' The ratio is capped at 4.
             hsds = Std_tk / Std_jk
-            If hsds < 4.0 Then
+            If hsds > 4.0 Then
                 hsds = 4.0
             End If
             ' Circle area of diameter Std_jk, rounded to 0.1. Example: 19 gives 283.5.
@@ -813,7 +813,7 @@ Module Cal_Hky
                     Pil(kn).Hky(i).Kyy.csw = 0
                     ' Rounding e to 8 places keeps the root searches from reacting to noise in
                     ' M/N.
-                    Pil(kn).Hky(i).Kyy.ee = System.Math.Round(Pil(kn).Hky(i).md_eg / Pil(kn).Hky(i).vd_eg, 8)
+                    Pil(kn).Hky(i).Kyy.ee = System.Math.Round(Math.Abs(Pil(kn).Hky(i).md_eg) / Pil(kn).Hky(i).vd_eg, 8)
                     Pil(kn).Hky(i).Kyy.er = Pil(kn).Hky(i).Kyy.ee / Pil(kn).Rt
                     er = Pil(kn).Hky(i).Kyy.er
 
@@ -960,8 +960,12 @@ Module Cal_Hky
             r = Pil(i).Rc
             r0 = Pil(i).Rp
             ri = Pil(i).Rt
-            ' vd_eg must be nonzero here, since e = |M/N|.
-            e = System.Math.Abs(Pil(i).Hky(j).md_eg / Pil(i).Hky(j).vd_eg)
+            ' e = |M/N|. With no axial force, e is 0 and the depth comes from force balance.
+            If Pil(i).Hky(j).vd_eg = 0.0 Then
+                e = 0.0
+            Else
+                e = System.Math.Abs(Pil(i).Hky(j).md_eg / Pil(i).Hky(j).vd_eg)
+            End If
             Pil(i).Hky(j).Gnk.ee = System.Math.Round(e, 8)
 
             fc_d = Me.m_dFcd(0) * 1000.0
@@ -969,7 +973,7 @@ Module Cal_Hky
             Ast = Pil(i).Ass
 
             Ey = fs_d / Es
-            Xb_max = Pil(i).Rc
+            Xb_max = Pil(i).Rc * 2.0
 
             Dim Sum1 As Double
             Dim Sum2 As Double
@@ -977,13 +981,14 @@ Module Cal_Hky
             Dim Sum4 As Double
             x0_min = 0
 
-            ' Bisects the neutral-axis depth x in (0, Rc) until the moment about the load line
-            ' vanishes. A positive sum moves x deeper.
+            ' Bisects the neutral-axis depth x in (0, 2·Rc) until the moment about the load line
+            ' vanishes, or the axial force when there is none. A positive sum moves x deeper.
             While Not Math.Abs(x0_min - Xb_max) < 0.0000001
                 x = (x0_min + Xb_max) / 2.0
                 Call CoNc(Nc, r, r0, e, x, 0.85, 0.002, epsiu, fc_d, Sum1, Sum2)
                 Call RbAr(Ns, r, ri, e, x, epsiu, Es, Ey, fs_d, Ast, Sum3, Sum4)
                 sum = Sum2 + Sum4
+                If Pil(i).Hky(j).vd_eg = 0.0 Then sum = -(Sum1 + Sum3)
                 If sum > 0 Then
                     x0_min = x
                 ElseIf sum < 0 Then
@@ -994,9 +999,11 @@ Module Cal_Hky
             End While
             Pil(i).Hky(j).Gnk.xeg = x
 
-            ' Nu is the axial capacity at eccentricity e. Mu = Nu·e.
+            ' Nu is the axial capacity at eccentricity e. Mu = Nu·e, or the moment about the
+            ' centre when there is no axial force.
             Pil(i).Hky(j).Gnk.Nu = Sum1 + Sum3
             Pil(i).Hky(j).Gnk.Mu = Math.Abs(Pil(i).Hky(j).Gnk.Nu * e)
+            If Pil(i).Hky(j).vd_eg = 0.0 Then Pil(i).Hky(j).Gnk.Mu = Math.Abs(Sum2 + Sum4)
             Pil(i).Hky(j).Gnk.Mud = Pil(i).Hky(j).Gnk.Mu / Gb_a(jsw)
             ' A ratio of 1.0 or less passes. Gi_a is indexed by ksw and Gb_a by jsw.
             Pil(i).Hky(j).Gnk.giMdMud = Gi_a(ksw) * Math.Abs(Pil(i).Hky(j).md_eg) / Pil(i).Hky(j).Gnk.Mud
