@@ -595,6 +595,7 @@ Module Draw_BK
             End If
             Pic_gm.Invalidate()
         End If
+        mjS_font.Dispose()
     End Sub
 
     '上面図のUKEHARI位置を描画
@@ -899,6 +900,7 @@ Module Draw_BK
                 Moji = "法"
                 Pic_bm.DrawString(Moji, MS_font, Brushes.Aquamarine, P1 + Include.Y_Pos(HT) * Scl - Mjt / 2, Q1 - 10 - Mjt * 9 * 1.3)
         End Select
+        MS_font.Dispose()
     End Sub
 
     '--------------------------------------------------------------------------------------
@@ -1661,14 +1663,14 @@ Module Draw_BK
                 Pic_bm.DrawLine(Pens.Yellow, Jt(0) + Jt(i), Jh(0) + tb + 5, Jt(0) + Jt(i), Jh(0) + 65)
             Next
 
-            mjL_font.Dispose()
-            mjM_font.Dispose()
-            mjMS_font.Dispose()
-            mjS_font.Dispose()
-            mjSS_font.Dispose()
-            Pic_gm.Invalidate()
         End If
 
+        mjL_font.Dispose()
+        mjM_font.Dispose()
+        mjMS_font.Dispose()
+        mjS_font.Dispose()
+        mjSS_font.Dispose()
+        Pic_gm.Invalidate()
     End Sub
 
     '--------------------------------------------------------------------------------------
@@ -1920,6 +1922,9 @@ Module Draw_BK
             Pic_bm.DrawLine(Pens.Yellow, Jt(0) + Jt(i), Jw(0) + 20, Jt(0) + Jt(i), Jw(0) + 65)
         Next
 
+        mjL_font.Dispose()
+        mjS_font.Dispose()
+        RedPen.Dispose()
         Pic_gm.Invalidate()
 
     End Sub
@@ -2000,6 +2005,10 @@ Module Draw_BK
         Pic_bm.FillRectangle(Brushes.Yellow, 28, 83, 3, 3)
         Pic_bm.DrawLine(Pens.Yellow, 27, 82, 31, 82)
 
+        mjL_font.Dispose()
+        mjM_font.Dispose()
+        mjs_font.Dispose()
+        mjsI_font.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
@@ -2079,6 +2088,10 @@ Module Draw_BK
         Pic_bm.DrawLine(Pens.Yellow, 71, 78, 71, 87)
         Pic_bm.FillRectangle(Brushes.Yellow, 70, 83, 3, 3)
         Pic_bm.DrawLine(Pens.Yellow, 69, 82, 73, 82)
+        mjL_font.Dispose()
+        mjM_font.Dispose()
+        mjs_font.Dispose()
+        mjsI_font.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
@@ -2173,6 +2186,8 @@ Module Draw_BK
         End Select
 
 
+        mjL_font.Dispose()
+        mjM_font.Dispose()
         Pic_gm.Invalidate()
     End Sub
 
