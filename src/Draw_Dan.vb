@@ -774,7 +774,7 @@ Module Draw_Dan
                         Lr(k) = Pile(CKpNo(KePos)).KRow(k).Kui.length
                         HenkaP(k) = Pile(CKpNo(KePos)).KRow(k).Kui.HenkaPos   '地表面 変化点位置		
                         If HenkaP(k) <> 0 Then
-                            HenkaP(k) = HenkaP(k) + h / System.Math.Cos(Pile(KePos).KRow(k).Kui.Keisya * PI / 180)
+                            HenkaP(k) = HenkaP(k) + h / System.Math.Cos(Pile(CKpNo(KePos)).KRow(k).Kui.Keisya * PI / 180)
                         End If
                     End If
                 Else    '空中
@@ -895,8 +895,8 @@ Module Draw_Dan
                         Case 2
                             Temp_Hokyo(0) = S_mn1 + qYsa
                     End Select
-                    HakiX(k) = (Blgdata.Kihon.Jobu_Dw - Temp_Hokyo(0)) / System.Math.Cos(Pile(k).KRow(KePos).Kui.Keisya * PI / 180)
-                    Ba(k) = (Blgdata.Kihon.Jobu_Dw - Temp_Hokyo(1)) / System.Math.Cos(Pile(k).KRow(KePos).Kui.Keisya * PI / 180)
+                    HakiX(k) = (Blgdata.Kihon.Jobu_Dw - Temp_Hokyo(0)) / System.Math.Cos(Pile(CKnNo(k)).KRow(KePos).Kui.Keisya * PI / 180)
+                    Ba(k) = (Blgdata.Kihon.Jobu_Dw - Temp_Hokyo(1)) / System.Math.Cos(Pile(CKnNo(k)).KRow(KePos).Kui.Keisya * PI / 180)
                     If Pile(CKnNo(k)).KRow(KePos).Hky.sw_Hokyo = 1 Then
                         HakiL(k) = S_mn(k) + Pile(CKnNo(k)).KRow(KePos).Hky.Atsu_C / 1000
                     Else
@@ -904,13 +904,13 @@ Module Draw_Dan
                     End If
                 End If
 
-                TgtLenS(k).sw = Pile(CKnNo(k)).KRow(KePos).Kui.Tgtsw
-                TgtLenS(k).Init(Pile(CKnNo(k)).KRow(KePos).Kui.Tgt_N)
+                TgtLenS(k).sw = Pile(CKpNo(k)).KRow(KePos).Kui.Tgtsw
+                TgtLenS(k).Init(Pile(CKpNo(k)).KRow(KePos).Kui.Tgt_N)
                 If (TgtLenS(k).sw <> 0 And TgtLenS(k).nT <> 0) Then     '養生杭
                     For ttt = 0 To TgtLenS(k).nT - 1
-                        TgtLenS(k).Lt(ttt) = (Blgdata.Kihon.Jobu_Dw - Pile(CKnNo(k)).KRow(KePos).Kui.Tgt_Hyok(ttt)) / System.Math.Cos(Pile(CKnNo(k)).KRow(KePos).Kui.Keisya * PI / 180)
-                        TgtLenS(k).DK(ttt) = Pile(CKnNo(k)).KRow(KePos).Kui.Tgt_Kuik(ttt) / 1000 / 2
-                        TgtLenS(k).kt(ttt) = Pile(CKnNo(k)).KRow(KePos).Kui.Tgt_Kuis(ttt)
+                        TgtLenS(k).Lt(ttt) = (Blgdata.Kihon.Jobu_Dw - Pile(CKpNo(k)).KRow(KePos).Kui.Tgt_Hyok(ttt)) / System.Math.Cos(Pile(CKpNo(k)).KRow(KePos).Kui.Keisya * PI / 180)
+                        TgtLenS(k).DK(ttt) = Pile(CKpNo(k)).KRow(KePos).Kui.Tgt_Kuik(ttt) / 1000 / 2
+                        TgtLenS(k).kt(ttt) = Pile(CKpNo(k)).KRow(KePos).Kui.Tgt_Kuis(ttt)
                     Next
                 End If
 
@@ -1762,6 +1762,7 @@ MK_PIR2:
 
             '文字
             Dim gPoint As Single = 15           'ギャップ
+            Dim gFont As Font = Nothing
 
             ' An exception anywhere in this block stops drawing where it happened and is
             ' discarded. The pens below are released either way.
@@ -1791,7 +1792,7 @@ MK_PIR2:
                 End If
 
 
-                Dim gFont As New Font("ＭＳ ゴシック", 11)
+                gFont = New Font("ＭＳ ゴシック", 11)
 
                 ' Order matters: fills first, then the yellow highlight over them, then lines and
                 ' labels, so lines and text stay on top.
@@ -2309,7 +2310,7 @@ MK_PIR2:
 
                             ' The strength label sits halfway to the next boundary, or 10 px below
                             ' the last one.
-                            If (aX < Pile(zkPKW(KePos)).KRow(j).Doso.Np) Then
+                            If (aX < Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.Np) Then
                                 gzf = CInt(Int((y_max - Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.Hyoko(aX + 1)) * z_scl))
                                 pzs = CInt(gzs / 2 + gzf / 2)
                             Else
@@ -2322,7 +2323,7 @@ MK_PIR2:
                             If (Math.Abs(Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.C0(aX)) < 0.0001) Then
                                 s1 = "N=" & Format(Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.N0(aX), "0.0")
                             ElseIf (Blgdata.Cal.SekoHoHo = 2 And Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.N0(aX) <> 0) Then
-                                If (Math.Abs(Pile(zkPKW(KePos)).KRow(j).Doso.kz(aX)) < 0.0001) Then
+                                If (Math.Abs(Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.kz(aX)) < 0.0001) Then
                                     s1 = "C=" & Format(Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.C0(aX), "0.000") _
                                                     & " , N=" & Format(Pile(zkPKW(KePos)).KRow(zkNKW(j)).Doso.N0(aX), "0.0")
                                 Else
@@ -2340,7 +2341,7 @@ MK_PIR2:
                             End If
 
                             If (zY(2) = -999) Then
-                                Pic_bm.DrawString(s1, gFont, Brushes.LightGreen, Int((Kzh.X(kzh_np(j)) - x_min) * z_scl) / 2 + (zx_max - 2) / 2, pzs - gPoint / 2)
+                                Pic_bm.DrawString(s1, gFont, Brushes.LightGreen, Int((Kzh.X(kzh_np(j)) - x_min) * z_scl) / 2 + (zx_max - 8) / 2, pzs - gPoint / 2)
                             Else
                                 Pic_bm.DrawString(s1, gFont, Brushes.LightGreen, pzf, pzs - gPoint / 2)      '82 GRENN ADD 0515 0516 top
                             End If
@@ -2501,7 +2502,7 @@ MK_PIR2:
 
                 Pic_bm.DrawLine(System.Drawing.Pens.Cyan, 2, gzs, zx_max - 2, gzs)
 
-                If (Blgdata.Kihon.Jobu_Up < 0) Then
+                If (Blgdata.Kihon.S_Choi < 0) Then
                     s1 = StrTool.ValToStr(Blgdata.Kihon.S_Choi, "0.000", 7)
                 Else
                     s1 = StrTool.ValToStr(Blgdata.Kihon.S_Choi, "+0.000", 7)
@@ -2554,6 +2555,7 @@ MK_PIR2:
             'リソース解放
             pnr.Dispose()
             pgr.Dispose()
+            If gFont IsNot Nothing Then gFont.Dispose()
 
         End If                      '####① Kln.nl=0
 
@@ -3168,6 +3170,7 @@ MK_PIR2:
 
 
         End Try
+        pn.Dispose()
     End Sub
     ''' <summary>
     ''' Two layers count as the same only when N, C0 and kz are exactly equal; there is no
