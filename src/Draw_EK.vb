@@ -78,13 +78,13 @@ Module Draw_EK
                 For nn = 0 To Fln(i).lp(m).nl - 1
                     If Fzh(i).zp(m).X(Fln(i).lp(m).ps(nn)) < x_min Then x_min = Fzh(i).zp(m).X(Fln(i).lp(m).ps(nn))
                     If Fzh(i).zp(m).X(Fln(i).lp(m).ps(nn)) > x_max Then x_max = Fzh(i).zp(m).X(Fln(i).lp(m).ps(nn))
-                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn)) < y_min Then y_min = Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn))
-                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn)) > y_max Then y_max = Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn))
+                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn)) < y_min Then y_min = -Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn))
+                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn)) > y_max Then y_max = -Fzh(i).zp(m).Y(Fln(i).lp(m).ps(nn))
 
                     If Fzh(i).zp(m).X(Fln(i).lp(m).pe(nn)) < x_min Then x_min = Fzh(i).zp(m).X(Fln(i).lp(m).pe(nn))
                     If Fzh(i).zp(m).X(Fln(i).lp(m).pe(nn)) > x_max Then x_max = Fzh(i).zp(m).X(Fln(i).lp(m).pe(nn))
-                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn)) < y_min Then y_min = Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn))
-                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn)) > y_max Then y_max = Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn))
+                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn)) < y_min Then y_min = -Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn))
+                    If -Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn)) > y_max Then y_max = -Fzh(i).zp(m).Y(Fln(i).lp(m).pe(nn))
                 Next
             Next
         Next i
@@ -526,6 +526,8 @@ Module Draw_EK
             Next
 
         End If
+
+        fnt.Dispose()
 
     End Sub
     '=========================　荷重データを表示するパターンを描く　=========================
