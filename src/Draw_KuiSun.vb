@@ -488,7 +488,7 @@ Module Draw_KuiSun
         ' the KUm_Number offset the span equals leng, which the guard above keeps positive.
         y = 45 * scl : yupd = (355 * scl - y) / (kisyo - kiten)
 
-        x = 2 : y = (kisyo - Blgdata.Kihon.Jobu_Dw) * yupd + y : x2 = 2 * Ckx - 2 : y2 = y
+        x = 2 : y = (kisyo - (Blgdata.Kihon.Jobu_Dw + Hekka)) * yupd + y : x2 = 2 * Ckx - 2 : y2 = y
         Pic_bm.DrawLine(Pens.White, x, y, x2, y2)
         Pic_bm.DrawString(ValToStr(Blgdata.Kihon.Jobu_Dw + Hekka, "##0.000 m", 11), ogFnt1, Brushes.White, 175 * scl, y2 + 3)
         Pic_bm.DrawString("上部工", ogFnt1, Brushes.White, 3, y2 - 30 * scl)
@@ -1085,8 +1085,8 @@ Module Draw_KuiSun
         ' drawing loop below, this scan does not stop at an incomplete row.
         For Say = 0 To Grid.RowCount - 1
             If Grid.Rows(Say).Cells(0).Value <> "" And Grid.Rows(Say).Cells(2).Value <> "" Then
-                Kskb = Math.Abs(Val(Grid.Rows(Say).Cells(1).Value))
-                Kskk = Math.Abs(Val(Grid.Rows(Say).Cells(3).Value))
+                Kskb = Math.Abs(Val(Grid.Rows(Say).Cells(2).Value))
+                Kskk = Math.Abs(Val(Grid.Rows(Say).Cells(5).Value))
 
                 If xmax < Kskb Then xmax = Kskb
                 If xmax < Kskk Then xmax = Kskk
