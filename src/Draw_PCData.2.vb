@@ -305,6 +305,7 @@ Partial Module Draw_PCData
         Pic_bm.DrawLine(Pen1, cx, 50, cx, 2 * cy - 50)
         MFont.Dispose()
         KFont.Dispose()
+        Pen1.Dispose()
         ' Asks the picture box to repaint once all drawing is done.
         Pic_gm.Invalidate()
     End Sub
