@@ -680,7 +680,7 @@ Partial Module Draw_PCData
                                                             , H - (dd * vaf(7) / 2) + (dd * vaf(18) / 2) - (lr * 10))
                 Moji = Format(va(19), "##0")
                 Pic_bm.DrawString(Moji, f_s, Brushes.Cyan, (L + (dd * vaf(10) / 2)) + 42 _
-                                                            , H - (dd * vaf(7) / 2) + (dd * vaf(18)) + (dd * vaf(19) / 2) - lr)
+                                                            , H - (dd * vaf(7) / 2) + (dd * vaf(18)) + (dd * vaf(19) / 2) - (lr * 10))
                 Moji = Format(va(20), "##0")
                 Pic_bm.DrawString(Moji, f_s, Brushes.Cyan, (L + (dd * vaf(10) / 2)) + 42 _
                                                             , H + (dd * vaf(7) / 2) - (dd * vaf(20) / 2) - (lr * 10))
@@ -1061,6 +1061,9 @@ Partial Module Draw_PCData
         ' Drawing on Pic_bm does not show until Pic_gm repaints. Invalidate queues that repaint.
         ' The early exit at the top skips this step, so the control keeps its earlier image.
         Pic_gm.Invalidate()              ' Bsの描画関数のコール
+        f_n.Dispose()
+        f_z.Dispose()
+        f_s.Dispose()
         Exit Sub
 
     End Sub
