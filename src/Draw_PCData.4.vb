@@ -540,6 +540,7 @@ Partial Module Draw_PCData
                 Longes = Len(Moji)
                 Pic_bm.DrawString(Moji, MojiFont, Brushes.White, Dx - 283 * Bairitsu - Longes * 4, W(8) - 35 * Bairitsu)
                 Moji = Format(Blgdata.Jobuko.PC.Ukehari.Dn(m + 1).b / 2, "0.000")
+                Longes = Len(Moji)
 
                 Pic_bm.DrawString(Moji, MojiFont, Brushes.White, Dx + 283 * Bairitsu - Longes * 4, W(8) - 35 * Bairitsu)
 
@@ -706,7 +707,7 @@ Partial Module Draw_PCData
                     Pic_bm.DrawLine(Pens.Cyan, W(13), W(8) + 20 * Bairitsu, W(13) + ay, W(8) + 20 * Bairitsu - ax)      '⑩左右線
                     Pic_bm.DrawLine(Pens.Cyan, W(13) + W(4) + 13 * Bairitsu, W(8) + 20 * Bairitsu, W(13) + W(4) + 13 * Bairitsu - ay, W(8) + 20 * Bairitsu + ax)      '⑩左右線
                     Pic_bm.DrawLine(Pens.Cyan, W(13) + W(4) + 13 * Bairitsu, W(8) + 20 * Bairitsu, W(13) + W(4) + 13 * Bairitsu - ay, W(8) + 20 * Bairitsu - ax)      '⑩左右線
-                    Pic_bm.DrawString(Moji, MojiFont, Brushes.Cyan, W(13) + (W(4) + 13) / 2 - Longes * 4, W(8) + 5)
+                    Pic_bm.DrawString(Moji, MojiFont, Brushes.Cyan, W(13) + (W(4) + 13 * Bairitsu) / 2 - Longes * 4, W(8) + 5)
                 ElseIf n = 11 Then
                     ' Column 11 highlights the flat bottom stretch W(5) at each end, from point ①
                     ' to ② and its mirror from ⑤ to ⑥.
@@ -762,6 +763,7 @@ Partial Module Draw_PCData
             ' so the result appears. It is skipped when the flag is nonzero.
             Pic_gm.Invalidate()     'ピクチャボックスの再描画
         End If
+        MojiFont.Dispose()
     End Sub
 
 End Module
