@@ -159,11 +159,11 @@ Partial Module Draw_PCData
 
             Next i
 
-            f1.Dispose() : f2.Dispose() : f3.Dispose() : f4.Dispose()
-
             ' Repaints the PictureBox with the new drawing.
             Pic_gm.Invalidate()
         End If
+
+        f1.Dispose() : f2.Dispose() : f3.Dispose() : f4.Dispose()
     End Sub
 
 End Module
