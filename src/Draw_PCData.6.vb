@@ -302,7 +302,7 @@ Partial Module Draw_PCData
 			a(4) = 195 / 1.5 * MojiSize
 			a(5) = a(2) + a(3) + a(4)
 			a(0) = CSng(stx + a(1) / 2)
-			a(6) = CSng(sty + (a(2) + a(3) + a(4)) / 2 + 10)
+			a(6) = CSng(sty + (a(2) + a(3) + a(4)) / 2 + 10 * MojiSize)
 			Pic_bm.DrawLine(Pens.White, a(0), a(6), a(0) - a(1), a(6))
 			Pic_bm.DrawLine(Pens.White, a(0) - a(1), a(6), a(0) - a(1), a(6) - a(2))
 			Pic_bm.DrawLine(Pens.White, a(0) - a(1), a(6) - a(2), a(0) - a(1) - a(3), a(6) - a(2) - a(3))
@@ -313,8 +313,8 @@ Partial Module Draw_PCData
 				Moji = Mid(KoboName, i, 1)
 				Pic_bm.DrawString(Moji, V_font, Brushes.White, stx - 15, sty - 56 * MojiSize + (i - 1) * 28)
 			Next i
-			Pic_bm.DrawLine(Pens.White, a(0) - a(1), a(6), a(0) - a(1) - 100, a(6))
-			Pic_bm.DrawLine(Pens.White, a(0) - a(1), a(6) - a(5), a(0) - a(1) - 100, a(6) - a(5))
+			Pic_bm.DrawLine(Pens.White, a(0) - a(1), a(6), a(0) - a(1) - 100 * MojiSize, a(6))
+			Pic_bm.DrawLine(Pens.White, a(0) - a(1), a(6) - a(5), a(0) - a(1) - 100 * MojiSize, a(6) - a(5))
 		End If
 		' The label midpoint lies between the curb's upper face and the stub end.
 		c(0) = CSng((a(0) - a(1) - a(3) + a(0) - a(1) - 100) / 2)
@@ -379,7 +379,7 @@ Partial Module Draw_PCData
 				Else
 					Pic_bm.FillRectangle(hb2, a(0), a(6) - a(5) - 20 * MojiSize, a(1) + 140 * MojiSize, 20 * MojiSize)
 					Pic_bm.DrawRectangle(Pens.Cyan, a(0), a(6) - a(5) - 20 * MojiSize, a(1) + 140 * MojiSize, 20 * MojiSize)
-					c(1) = CSng(a(6) - a(5) - 20)
+					c(1) = CSng(a(6) - a(5) - 20 * MojiSize)
 					p0 = -1
 				End If
 				c(0) = CSng(a(0) + a(1) + 100 * MojiSize)
@@ -397,12 +397,12 @@ Partial Module Draw_PCData
 			Else
 				If j = 0 Then
 					Pic_bm.FillRectangle(hb2, a(0) - a(1) - 140 * MojiSize, a(6) - a(5), 140 * MojiSize - a(3), 20 * MojiSize)
-					Pic_bm.DrawRectangle(Pens.Cyan, a(0) - a(1) - 100 * MojiSize, a(6) - a(5), 100 * MojiSize - a(3), 20 * MojiSize)
+					Pic_bm.DrawRectangle(Pens.Cyan, a(0) - a(1) - 140 * MojiSize, a(6) - a(5), 140 * MojiSize - a(3), 20 * MojiSize)
 					c(1) = a(6) - a(5)
 					p0 = 1
 				Else
 					Pic_bm.FillRectangle(hb2, a(0) - a(1) - 140 * MojiSize, a(6) - a(5) - 20 * MojiSize, 140 * MojiSize + a(1), 20 * MojiSize)
-					Pic_bm.DrawRectangle(Pens.Cyan, a(0) - a(1) - 100 * MojiSize, a(6) - a(5) - 20 * MojiSize, 100 * MojiSize + a(1), 20 * MojiSize)
+					Pic_bm.DrawRectangle(Pens.Cyan, a(0) - a(1) - 140 * MojiSize, a(6) - a(5) - 20 * MojiSize, 140 * MojiSize + a(1), 20 * MojiSize)
 					c(1) = CSng(a(6) - a(5) - 20 * MojiSize)
 					p0 = -1
 				End If
@@ -423,6 +423,8 @@ Partial Module Draw_PCData
 		' The two fonts are created for each call, so they are released before the call returns.
 		V_font.Dispose()
 		V_font7.Dispose()
+		hb1.Dispose()
+		hb2.Dispose()
 		' Invalidate queues a repaint of Pic_gm so the new drawing appears.
 		Pic_gm.Invalidate()
 	End Sub
