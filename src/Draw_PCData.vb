@@ -178,7 +178,7 @@ Partial Module Draw_PCData
         Pic_bm.DrawLine(Pens.Cyan, XX(0), Top + 40, XX(0), Top + 60)                        '左
         Pic_bm.DrawLine(Pens.Cyan, XX(0) + XX(3), Top + 40, XX(0) + XX(3), Top + 60)         '右
         Pic_bm.DrawLine(Pens.Cyan, XX(0), Top + 53, XX(0) + XX(3), Top + 53)
-        Pic_bm.DrawLine(Pens.Cyan, XX(0), Top + 53, XX(0) + ay, Top + 53 - ax)              '左下がり短線（←－）
+        Pic_bm.DrawLine(Pens.Cyan, XX(0), Top + 53, XX(0) + ay, Top + 53 + ax)              '左下がり短線（←－）
         Pic_bm.DrawLine(Pens.Cyan, XX(0), Top + 53, XX(0) + ay, Top + 53 - ax)             '左上り短線（←－）
         Pic_bm.DrawLine(Pens.Cyan, XX(0) + XX(3), Top + 53, XX(0) + XX(3) - ay, Top + 53 + ax)  '左下がり短線（←－）
         Pic_bm.DrawLine(Pens.Cyan, XX(0) + XX(3), Top + 53, XX(0) + XX(3) - ay, Top + 53 - ax)  '左上り短線（←－）
@@ -196,6 +196,8 @@ Partial Module Draw_PCData
 
         ' Drawing goes through Pic_bm, and this makes the control repaint to show it.
         Pic_gm.Invalidate()
+        Font1.Dispose()
+        Font2.Dispose()
 
     End Sub
 
