@@ -405,6 +405,7 @@ Continue_wn1:
         Catch ex As Exception
             xm = 0
         End Try
+        wfont.Dispose()
     End Sub
     ''' <summary>
     ''' Finds the curve value at Ts and draws a marker line for it. Returns the acceleration in Gal
