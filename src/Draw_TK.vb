@@ -90,9 +90,9 @@ Module Draw_TK
 		Dim fW As Double
 		Dim fDx As Double
 		
-		Dim g_Font1 As New System.Drawing.Font("ＭＳ Ｐゴシック", 14)
-		Dim g_Font2 As New System.Drawing.Font("ＭＳ Ｐゴシック", 12)
-		Dim g_Font3 As New System.Drawing.Font("ＭＳ Ｐゴシック", 9)
+		Using g_Font1 As New System.Drawing.Font("ＭＳ Ｐゴシック", 14), _
+		      g_Font2 As New System.Drawing.Font("ＭＳ Ｐゴシック", 12), _
+		      g_Font3 As New System.Drawing.Font("ＭＳ Ｐゴシック", 9)
 		
 		Pic_bm.Clear(System.Drawing.Color.Black)
 		
@@ -233,6 +233,8 @@ Module Draw_TK
 				Pic_bm.DrawString(Moji, g_Font3, System.Drawing.Brushes.Yellow, xx1 + 3, (yy1 + yy2) / 2 - 6)
 				
 		End Select
+		
+		End Using
 		
 	End Sub
 End Module
