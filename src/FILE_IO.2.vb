@@ -1529,6 +1529,8 @@ Partial Module FILE_IO
 
         Catch ex As Exception
 
+            Throw
+
         End Try
 
         Return 0
