@@ -4,9 +4,9 @@ Option Explicit On
 Partial Module FILE_IO
 
     ''' <summary>
-    ''' Reads the file written by SaveFileAs_KuiSgn, line for line in the same order. Any error is
-    ''' swallowed and 0 is still returned, so piles read before the failure keep their new values
-    ''' and the rest keep their old ones.
+    ''' Reads the file written by SaveFileAs_KuiSgn, line for line in the same order. On any error
+    ''' 1 is returned; piles read before the failure keep their new values and the rest keep their
+    ''' old ones.
     ''' </summary>
     Public Function OpenFileAs_KuiSgn(ByVal OpenFileName As String)
         Try
@@ -75,14 +75,15 @@ Partial Module FILE_IO
                 Next
             End Using
         Catch ex As Exception
+            Return 1
         End Try
 
         Return 0
     End Function
 
     ''' <summary>
-    ''' The line order here must stay in step with OpenFileAs_KuiSgn. Errors are swallowed and 0 is
-    ''' always returned.
+    ''' The line order here must stay in step with OpenFileAs_KuiSgn. On any error 1 is returned,
+    ''' otherwise 0.
     ''' </summary>
     Public Function SaveFileAs_KuiSgn(ByVal SaveFileName As String)
         Try
@@ -129,6 +130,7 @@ Partial Module FILE_IO
                 Next
             End Using
         Catch ex As Exception
+            Return 1
         End Try
 
         Return 0
@@ -142,9 +144,9 @@ Partial Module FILE_IO
 
         Try
             Using st As New System.IO.StreamWriter("TIMEDATE", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
-                ' "hh" is the 12-hour clock and no AM/PM marker is written.
+                ' "HH" is the 24-hour clock.
                 st.WriteLine(Format(Now, "yy/MM/dd"))
-                st.WriteLine(Format(Now, "hh:mm:ss"))
+                st.WriteLine(Format(Now, "HH:mm:ss"))
             End Using
         Catch ex As Exception
         End Try
@@ -212,7 +214,7 @@ Partial Module FILE_IO
         Try
             Using st As New System.IO.StreamWriter("CAL_TM_DAT", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 st.WriteLine(Format(Now, "yy/MM/dd"))
-                st.WriteLine(Format(Now, "hh:mm:ss"))
+                st.WriteLine(Format(Now, "HH:mm:ss"))
             End Using
         Catch ex As Exception
         End Try
@@ -337,8 +339,14 @@ Partial Module FILE_IO
 
         Try
             ' CAL_FILE must exist before the tool starts. Save_CAL_FILE swallows its own errors,
-            ' so the tool runs even if this write failed.
+            ' so any old copy is removed first and the tool is not started unless a new one exists.
+            If Dir$("CAL_FILE") <> "" Then
+                Kill("CAL_FILE")
+            End If
             Save_CAL_FILE(m, n)
+            If Dir$("CAL_FILE") = "" Then
+                Return -1
+            End If
 
             Dim procE As System.Diagnostics.Process = System.Diagnostics.Process.Start("PirFileCreate.exe")
             ' This blocks the calling thread until the tool exits. Its exit code is not examined,
