@@ -75,7 +75,7 @@ Partial Module FILE_IO
     Public Function File_Save() As Integer
         Dim sw As Integer, FileName As String
         If FrmMain.Text = pir_newName Then
-            File_SaveAs()
+            If CBool(File_SaveAs()) Then Return -1
         Else
             ' The window title is frmMainName followed by the file title without extension, so
             ' removing the prefix leaves the bare title. File_SaveData then adds PIR_FPath and
@@ -285,8 +285,9 @@ Partial Module FILE_IO
             Call Zip_to_File(PIR_PATH, PIR_CPATH, StrOpenFileName)
 
             If OpenFileAs(PIR_CPATH + "PR3_Data.txt") <> 0 Then
-                ' Returns before the title, recent list or Drag_FileName change, so they still
-                ' refer to the previous file.
+                ' Returns before the recent list or Drag_FileName change, so they still refer to
+                ' the previous file. The data is already cleared, so the title becomes untitled.
+                FrmMain.Text = pir_newName
                 Return -1
             Else
                 ' Side files of an archive come from the extraction folder. For .pr3 they are read
@@ -306,7 +307,10 @@ Partial Module FILE_IO
 
             If StrConv(Right(StrOpenFileName, 3), VbStrConv.Lowercase) = "pr3" Then
 
-                OpenFileAs(StrOpenFileName)
+                If OpenFileAs(StrOpenFileName) <> 0 Then
+                    FrmMain.Text = pir_newName
+                    Return -1
+                End If
 
                 OpenFileAs_KuiSgn(PIR_FPath + FTitle + ".pny") '/////////////////////// [2018/12/05] 追加
                 OpenFileAs_KuiPST(PIR_FPath + FTitle + ".pPST") '/////////////////////// [2019/02/21] 追加
@@ -437,12 +441,12 @@ Partial Module FILE_IO
 
         '///// 保存チェック
         If FState.Dirty = -1 Then
-            ' Returns 2 on cancel, 1 on No or when File_Save returns 0, and 0 when nothing is
+            ' Returns 2 on cancel or when File_Save returns 0, 1 on No, and 0 when nothing is
             ' unsaved or File_Save reported a write. Callers stop only on 2.
             sw = AS_MSG("現在開いているデータは更新されています。" + vbCr + "保存しますか？", vbQuestion + vbCritical + vbYesNoCancel, "保存確認")
             If sw = vbYes Then
                 If File_Save() = 0 Then
-                    SaveCheck = 1
+                    SaveCheck = 2
                 Else
                     SaveCheck = 0
                 End If
