@@ -70,6 +70,7 @@ Module FILE_IO_CK
                 End If
 
             Loop
+            If Not EOF(ifn1) Then idx = 3
 
             FileClose(ifn)
             FileClose(ifn1)
@@ -144,7 +145,12 @@ Module FILE_IO_CK
 
             '入力ファイルのオープン
             FileOpen(ifn, Read_strFileName1, OpenMode.Input)   'PJS
-            FileOpen(ifn1, Read_strFileName2, OpenMode.Input)
+            Try
+                FileOpen(ifn1, Read_strFileName2, OpenMode.Input)
+            Catch
+                FileClose(ifn)
+                Throw
+            End Try
 
             '読み込み
             Try
@@ -163,6 +169,7 @@ Module FILE_IO_CK
                     End If
 
                 Loop
+                If Not EOF(ifn1) Then idx = 1
 
                 FileClose(ifn)
                 FileClose(ifn1)
@@ -170,6 +177,7 @@ Module FILE_IO_CK
             Catch ex As Exception
                 FileClose(ifn)
                 FileClose(ifn1)
+                idx = 1
             End Try
         Else
             Return 0
@@ -329,16 +337,18 @@ Chk_And_Save_File_Exit:
 
         FileOpen(ifn, rFile, OpenMode.Input)
         ' Output mode replaces any existing target. PrintLine ends every line, including the last,
-        ' with a newline. There is no Try, so open or read errors reach the caller.
-        FileOpen(ifn_w, wFile, OpenMode.Output)
+        ' with a newline. Open or read errors reach the caller.
+        Try
+            FileOpen(ifn_w, wFile, OpenMode.Output)
 
-        Do While Not EOF(ifn)
-            strYBuff = LineInput(ifn)
-            PrintLine(ifn_w, strYBuff)
-        Loop
-
-        FileClose(ifn)
-        FileClose(ifn_w)
+            Do While Not EOF(ifn)
+                strYBuff = LineInput(ifn)
+                PrintLine(ifn_w, strYBuff)
+            Loop
+        Finally
+            FileClose(ifn)
+            FileClose(ifn_w)
+        End Try
 
         Return 0
     End Function
