@@ -153,10 +153,10 @@ Module FILE_IO_PST
             End Using
 
         Catch ex As Exception
-
+            Return 1
         End Try
 
-        ' The result is always 0, including after a read failure. Fields read before the failure
+        ' The result is 1 after a read failure. Fields read before the failure
         ' keep their new values.
         Return 0
     End Function
@@ -173,6 +173,7 @@ Module FILE_IO_PST
         Dim Cst_col As Integer   ' ストラットの部材数
         Dim Cst_Kui As Integer
         Dim Cst_Atsu As Integer
+        Dim TmpFileName As String = SaveFileName & ".tmp"
 
 
 
@@ -187,7 +188,7 @@ Module FILE_IO_PST
         Try
 
             ' False overwrites the whole file.
-            Using sw As New System.IO.StreamWriter(SaveFileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+            Using sw As New System.IO.StreamWriter(TmpFileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
 
 
                 For Cst_row = 1 To Blgdata.Kihon.KuiCount(0)
@@ -315,12 +316,16 @@ Module FILE_IO_PST
                 A = StrTool.ValToStr(KST.sw_Ork_SKN * PST_SKN, "0", 11)
                 sw.WriteLine(A)
 
-                ' Runs only when every line was written without an exception.
-                Call Copy_PSTData() '構造体の退避  '抗情報なら KST.PST（抗No)
             End Using
+            File.Copy(TmpFileName, SaveFileName, True)
+            File.Delete(TmpFileName)
+
+            ' Runs only when every line was written and copied without an exception.
+            Call Copy_PSTData() '構造体の退避  '抗情報なら KST.PST（抗No)
 
         Catch ex As Exception
-
+            If File.Exists(TmpFileName) Then File.Delete(TmpFileName)
+            Return 1
         End Try
         Return 0
 
