@@ -502,7 +502,7 @@ Partial Public Class FrmM_JbkDat_PC
         Next
 
         ' Header plus five 21-pixel rows gives 63 + 105 = 168. Further rows scroll.
-        H = Grid.ColumnHeadersHeight + Grid.Rows(0).Height * 5
+        H = Grid.ColumnHeadersHeight + 21 * 5
         Grid.AEC_HelpMsgTxt(3, 0) = "ホロー桁の左端部と連結部の結合条件を設定します"
         Grid.AEC_HelpMsgTxt(4, 0) = "ホロー桁の右端部と連結部の結合条件を設定します"
         Grid.AEC_HelpMsgTxt(5, 0) = "横桁数を入力します"
