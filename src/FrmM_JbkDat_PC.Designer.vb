@@ -1776,7 +1776,7 @@ Partial Class FrmM_JbkDat_PC
         Me.GridofHoroLen.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
         Me.GridofHoroLen.RowTemplate.Height = 18
         Me.GridofHoroLen.ShowCellToolTips = False
-        Me.GridofHoroLen.Size = New System.Drawing.Size(964, 178)
+        Me.GridofHoroLen.Size = New System.Drawing.Size(876, 178)
         Me.GridofHoroLen.StandardTab = True
         Me.GridofHoroLen.TabIndex = 0
         '
