@@ -428,6 +428,7 @@ Public Class FrmM_JbkDat_RC
                 ChkTabData_Jbk = -1
             Else
                 For i = 0 To Blgdata.Jobuko.RC.Hr(n).np - 1
+                    If Math.Abs(Blgdata.Jobuko.RC.Hr(n).L(i) - Chk_Blg.Jobuko.RC.Hr(n).L(i)) >= 0.001 Then ChkTabData_Jbk = -1
                     If Math.Abs(Blgdata.Jobuko.RC.Hr(n).B(i) - Chk_Blg.Jobuko.RC.Hr(n).B(i)) >= 0.001 Then ChkTabData_Jbk = -1
                     If Math.Abs(Blgdata.Jobuko.RC.Hr(n).H(i) - Chk_Blg.Jobuko.RC.Hr(n).H(i)) >= 0.001 Then ChkTabData_Jbk = -1
                 Next
