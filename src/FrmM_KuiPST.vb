@@ -468,6 +468,11 @@ Public Class FrmM_KuiPST
 
             Set_Grid_PSTList_Data(GridofPSTList, 0)
             Set_Grid_PSTList_Data(GridofPSTList_fv, 1)
+            If KST.PST(PSTNum(0)).Num > 0 Then
+                Set_Grid_Fsk_PST_Data(GridofFsk30, KST.PST(PSTNum(0)).Stt(STNF).Fsk, STNF)
+            Else
+                Set_Grid_Fsk_PST_Data(GridofFsk30, PST_dmy_Fsk, 0)
+            End If
             Set_Btn_gm0300_Enabled()
         End If
     End Sub
@@ -508,6 +513,7 @@ Public Class FrmM_KuiPST
 
         Set_Grid_PSTList_Data(GridofPSTList, 0)
         Set_Grid_PSTList_Data(GridofPSTList_fv, 1)
+        Set_Grid_Fsk_PST_Data(GridofFsk30, KST.PST(PSTNum(0)).Stt(STNF).Fsk, STNF)
         Set_Btn_gm0300_Enabled()
     End Sub
 
@@ -853,12 +859,12 @@ Public Class FrmM_KuiPST
             ' Val turns non-numeric text into 0 instead of failing.
             Fsk.LvHe(ii) = Val(Grid.Rows(ii).Cells(1).Value)
             Fsk.DVal(ii) = Val(Grid.Rows(ii).Cells(2).Value)
-            ' Any text other than "防食なし", including a blank cell, is stored as 1 (electric
+            ' Any text other than "電気防食", including a blank cell, is stored as 0 (no
             ' protection).
-            If Grid.Rows(ii).Cells(3).Value = "防食なし" Then
-                Fsk.Bosk(ii) = 0
-            Else
+            If Grid.Rows(ii).Cells(3).Value = "電気防食" Then
                 Fsk.Bosk(ii) = 1
+            Else
+                Fsk.Bosk(ii) = 0
             End If
         Next
     End Sub
