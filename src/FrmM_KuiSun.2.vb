@@ -342,7 +342,7 @@ Partial Public Class FrmM_KuiSun
 
         '杭情報 & 杭リスト
         If Blgdata.Kihon.KuiCount(0) = Chk_Blg.Kihon.KuiCount(0) And _
-           Blgdata.Kihon.KuiCount(1) = Blgdata.Kihon.KuiCount(1) Then
+           Blgdata.Kihon.KuiCount(1) = Chk_Blg.Kihon.KuiCount(1) Then
             ' Pile and row indices start at 1 here, while the Fsk, step and layer arrays start at
             ' 0.
             For k = 1 To Blgdata.Kihon.KuiCount(0)
@@ -414,6 +414,8 @@ Partial Public Class FrmM_KuiSun
                     End If
                 Next ii
             Next k
+        Else
+            ChkTabData_Kui = -1
         End If
 
         '基礎仕様コピー
@@ -446,7 +448,7 @@ Partial Public Class FrmM_KuiSun
 
         '杭情報 & 杭リスト
         If Blgdata.Kihon.KuiCount(0) = Chk_Blg.Kihon.KuiCount(0) And _
-           Blgdata.Kihon.KuiCount(1) = Blgdata.Kihon.KuiCount(1) Then
+           Blgdata.Kihon.KuiCount(1) = Chk_Blg.Kihon.KuiCount(1) Then
             For k = 1 To Blgdata.Kihon.KuiCount(0)
                 For ii = 1 To Blgdata.Kihon.KuiCount(1)
 
@@ -501,6 +503,8 @@ Partial Public Class FrmM_KuiSun
 
                 Next ii
             Next k
+        Else
+            ChkTabData_Hky = -1
         End If
 
         '基礎仕様コピー
