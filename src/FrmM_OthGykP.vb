@@ -652,7 +652,7 @@ Public Class FrmM_OthGykP
             ' Same item layout as the pile combo: characters 9-12 carry the row number.
             Moji = Mid(Moji, 9, 4)
             Moji = Trim(Moji)
-            kuiNum(cmd) = Moji
+            kuiNum(cmd) = Val(Moji)
         Else
             kuiNum(cmd) = 1
         End If
