@@ -395,9 +395,9 @@ Partial Public Class FrmM_CalJkn
         If Blgdata.Cal.sw_JKsw <> Chk_Blg.Cal.sw_JKsw Then err = -1
 
         'Kj_Nm() 検討条件0～6番の名称(1が地震時とする)
-        For i = 0 To 1
-            ' Only name columns 0 and 1 are compared, so a change made only in columns 2 or 3 of
-            ' the case-name grid does not by itself make this function return -1.
+        For i = 0 To 3
+            ' All four name columns are compared, so a change made in any column of the
+            ' case-name grid makes this function return -1.
             For j = 0 To 6
                 If Blgdata.Kj_Nm(i, j) <> Chk_Blg.Kj_Nm(i, j) Then err = -1
             Next
