@@ -198,9 +198,9 @@ Partial Public Class FrmMain
         ChDrive(PIR_PATH)
         ChDir(PIR_PATH)
         Dim FileName As String = "操作説明.pdf"
-        ' ShellExecute returns a value of 32 or less when it fails, so a result of 31 or less is
+        ' ShellExecute returns a value of 32 or less when it fails, so a result of 32 or less is
         ' treated as no program being linked to PDF files. The value 5 is the show-window mode.
-        If ShellExecute(GetDesktopWindow(), "open", FileName, vbNullString, vbNullString, 5) <= 31 Then
+        If ShellExecute(GetDesktopWindow(), "open", FileName, vbNullString, vbNullString, 5) <= 32 Then
             AS_MSG_BOX.AS_MSG("pdfファイルに関連づけられたアプリケーションが見つかりません", MsgBoxStyle.Exclamation, "メッセージ", Nothing)
         End If
     End Sub
@@ -277,6 +277,8 @@ Partial Public Class FrmMain
             pPrc.Dispose()                                              'プロセスの後始末
         ElseIf iExitCode = 259 Then
             '自動ダウンロード処理がタイムアウトした場合は何もしない。
+            pPrc.Close()                                                'プロセスを閉じる
+            pPrc.Dispose()                                              'プロセスの後始末
         Else
             '更新処理終了
             If iExitCode = 3 Then
