@@ -339,6 +339,7 @@ Partial Public Class FrmMain
                 Fname = SaveFileDialog1.FileName
             Else
                 Fname = ""
+                Exit Sub
             End If
 
             If Dir(Fname) <> "" And Fname <> "" Then
@@ -590,14 +591,32 @@ Partial Public Class FrmMain
                     Moji = (Y_Pos(Y_RealP - 1) - Y_Pos(Y_RealP - 1)) & "～" & (Y_Pos(Y_RealP + 1) - Y_Pos(Y_RealP - 1)) & "の範囲で入力して下さい"
                     Call AS_MSG_BOX.AS_MSG(Moji, MsgBoxStyle.OkOnly, "メッセージ")
                     GridofPile(Index).Err_Flg = True
+                    GridofPile(Index).Focus()
                     Exit Sub
 
                 Else
 
                     If Jufuku(0) = 0 And Jufuku(1) = 0 Then
-                        If Y_Pos(Y_RealP - 1) = Y_Pos(Y_RealP - 1) + Val(Moji) _
-                            Or Y_Pos(Y_RealP + 1) = Y_Pos(Y_RealP - 1) + Val(Moji) Then Jufuku(1) = 1
+                        ' As in the first grid, the first row is compared only with the following
+                        ' pile and the last row only with a zero spacing.
+                        If Y_RealP = 1 Then
+                            If Y_Pos(Y_RealP + 1) = Y_Pos(Y_RealP - 1) + Val(Moji) Then Jufuku(1) = 1
+                        ElseIf Y_RealP = Kui_P(1) Then
+                            If Y_Pos(Y_RealP - 1) = Y_Pos(Y_RealP - 1) + Val(Moji) Then Jufuku(1) = 1
+                        ElseIf Y_Pos(Y_RealP - 1) = Y_Pos(Y_RealP - 1) + Val(Moji) _
+                            Or Y_Pos(Y_RealP + 1) = Y_Pos(Y_RealP - 1) + Val(Moji) Then
+                            Jufuku(1) = 1
+                        End If
 
+                    End If
+
+                    If Jufuku(1) = 1 Then
+                        Moji = "同じ位置に配置することはできません"
+                        Call AS_MSG_BOX.AS_MSG(Moji, MsgBoxStyle.OkOnly, "メッセージ")
+                        GridofPile(Index).Err_Flg = True
+                        GridofPile(Index).Focus()
+                        Jufuku(1) = 0
+                        Exit Sub
                     End If
 
                     GridofPile(Index).Rows(Y_RealP - 1).Cells(0).Value = Format(Val(Moji), "#0.000")
