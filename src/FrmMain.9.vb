@@ -71,12 +71,6 @@ Partial Public Class FrmMain
                     For i = 1 To n
                         Pile(nR).KRow(nC).Doso.Hyoko(i) = Pile(nR).KRow(nC).Doso.Hyoko(i) - ckr
                     Next
-                    '補強アンカーボルト
-                    If Pile(nR).KRow(nC).Hky.sw_Hokyo Then
-                        For i = 0 To 1
-                            Pile(nR).KRow(nC).Hky.Hyoko(i) = Pile(nR).KRow(nC).Hky.Hyoko(i) - ckr
-                        Next
-                    End If
 
                     '鉄筋位置チェック
                     For j = 0 To 9
