@@ -71,7 +71,7 @@ Module Gaibu_Input
         Try
             ' Open_B_KS_2007 handles its own exceptions and reports failure only through its
             ' return value. This Catch therefore sees exceptions from the copy step alone.
-            Call Open_B_KS_2007("B_KS.COF", 1)
+            If Open_B_KS_2007("B_KS.COF", 1) <> 0 Then Return 1
             Call Copy_BKS_2007(Blgdata, Chk_Blg)
         Catch ex As Exception
             Return 1
@@ -767,14 +767,14 @@ Module Gaibu_Input
         Dim ns As Integer
         Dim inpstr As String
         Dim Pn As Integer
-        ' Makes room for 11 materials, indices 0 to 10. A PC_Num above 11 throws on the twelfth
-        ' material, and the function returns 1 with the first 11 kept. The array is replaced
-        ' before the file is opened.
+        ' Makes room for 11 materials, indices 0 to 10, and grows the array once a PC_Num above
+        ' 11 has been read. The array is replaced before the file is opened.
         ReDim Blgdata.PC_Kzi(10)
         Try
             Using sr As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 inpstr = sr.ReadLine
                 Blgdata.PC_Num = Val(inpstr)
+                If Blgdata.PC_Num > 11 Then ReDim Blgdata.PC_Kzi(Blgdata.PC_Num - 1)
                 For kzi = 0 To Blgdata.PC_Num - 1
                     inpstr = sr.ReadLine
                     ' Columns 1-11 hold the material name, which is trimmed. Columns 12-22 hold
