@@ -378,10 +378,12 @@ Module Include
             Dim i As Integer
             Dim mx As Double = 0, my As Double = 0, x As Double, ty As Double
             For i = 0 To Np - 1
-                ' mx changes only when a strictly higher Y is met. It therefore comes from the
-                ' tendons that raise the running maximum, not from every tendon in the top row.
+                ' mx restarts when a strictly higher Y is met and then takes the widest X among the
+                ' tendons in the top row.
                 If PCK(i).Y > my Then
                     my = PCK(i).Y
+                    mx = PCK(i).X
+                ElseIf PCK(i).Y = my Then
                     If PCK(i).X > mx Then mx = PCK(i).X
                 End If
             Next
@@ -1517,7 +1519,7 @@ Module Include
     '-----------------------------------------------------------------------
     Public Const PROCESS_QUERY_INFORMATION = &H400
     Declare Function OpenProcess Lib "kernel32" (ByVal dwDesiredAccess As Long, ByVal bInheritHandle As Long, ByVal dwProcessId As Long) As Long
-    Declare Function GetExitCodeProcess Lib "kernel32" (ByVal hProcess As Long, ByVal lpExitCode As Long) As Long
+    Declare Function GetExitCodeProcess Lib "kernel32" (ByVal hProcess As Long, ByRef lpExitCode As Long) As Long
 
     ''' <summary>user32 の GetDesktopWindow の代わり: 親にするデスクトップのウィンドウはないので 0。</summary>
     Public Function GetDesktopWindow() As Integer
