@@ -51,10 +51,10 @@ Module Include_Copy
         Copy_Kihon(mBlg.Kihon, sBlg.Kihon, mBlg, sBlg)
 
         'BK 2007年
-        Copy_BKS_2007(Blgdata, sBlg)
+        Copy_BKS_2007(mBlg, sBlg)
 
         'BK 2018年
-        Copy_BKS_2018(Blgdata, sBlg)
+        Copy_BKS_2018(mBlg, sBlg)
 
         '杭寸法
         Copy_KuiSun(mBlg, sBlg)
@@ -277,7 +277,7 @@ Module Include_Copy
         sJbk.PC.Ukehari.e = mJbk.PC.Ukehari.e.Clone
         sBlg.HoroNum = mBlg.HoroNum
 
-        ReDim Chk_Blg.Jobuko.PC.Horo(ChkHoroNumber)
+        ReDim sJbk.PC.Horo(ChkHoroNumber)
         For mi = 0 To ChkHoroNumber - 1
             sJbk.PC.Horo(mi).Init()
             sJbk.PC.Horo(mi).Name = mJbk.PC.Horo(mi).Name
