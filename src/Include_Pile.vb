@@ -255,12 +255,12 @@ Module Include_Pile
                 ReDim Hyoko(20)
                 ReDim C0(20), kz(20), CKjun(20)
                 ReDim SijiSW(20), khCal(20)
-                ReDim KH(20), N0(20), KH(20), E0(20)
+                ReDim KH(20), N0(20), Gnm(20), E0(20), fai(20), Dlt(20)
             Else
                 ReDim Preserve Hyoko(20)
                 ReDim Preserve C0(20), kz(20), CKjun(20)
                 ReDim Preserve SijiSW(20), khCal(20)
-                ReDim Preserve KH(20), N0(20), KH(20), E0(20)
+                ReDim Preserve KH(20), N0(20), Gnm(20), E0(20), fai(20), Dlt(20)
             End If
         End Sub
     End Structure
@@ -362,6 +362,7 @@ Module Include_Pile
         End Sub
         '***************************************************************************************
         Sub Copy_Pile_KuiData(ByVal mPil As Pile_Shgn_Data)
+            Kui.Kuisyu = mPil.Kui.Kuisyu.Clone()
             Kui.kui = mPil.Kui.kui.Clone()
             Kui.Atsusa = mPil.Kui.Atsusa.Clone()
             Kui.length = mPil.Kui.length
@@ -399,13 +400,15 @@ Module Include_Pile
                 .m_dEss = mPil.Hky.m_dEss
                 .TK_Num = mPil.Hky.TK_Num
                 .YkKb = mPil.Hky.YkKb
-
+                .W_C = mPil.Hky.W_C
                 .Std_h = mPil.Hky.Std_h
                 .Std_j = mPil.Hky.Std_j
                 .sw_TK = mPil.Hky.sw_TK
                 .Tekkn = mPil.Hky.Tekkn
                 .TKDan = mPil.Hky.TKDan.Clone()
                 .TKHon = mPil.Hky.TKHon.Clone()
+                .Tb_Up = mPil.Hky.Tb_Up.Clone()
+                .Tb_Dw = mPil.Hky.Tb_Dw.Clone()
                 .Slt_N = mPil.Hky.Slt_N.Clone()
                 .Slt_L = mPil.Hky.Slt_L.Clone()
                 .Slt_B = mPil.Hky.Slt_B.Clone()
