@@ -9,12 +9,12 @@ Module MSK_Java
 
     ''' <summary>
     ''' Writes the scene script, then opens the viewer page. Both file names are relative, so both
-    ''' resolve against the current working directory. The return value of Save_MSK_JS is not
-    ''' checked, so the page opens even if writing failed.
+    ''' resolve against the current working directory. The page is not opened when Save_MSK_JS
+    ''' reports that writing failed.
     ''' </summary>
     Public Sub Dsp_Web_MSK()
 
-        Save_MSK_JS("pir_si.js")
+        If Save_MSK_JS("pir_si.js") <> 0 Then Exit Sub
 
         Dim Web_File As String = "index.html"
 
@@ -72,7 +72,7 @@ Module MSK_Java
 
         Dim koi_L As Double
 
-        ' Any exception ends the write and is discarded; the function returns 0 either way, and a
+        ' Any exception ends the write, is shown to the user, and makes the function return -1; a
         ' partly written file can remain.
         Try
 
@@ -961,10 +961,11 @@ Module MSK_Java
             End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Return -1
         End Try
 
-        ' Always 0, whether or not the file was written.
+        ' 0 when the file was written completely.
         Return 0
 
     End Function
