@@ -20,7 +20,7 @@ Module Marume
             ' absorbs floating-point error.
             If Include.Blgdata.Cal.Keta = 1 Then
                 b = Value - Fix(Value)
-                If b > 0.4999 And b < 0.5001 Then
+                If b > 0.5 - (1 / (10 ^ (14 - Int(Log10(Value))))) And b < 0.5 + (1 / (10 ^ (14 - Int(Log10(Value))))) Then
                     If Fix(Value) Mod 2 = 0 Then
                         Value = Fix(Value)
                     Else
@@ -61,7 +61,7 @@ Module Marume
         a = 10 ^ kt
         Value = Value * a
         ' Fix truncates toward zero, so -1.239 at kt = 2 gives -1.23.
-        Value = Fix(Value)
+        Value = Fix(Value + (1 / (10 ^ (14 - Int(Log10(Value))))))
         Value = Value / a
         If minus = 1 Then
             Value = -Value
