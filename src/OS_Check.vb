@@ -1,5 +1,5 @@
 Module OS_Check
-    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential)>
+    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, CharSet:=System.Runtime.InteropServices.CharSet.Unicode)>
     Public Structure OSVERSIONINFOEX
         Public dwOSVersionInfoSize As Integer
         Public dwMajorVersion As Integer
