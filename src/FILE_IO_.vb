@@ -178,9 +178,9 @@ Partial Module FILE_IO
 
         Drag_FileName = StrFileName '[2020/06/19]
 
-        Set_Write_XML(PIR_FPath + FTitle + ".ifmd", RCJXML, Blgdata)
-
         FrmMain.Text = frmMainName + FTitle
+
+        Set_Write_XML(PIR_FPath + FTitle + ".ifmd", RCJXML, Blgdata)
     End Sub
     '//////////////////////////////////////////////////////////////////////
 

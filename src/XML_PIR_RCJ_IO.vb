@@ -35,7 +35,7 @@ Module XML_PIR_RCJ_IO
     End Sub
 
     ''' <summary>
-    ''' Exceptions end here and the caller gets no signal. Clearing SaveFileName only changes the
+    ''' Exceptions are passed on to the caller. Clearing SaveFileName only changes the
     ''' local copy because it is passed ByVal.
     ''' </summary>
     Public Sub Save_XML(ByVal RCJ As AS_Root, ByVal SaveFileName As String)
@@ -50,6 +50,7 @@ Module XML_PIR_RCJ_IO
         Catch ex As Exception
 
             SaveFileName = ""
+            Throw
 
         End Try
     End Sub
