@@ -33,6 +33,14 @@ Public Class frmBKDsp
         Include.frmBKDsp_Flg = 1
     End Sub
 
+    Private Sub frmBKDsp_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        Pic_bm = Nothing
+        Dim img As Image = Pic_gm.Image
+        Pic_gm.Image = Nothing
+        If img IsNot Nothing Then img.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Index 1, 4, 5 and 7 choose a highlight. Any other Index sets sw_Dsp to 0, so only the base
     ''' layout is drawn. Sel_HT changes only in the branches that assign it and keeps its previous
