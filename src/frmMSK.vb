@@ -156,7 +156,7 @@ Public Class frmMSK
                 ' redraws, and the draw below runs again with Index_Cmb.
                 If Cmb_gm0600.Items.Count > Sel_HH Then
                     Cmb_gm0600.SelectedIndex = Sel_HH
-                Else
+                ElseIf Cmb_gm0600.Items.Count > 0 Then
                     Cmb_gm0600.SelectedIndex = 0
                 End If
             End If
@@ -214,7 +214,7 @@ Public Class frmMSK
             If Mouse_sw > 0 Then
 
                 Call Draw_Dan.KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm.DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm.DrawRectangle(Pens.White, Math.Min(Mouse_xa, Mouse_xb), Math.Min(Mouse_ya, Mouse_yb), Math.Abs(Mouse_xb - Mouse_xa), Math.Abs(Mouse_yb - Mouse_ya))
 
             End If
 
@@ -246,7 +246,7 @@ Public Class frmMSK
             If Mouse_sw > 0 Then
 
                 Call Draw_Dan.KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm.DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm.DrawRectangle(Pens.White, Math.Min(Mouse_xa, Mouse_xb), Math.Min(Mouse_ya, Mouse_yb), Math.Abs(Mouse_xb - Mouse_xa), Math.Abs(Mouse_yb - Mouse_ya))
 
             End If
 
@@ -267,6 +267,7 @@ Public Class frmMSK
                 Mouse_xb = e.X
                 Mouse_yb = e.Y
 
+                Pic_gm.Refresh()
                 Pic_gm.Invalidate()
 
             End If
@@ -427,7 +428,7 @@ Public Class frmMSK
 
     ''' <summary>
     ''' This handles both buttons, so one switch runs it twice. On the second run Set_Cmb_Msk_Data
-    ''' finds the count matching and keeps the list.
+    ''' finds the list matching and keeps it.
     ''' </summary>
     Private Sub Opt_gm0600_CheckedChanged(sender As Object, e As EventArgs) Handles Opt_gm0600.CheckedChanged, Opt_gm0601.CheckedChanged
 
@@ -601,20 +602,20 @@ Public Class frmMSK
 
     ''' <summary>
     ''' The list is rebuilt only when its item count differs from the row count for the chosen
-    ''' direction. It returns 1 after a rebuild under Opt_gm0601 and 0 otherwise, so 0 does not tell
+    ''' direction or its labels belong to the other direction. It returns 1 after a rebuild under Opt_gm0601 and 0 otherwise, so 0 does not tell
     ''' whether a rebuild happened.
     ''' </summary>
     Public Function Set_Cmb_Msk_Data() As Integer
 
         If Opt_gm0601.Checked = True Then
 
-            If Cmb_gm0600.Items.Count = Kui_P(1) Then
+            If Cmb_gm0600.Items.Count = Kui_P(1) AndAlso (Kui_P(1) = 0 OrElse CStr(Cmb_gm0600.Items(0)).StartsWith("法線直角方向", StringComparison.Ordinal)) Then
                 Set_Cmb_Msk_Data = 0
                 Exit Function
             End If
 
         Else
-            If Cmb_gm0600.Items.Count = Kui_P(0) Then
+            If Cmb_gm0600.Items.Count = Kui_P(0) AndAlso (Kui_P(0) = 0 OrElse CStr(Cmb_gm0600.Items(0)).StartsWith("法線平行方向", StringComparison.Ordinal)) Then
                 Set_Cmb_Msk_Data = 0
                 Exit Function
             End If
