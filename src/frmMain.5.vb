@@ -205,7 +205,9 @@ Partial Public Class FrmMain
         Cmb_KB(0) = Cmb_gm0020.SelectedIndex
         Cmb_KB(1) = Cmb_gm0021.SelectedIndex
 
-        Get_BKS_Data_2007()
+        If Cmb_KB(0) >= 0 And Cmb_KB(1) >= 0 Then
+            Get_BKS_Data_2007()
+        End If
         Get_BKS_Data_2018()
 
         If Opt_gm0021.Checked = True Then       '基礎指針S55
