@@ -548,7 +548,12 @@ Public Class frmTKList
 
         SaveFileAs("PIR_WIN.CAL", 1)
         SaveFileAs("PIR_WIN_JS.CAL", 1)
-        Save_File_TK("TK_Data.csv", 1)
+        Try
+            Save_File_TK("TK_Data.csv", 1)
+        Catch ex As Exception
+            AS_MSG_BOX.AS_MSG(ex.Message, vbOKOnly, "エラー", Nothing)
+            Exit Sub
+        End Try
 
         Dim Pdlg As New ProgressDialog(
         "横桟橋設計計算3",
@@ -557,7 +562,12 @@ Public Class frmTKList
         Pdlg.ShowDialog(Me)
         Pdlg.Dispose()
         ' SW_ETK is set inside ProgressDialog_DoWork, so it is read only after the dialog closes.
+        Call Set_Grid_TKPs_Data(GridofTKPos00, SW_ETK)
+        Call Set_Grid_ETK_Data(GridofTKData00, SW_ETK)
         If SW_ETK <> 0 Then
+            Draw_ETK(Pic_gm(1))
+            Pic_gm(1).Refresh()
+            Pic_gm(1).Invalidate()
 
             Txt_gm003.Text = Format(eTK(0), "###0.000")
             Txt_gm004.Text = Format(eTK(1), "###0.000")
@@ -570,6 +580,13 @@ Public Class frmTKList
                 Tab_C000.TabPages.Add(Tab_gm01)
             End If
             Tab_C000.SelectedIndex = 1
+        Else
+            For i = 0 To Txt_gm.Length - 1
+                Txt_gm(i).Text = ""
+            Next
+            If sw = 1 Then
+                Tab_C000.TabPages.Remove(Tab_gm01)
+            End If
         End If
 
     End Sub
@@ -629,8 +646,13 @@ Public Class frmTKList
 
             If .ShowDialog = DialogResult.OK Then
                 Dim FileName = Me.OpenFileDialog1.FileName
-                Read_File_TK(FileName)
-                File_Opne_TK = 0
+                Try
+                    Read_File_TK(FileName)
+                    File_Opne_TK = 0
+                Catch ex As Exception
+                    AS_MSG_BOX.AS_MSG(ex.Message, vbOKOnly, "エラー", Nothing)
+                    File_Opne_TK = 1
+                End Try
             Else
                 File_Opne_TK = 1
             End If
@@ -667,7 +689,12 @@ Public Class frmTKList
         End With
 
         If SelFile <> "" Then
-            Save_File_TK(SelFile, 0)
+            Try
+                Save_File_TK(SelFile, 0)
+            Catch ex As Exception
+                AS_MSG_BOX.AS_MSG(ex.Message, vbOKOnly, "エラー", Nothing)
+                File_Save_TK = 1
+            End Try
         Else
             File_Save_TK = 1
         End If
@@ -678,8 +705,7 @@ Public Class frmTKList
         Dim buf As String
         Dim i As Integer
 
-        ' Write errors are caught and dropped, so the caller gets no sign of a missing or
-        ' incomplete file.
+        ' Write errors are passed on to the caller.
         Try
             Using wrt As New System.IO.StreamWriter(FileName, False, Encoding.GetEncoding("Shift-JIS"))
 
@@ -714,7 +740,7 @@ Public Class frmTKList
             End Using
 
         Catch ex As Exception
-
+            Throw
         End Try
 
 
@@ -751,6 +777,7 @@ Public Class frmTKList
             End Using
 
         Catch ex As Exception
+            Throw
         End Try
 
 
@@ -1110,8 +1137,8 @@ Public Class frmTKList
         ' ここに時間のかかる処理を記述する
         Call Save_MF_POS(Me)
         bw.ReportProgress(0, "影響線計算中")
-        ' Any exception, including a program that cannot be started, is dropped here and leaves
-        ' SW_ETK at its previous value.
+        ' Any exception, including a program that cannot be started, is dropped here and clears
+        ' SW_ETK.
         Try
             Call Save_CAL_DATA(csw(TK_nsw), TK_nsw)
             Call Save_EKN_DATA(TK_Index, TK_Joken)
@@ -1136,11 +1163,6 @@ Public Class frmTKList
                 SW_ETK = 1
                 ' New results may list fewer positions, so the selection returns to the first row.
                 TGyo = 0
-                Call Set_Grid_TKPs_Data(GridofTKPos00, SW_ETK)
-                Call Set_Grid_ETK_Data(GridofTKData00, SW_ETK)
-                Draw_ETK(Pic_gm(1))
-                Pic_gm(1).Refresh()
-                Pic_gm(1).Invalidate()
             Else
                 SW_ETK = 0
 
@@ -1148,7 +1170,7 @@ Public Class frmTKList
 
 
         Catch ex As Exception
-
+            SW_ETK = 0
 
         End Try
 
