@@ -1,6 +1,6 @@
 Imports System.Runtime.InteropServices
 Module osVer_Check
-    <StructLayout(LayoutKind.Sequential)>
+    <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Unicode)>
     Public Structure OSVERSIONINFOEX
         Public dwOSVersionInfoSize As UInteger
         Public dwMajorVersion As UInteger
