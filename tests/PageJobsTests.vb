@@ -236,4 +236,61 @@ Public Class PageJobsTests
         End With
     End Sub
 
+    ''' <summary>ドロップして、出たメッセージの題名とコンソールへの書き出しを返す。</summary>
+    Private Shared Function Dropped(f As FrmMain, target As Control, data As DataObject, ByRef out As String) As String
+        Dim shown As String = ""
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If fm IsNot f AndAlso fm.Modal Then shown &= fm.Text : fm.Close()
+                               Next
+                           End Sub
+        Dim console0 = Console.Out
+        Dim w As New StringWriter()
+        Console.SetOut(w)
+        t.Start()
+        Try
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
+                target, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        Finally
+            t.Stop()
+            Console.SetOut(console0)
+        End Try
+        out = w.ToString()
+        Return shown
+    End Function
+
+    ''' <summary>
+    ''' BOM のない Shift_JIS の XML ファイル（宣言に encoding="Shift_JIS"）も宣言どおりに読まれ、日本語が化けない。
+    ''' </summary>
+    <Fact>
+    Public Sub Page4_SoilXmlShiftJisFileDrop_ReadsDeclaredEncoding()
+        Dim f = Started()
+        Dims(f)
+        f.Tool_Bt04.PerformClick()
+        Dim d = Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos
+        d.Btn_gm0420.PerformClick()
+        Dim xml As String = Path.Combine(Path.GetTempPath(), "soil_" & Guid.NewGuid().ToString("N") & ".xml")
+        File.WriteAllText(xml,
+            "<?xml version=""1.0"" encoding=""Shift_JIS""?>" & vbLf &
+            "<ASSoilData xmlns=""http://example.com/ASSoilData"">" & vbLf &
+            "  <Project><ProjectName>試験桟橋</ProjectName></Project>" & vbLf &
+            "  <Datasets><Dataset><Samples>" & vbLf &
+            "    <Sample><SampleID>S1</SampleID><ElevationTop>-3</ElevationTop><SoilType>粘性土</SoilType><Nvalue>4</Nvalue></Sample>" & vbLf &
+            "  </Samples></Dataset></Datasets>" & vbLf &
+            "</ASSoilData>", System.Text.Encoding.GetEncoding("shift_jis"))
+        Dim out As String = ""
+        Dim shown As String
+        Try
+            shown = Dropped(f, d.GridofDoso, New DataObject(DataFormats.FileDrop, New String() {xml}), out)
+        Finally
+            File.Delete(xml)
+        End Try
+
+        Assert.Contains("成功", shown)
+        Assert.Contains("プロジェクト名: 試験桟橋", out)
+        Assert.Contains("土質: 粘性土", out)
+        Assert.Equal("-3.000", d.GridofDoso.Rows(0).Cells(0).Value)
+    End Sub
+
 End Class
