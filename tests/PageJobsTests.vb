@@ -293,4 +293,20 @@ Public Class PageJobsTests
         Assert.Equal("-3.000", d.GridofDoso.Rows(0).Cells(0).Value)
     End Sub
 
+    ''' <summary>
+    ''' 土質データでないテキストをドロップしても「成功」は出ず、エラーのメッセージが出る。
+    ''' </summary>
+    <Fact>
+    Public Sub Page4_DropNonSoilText_ShowsErrorNotSuccess()
+        Dim f = Started()
+        Dims(f)
+        f.Tool_Bt04.PerformClick()
+        Dim d = Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos
+        Dim out As String = ""
+        Dim shown As String = Dropped(f, d.GridofDoso, New DataObject(DataFormats.UnicodeText, "土質データではない文字列"), out)
+
+        Assert.DoesNotContain("成功", shown)
+        Assert.Contains("エラー", shown)
+    End Sub
+
 End Class
