@@ -79,4 +79,21 @@ Public Class GridTests
         Assert.Equal(Color.White, grid.Rows(0).Cells(0).Style.BackColor)
     End Sub
 
+    ''' <summary>
+    ''' 列 2 を隠したグリッドの列 1 に 3 項目の行を貼ると、a は列 1、b は列 3 に入り、はみ出た c は捨てられて b を上書きしない。
+    ''' </summary>
+    <Fact>
+    Public Sub Paste_HiddenColumnPushesPastLastColumn_KeepsPastedField()
+        Dim grid As New AEC_GRID
+        grid.ColumnCount = 4
+        grid.RowCount = 2
+        grid.Columns(2).Visible = False
+        grid.CurrentCell = grid.Item(1, 0)
+        Clipboard.SetText("a" & vbTab & "b" & vbTab & "c")
+        GetType(AEC_GRID).GetMethod("Paste_Clip", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, Nothing)
+
+        Assert.Equal("a", grid.Rows(0).Cells(1).Value)
+        Assert.Equal("b", grid.Rows(0).Cells(3).Value)
+    End Sub
+
 End Class
