@@ -95,4 +95,22 @@ Public Class DialogTests
         Assert.Equal(1500.0, Blgdata.Jobuko.PC.Horo(1).PC(0))
     End Sub
 
+    ''' <summary>
+    ''' ホロー桁の PC 鋼材配置から出す寸法：最上段の幅 PC(1) は、その段で後に来る外側の鋼材も含めて 2×最大 X。
+    ''' </summary>
+    <Fact>
+    Public Sub HoroPCK_TopRowWidthTakesTheWidestTendon()
+        Dim hr As New HoroData
+        hr.Init()
+        hr.PC(0) = 1000
+        hr.Np = 3
+        hr.Set_PCK(2)
+        hr.PCK(0).X = 100 : hr.PCK(0).Y = 500
+        hr.PCK(1).X = 300 : hr.PCK(1).Y = 500
+        hr.PCK(2).X = 200 : hr.PCK(2).Y = 100
+        hr.Set_Horo_PCK_Sunpo_Data()
+        Assert.Equal(600.0, hr.PC(1))
+        Assert.Equal(200.0, hr.PC(2))
+    End Sub
+
 End Class
