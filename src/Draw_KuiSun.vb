@@ -635,7 +635,7 @@ Module Draw_KuiSun
 
         y = 45 * scl : yupd = (355 * scl - y) / (kisyo - kiten)
 
-        x = 2 : y = (kisyo - Blgdata.Kihon.Jobu_Dw) * yupd + y : x2 = 2 * Ckx - 2 : y2 = y
+        x = 2 : y = (kisyo - (Blgdata.Kihon.Jobu_Dw + Hekka)) * yupd + y : x2 = 2 * Ckx - 2 : y2 = y
         Pic_bm.DrawLine(Pens.White, x, y, x2, y2)
         Pic_bm.DrawString(ValToStr(Blgdata.Kihon.Jobu_Dw + Hekka, "##0.000 m", 11), ogFnt1, Brushes.White, 175 * scl, y2 + 3)
         Pic_bm.DrawString("上部工", ogFnt1, Brushes.White, 3, y2 - 30 * scl)
