@@ -185,6 +185,31 @@ Public Class FileJobsTests
         AssertPier("桟橋S")
     End Sub
 
+    ''' <summary>
+    ''' 保存確認 (SaveCheck) で「はい」→ 無題なので名前を付けて保存のダイアログ → キャンセル: 取消し (2) を返し、
+    ''' 開く・新規・計算実行へ進まない（入力は残る）。
+    ''' </summary>
+    <Fact>
+    Public Sub SaveCheck_YesThenCancelledDialogCancels()
+        EnterPier("桟橋Y")
+        FILE_IO.FState.Dirty = -1
+        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Yes            '「保存しますか？」に はい
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                   t.Stop()
+                                   fm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+
+        Assert.Equal(2, CInt(FILE_IO.SaveCheck()))
+
+        Assert.Equal(pir_newName, frm.Text)
+        Assert.Equal("桟橋Y", Blgdata.G_Name)
+        FILE_IO.FState.Dirty = 0
+    End Sub
+
     ''' <summary>終了時の FormClosing: 評価版では変更があっても保存を尋ねず閉じ、エラー表示の設定を書く。</summary>
     <Fact>
     Public Sub Exit_ClosingAsksNoSaveInEvaluationAndSavesErrorDisplayFlag()
