@@ -142,6 +142,31 @@ Public Class FileJobsTests
         Assert.Equal("桟橋A", Blgdata.G_Name)
     End Sub
 
+    ''' <summary>
+    ''' 誤り: 新しい版で作られた .prz を開くと、メッセージを出して読まない。データは消えているので題名は無題に戻り、
+    ''' 上書き保存が前に開いていたファイルの名前で消えたデータを書かない。
+    ''' </summary>
+    <Fact>
+    Public Sub Open_NewerVersionPrzLeavesUntitled()
+        Dim prz As String = Path.Combine(dir, "pierA.prz"), newer As String = Path.Combine(dir, "newer.prz")
+        EnterPier("桟橋A")
+        FILE_IO.File_SaveData(prz, 1, 0)
+        Dim ver As Single = SYS_VER_NUM
+        SYS_VER_NUM = ver + 1000
+        Try
+            FILE_IO.File_SaveData(newer, 1, 0)
+        Finally
+            SYS_VER_NUM = ver
+        End Try
+        Assert.Equal(0, CInt(FILE_IO.File_Open(1, prz)))
+        frm.Set_FileOpen_Form()
+        Assert.Equal(frmMainName & "pierA", frm.Text)
+
+        Assert.Equal(-1, CInt(FILE_IO.File_Open(1, newer)))
+
+        Assert.Equal(pir_newName, frm.Text)
+    End Sub
+
     ''' <summary>上書き保存 (File_Save): 開いた .prz の業務名称を変えて保存し、開き直す。</summary>
     <Fact>
     Public Sub Save_OverwritesOpenedFile()
