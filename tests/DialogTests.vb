@@ -113,4 +113,26 @@ Public Class DialogTests
         Assert.Equal(200.0, hr.PC(2))
     End Sub
 
+    ''' <summary>
+    ''' PC 鋼材のカタログ (Read_PCKozai_Data) が 12 種類の鋼材を持つとき: 12 種類目まで読まれ、その径の断面積がホロー桁の PC 鋼材に付く。
+    ''' </summary>
+    <Fact>
+    Public Sub PcCatalog_TwelfthMaterialGivesItsArea()
+        Dim pcz As String = Path.Combine(Path.GetTempPath(), "pck_" & Guid.NewGuid().ToString("N") & ".pcz")
+        Dim lines As New List(Of String) From {"12"}
+        For m As Integer = 1 To 12
+            lines.Add(("SWPR" & m).PadRight(11) & "1".PadLeft(11))
+            lines.Add(Format(m + 0.5, "0.0").PadLeft(11) & Format(m * 10, "0.00").PadLeft(11))
+        Next
+        File.WriteAllLines(pcz, lines, Text.Encoding.GetEncoding("Shift-JIS"))
+        Try
+            Assert.Equal(0, CInt(Read_PCKozai_Data(pcz)))
+            Assert.Equal(12, Blgdata.PC_Num)
+            Assert.Equal(120.0, Set_Horo_PCK_Aps_Data(12.5))
+        Finally
+            Read_PCKozai_Data(Path.Combine(BinDir, "PCK_z_jpn.pcz"))
+            File.Delete(pcz)
+        End Try
+    End Sub
+
 End Class
