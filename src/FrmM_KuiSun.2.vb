@@ -43,12 +43,12 @@ Partial Public Class FrmM_KuiSun
                     Pile(KHN).KRow(KuN).Fsk(Index).LvHe(i) = Val(Grid.Rows(i).Cells(1).Value)
                 End If
                 Pile(KHN).KRow(KuN).Fsk(Index).DVal(i) = Val(Grid.Rows(i).Cells(2).Value)
-                ' Only the exact text 防食なし gives 0. Any other text, including an empty cell,
-                ' counts as protected (1).
-                If Grid.Rows(i).Cells(3).Value = "防食なし" Then
-                    Pile(KHN).KRow(KuN).Fsk(Index).Bosk(i) = 0
-                Else
+                ' Only the exact text 電気防食 gives 1. Any other text, including an empty cell,
+                ' counts as no protection (0).
+                If Grid.Rows(i).Cells(3).Value = "電気防食" Then
                     Pile(KHN).KRow(KuN).Fsk(Index).Bosk(i) = 1
+                Else
+                    Pile(KHN).KRow(KuN).Fsk(Index).Bosk(i) = 0
                 End If
             Next
         End If
