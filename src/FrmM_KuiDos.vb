@@ -584,8 +584,8 @@ Partial Public Class FrmM_KuiDos
         If Kui_P(1) >= kuiNum(No) Or kuiNum(No) >= 1 Then
             Moji = Mid(Moji, 9, 4)
             Moji = Trim(Moji)
-            ' Same parsing as the column combo. The string is converted to Integer on assignment.
-            kuiNum(No) = Moji
+            ' Same parsing as the column combo.
+            kuiNum(No) = Val(Moji)
         Else
             kuiNum(No) = 1
         End If
