@@ -67,6 +67,37 @@ Public Class InputPageTests
         Assert.Equal(0.1, KST.PST(1).Stt(1).Fsk.DVal(0), 3)
     End Sub
 
+    ''' <summary>
+    ''' 補剛部 2 の腐食を表示したまま補剛部を貼り付けても、補剛部 1 の腐食は補剛部 2 の行で上書きされない。
+    ''' </summary>
+    <Fact>
+    Public Sub Page3_StrutPaste_KeepsFirstStrutCorrosion()
+        Init_Include_Data()
+        Dim f As New FrmM_KuiPST()
+        f.Set_Control_PST()
+        ReDim KST.PST(1)
+        KST.PST(1).Num = 2
+        ReDim KST.PST(1).Stt(2)
+        For i As Integer = 1 To 2
+            KST.PST(1).Stt(i).Init(0)
+            With KST.PST(1).Stt(i).Fsk
+                .Np = 1 : .LvHe(0) = i : .DVal(0) = 0.1 * i : .Bosk(0) = 0
+            End With
+        Next
+        f.SetTabData_PST()
+
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        STNF = 2
+        GetType(FrmM_KuiPST).GetMethod("Set_Grid_Fsk_PST_Data", flags).Invoke(f, {f.GridofFsk30, KST.PST(1).Stt(2).Fsk, 2})
+        STC.Copy(KST.PST(1).Stt(2))
+        GetType(FrmM_KuiPST).GetMethod("Menu_PST_Pst_Click", flags).Invoke(f, {f, EventArgs.Empty})
+        f.GetTabData_PST()
+
+        Assert.Equal(3, KST.PST(1).Num)
+        Assert.Equal(0.1, KST.PST(1).Stt(1).Fsk.DVal(0), 3)
+        Assert.Equal(1.0, KST.PST(1).Stt(1).Fsk.LvHe(0), 3)
+    End Sub
+
     <Fact>
     Public Sub Page5_PileLoadGrid_RoundTrip()
         Init_Include_Data()
