@@ -212,7 +212,7 @@ Partial Public Class FrmMain
         ChDrive(PIR_PATH)
         ChDir(PIR_PATH)
         Dim FileName As String = "商品概説.pdf"
-        If ShellExecute(GetDesktopWindow(), "open", FileName, vbNullString, vbNullString, 5) <= 31 Then
+        If ShellExecute(GetDesktopWindow(), "open", FileName, vbNullString, vbNullString, 5) <= 32 Then
             AS_MSG_BOX.AS_MSG("pdfファイルに関連づけられたアプリケーションが見つかりません", MsgBoxStyle.Exclamation, "メッセージ", Nothing)
         End If
     End Sub
