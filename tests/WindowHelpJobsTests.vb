@@ -79,6 +79,9 @@ Public Class WindowHelpJobsTests
     Public Sub Settlement_LowersStoredLevels()
         Dim f = NewPier()
         Dim dlg = Global.Wellerex.My.MyProject.Forms.frmChinka
+        With Pile(1).KRow(1).Hky                                ' 杭頭補強のある杭: アンカーボルトの上端 2.0・下端 0.0
+            .sw_Hokyo = 1 : .Hyoko(0) = 2 : .Hyoko(1) = 0
+        End With
         For Each amount In {"abc", "0.5"}
             WhenShown(dlg, Sub()
                                dlg.Txt_gm.Text = amount
@@ -91,6 +94,8 @@ Public Class WindowHelpJobsTests
         Assert.Equal(1.5, Blgdata.Kihon.Jobu_Dw, 6)
         Assert.Equal(-5.5, Blgdata.Kihon.F_Suishin, 6)
         Assert.Equal("2.500", f.Txt_gm00(3).Text)
+        Assert.Equal(1.5, Pile(1).KRow(1).Hky.Hyoko(0), 6)      ' 補強アンカーボルトも一度だけ下がる
+        Assert.Equal(-0.5, Pile(1).KRow(1).Hky.Hyoko(1), 6)
     End Sub
 
     ''' <summary>杭配置図と検討模式図の窓: ツールボタンで開閉し、メニューで選んだ辺に付く。</summary>
