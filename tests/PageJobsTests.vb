@@ -47,6 +47,37 @@ Public Class PageJobsTests
     End Sub
 
     ''' <summary>
+    ''' 法線直角方向の杭配置（2 つ目の杭グリッド）：次の杭と同じ位置になる間隔は断られて位置は動かず、
+    ''' 1 列目の 0 と最後の列を幅ちょうどに置く間隔は 1 つ目のグリッドと同じく受け付けられる。
+    ''' </summary>
+    <Fact>
+    Public Sub Page0_SecondPileGrid_RejectsSpacingOntoNextPile()
+        Dim f = Started()
+        Typed(f.Txt_gm00(1), "30")
+        Typed(f.Txt_gm00(2), "20")
+        Typed(f.Txt_Pil(0), "3")
+        Typed(f.Txt_Pil(1), "3")
+        Dim g = f.GridofPile(1)
+        Dim leave = Sub(row As Integer, spacing As Double)
+                        Y_RealP = row
+                        g.Rows(row - 1).Cells(0).Value = Format(spacing, "#0.000")
+                        GetType(FrmMain).GetMethod("GridofPile0_CellLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {g, New DataGridViewCellEventArgs(0, row - 1)})
+                    End Sub
+        Dim p2 As Double = Y_Pos(2), p3 As Double = Y_Pos(3)
+        g.Err_Flg = False
+        leave(2, p3 - Y_Pos(1))                         ' 2 列目を 3 列目の位置へ
+        Assert.True(g.Err_Flg)
+        Assert.Equal(p2, Y_Pos(2), 6)
+        g.Err_Flg = False
+        leave(1, 0)
+        Assert.False(g.Err_Flg)
+        Assert.Equal(0.0, Y_Pos(1), 6)
+        leave(3, 20 - Y_Pos(2))
+        Assert.False(g.Err_Flg)
+        Assert.Equal(20.0, Y_Pos(3), 6)
+    End Sub
+
+    ''' <summary>
     ''' PC 桟橋：受梁は杭の列ごと（3 本）、ホロー桁は列の間（2 径間、桁長 = 列の間隔）。
     ''' RC 桟橋：検討する方向の形状ページ。
     ''' </summary>
