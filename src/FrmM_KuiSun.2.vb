@@ -43,12 +43,12 @@ Partial Public Class FrmM_KuiSun
                     Pile(KHN).KRow(KuN).Fsk(Index).LvHe(i) = Val(Grid.Rows(i).Cells(1).Value)
                 End If
                 Pile(KHN).KRow(KuN).Fsk(Index).DVal(i) = Val(Grid.Rows(i).Cells(2).Value)
-                ' Only the exact text 防食なし gives 0. Any other text, including an empty cell,
-                ' counts as protected (1).
-                If Grid.Rows(i).Cells(3).Value = "防食なし" Then
-                    Pile(KHN).KRow(KuN).Fsk(Index).Bosk(i) = 0
-                Else
+                ' Only the exact text 電気防食 gives 1. Any other text, including an empty cell,
+                ' counts as no protection (0).
+                If Grid.Rows(i).Cells(3).Value = "電気防食" Then
                     Pile(KHN).KRow(KuN).Fsk(Index).Bosk(i) = 1
+                Else
+                    Pile(KHN).KRow(KuN).Fsk(Index).Bosk(i) = 0
                 End If
             Next
         End If
@@ -342,7 +342,7 @@ Partial Public Class FrmM_KuiSun
 
         '杭情報 & 杭リスト
         If Blgdata.Kihon.KuiCount(0) = Chk_Blg.Kihon.KuiCount(0) And _
-           Blgdata.Kihon.KuiCount(1) = Blgdata.Kihon.KuiCount(1) Then
+           Blgdata.Kihon.KuiCount(1) = Chk_Blg.Kihon.KuiCount(1) Then
             ' Pile and row indices start at 1 here, while the Fsk, step and layer arrays start at
             ' 0.
             For k = 1 To Blgdata.Kihon.KuiCount(0)
@@ -414,6 +414,8 @@ Partial Public Class FrmM_KuiSun
                     End If
                 Next ii
             Next k
+        Else
+            ChkTabData_Kui = -1
         End If
 
         '基礎仕様コピー
@@ -446,7 +448,7 @@ Partial Public Class FrmM_KuiSun
 
         '杭情報 & 杭リスト
         If Blgdata.Kihon.KuiCount(0) = Chk_Blg.Kihon.KuiCount(0) And _
-           Blgdata.Kihon.KuiCount(1) = Blgdata.Kihon.KuiCount(1) Then
+           Blgdata.Kihon.KuiCount(1) = Chk_Blg.Kihon.KuiCount(1) Then
             For k = 1 To Blgdata.Kihon.KuiCount(0)
                 For ii = 1 To Blgdata.Kihon.KuiCount(1)
 
@@ -501,6 +503,8 @@ Partial Public Class FrmM_KuiSun
 
                 Next ii
             Next k
+        Else
+            ChkTabData_Hky = -1
         End If
 
         '基礎仕様コピー

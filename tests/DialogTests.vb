@@ -95,4 +95,44 @@ Public Class DialogTests
         Assert.Equal(1500.0, Blgdata.Jobuko.PC.Horo(1).PC(0))
     End Sub
 
+    ''' <summary>
+    ''' ホロー桁の PC 鋼材配置から出す寸法：最上段の幅 PC(1) は、その段で後に来る外側の鋼材も含めて 2×最大 X。
+    ''' </summary>
+    <Fact>
+    Public Sub HoroPCK_TopRowWidthTakesTheWidestTendon()
+        Dim hr As New HoroData
+        hr.Init()
+        hr.PC(0) = 1000
+        hr.Np = 3
+        hr.Set_PCK(2)
+        hr.PCK(0).X = 100 : hr.PCK(0).Y = 500
+        hr.PCK(1).X = 300 : hr.PCK(1).Y = 500
+        hr.PCK(2).X = 200 : hr.PCK(2).Y = 100
+        hr.Set_Horo_PCK_Sunpo_Data()
+        Assert.Equal(600.0, hr.PC(1))
+        Assert.Equal(200.0, hr.PC(2))
+    End Sub
+
+    ''' <summary>
+    ''' PC 鋼材のカタログ (Read_PCKozai_Data) が 12 種類の鋼材を持つとき: 12 種類目まで読まれ、その径の断面積がホロー桁の PC 鋼材に付く。
+    ''' </summary>
+    <Fact>
+    Public Sub PcCatalog_TwelfthMaterialGivesItsArea()
+        Dim pcz As String = Path.Combine(Path.GetTempPath(), "pck_" & Guid.NewGuid().ToString("N") & ".pcz")
+        Dim lines As New List(Of String) From {"12"}
+        For m As Integer = 1 To 12
+            lines.Add(("SWPR" & m).PadRight(11) & "1".PadLeft(11))
+            lines.Add(Format(m + 0.5, "0.0").PadLeft(11) & Format(m * 10, "0.00").PadLeft(11))
+        Next
+        File.WriteAllLines(pcz, lines, Text.Encoding.GetEncoding("Shift-JIS"))
+        Try
+            Assert.Equal(0, CInt(Read_PCKozai_Data(pcz)))
+            Assert.Equal(12, Blgdata.PC_Num)
+            Assert.Equal(120.0, Set_Horo_PCK_Aps_Data(12.5))
+        Finally
+            Read_PCKozai_Data(Path.Combine(BinDir, "PCK_z_jpn.pcz"))
+            File.Delete(pcz)
+        End Try
+    End Sub
+
 End Class

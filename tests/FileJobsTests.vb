@@ -142,6 +142,31 @@ Public Class FileJobsTests
         Assert.Equal("桟橋A", Blgdata.G_Name)
     End Sub
 
+    ''' <summary>
+    ''' 誤り: 新しい版で作られた .prz を開くと、メッセージを出して読まない。データは消えているので題名は無題に戻り、
+    ''' 上書き保存が前に開いていたファイルの名前で消えたデータを書かない。
+    ''' </summary>
+    <Fact>
+    Public Sub Open_NewerVersionPrzLeavesUntitled()
+        Dim prz As String = Path.Combine(dir, "pierA.prz"), newer As String = Path.Combine(dir, "newer.prz")
+        EnterPier("桟橋A")
+        FILE_IO.File_SaveData(prz, 1, 0)
+        Dim ver As Single = SYS_VER_NUM
+        SYS_VER_NUM = ver + 1000
+        Try
+            FILE_IO.File_SaveData(newer, 1, 0)
+        Finally
+            SYS_VER_NUM = ver
+        End Try
+        Assert.Equal(0, CInt(FILE_IO.File_Open(1, prz)))
+        frm.Set_FileOpen_Form()
+        Assert.Equal(frmMainName & "pierA", frm.Text)
+
+        Assert.Equal(-1, CInt(FILE_IO.File_Open(1, newer)))
+
+        Assert.Equal(pir_newName, frm.Text)
+    End Sub
+
     ''' <summary>上書き保存 (File_Save): 開いた .prz の業務名称を変えて保存し、開き直す。</summary>
     <Fact>
     Public Sub Save_OverwritesOpenedFile()
@@ -183,6 +208,31 @@ Public Class FileJobsTests
         Assert.Equal(0, CInt(FILE_IO.File_Open(1, prz)))
         frm.Set_FileOpen_Form()
         AssertPier("桟橋S")
+    End Sub
+
+    ''' <summary>
+    ''' 保存確認 (SaveCheck) で「はい」→ 無題なので名前を付けて保存のダイアログ → キャンセル: 取消し (2) を返し、
+    ''' 開く・新規・計算実行へ進まない（入力は残る）。
+    ''' </summary>
+    <Fact>
+    Public Sub SaveCheck_YesThenCancelledDialogCancels()
+        EnterPier("桟橋Y")
+        FILE_IO.FState.Dirty = -1
+        AS_MSGBOX.AS_MsgBox.AutoAnswer = MsgBoxResult.Yes            '「保存しますか？」に はい
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                   t.Stop()
+                                   fm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+
+        Assert.Equal(2, CInt(FILE_IO.SaveCheck()))
+
+        Assert.Equal(pir_newName, frm.Text)
+        Assert.Equal("桟橋Y", Blgdata.G_Name)
+        FILE_IO.FState.Dirty = 0
     End Sub
 
     ''' <summary>終了時の FormClosing: 評価版では変更があっても保存を尋ねず閉じ、エラー表示の設定を書く。</summary>

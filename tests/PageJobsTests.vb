@@ -47,6 +47,37 @@ Public Class PageJobsTests
     End Sub
 
     ''' <summary>
+    ''' 法線直角方向の杭配置（2 つ目の杭グリッド）：次の杭と同じ位置になる間隔は断られて位置は動かず、
+    ''' 1 列目の 0 と最後の列を幅ちょうどに置く間隔は 1 つ目のグリッドと同じく受け付けられる。
+    ''' </summary>
+    <Fact>
+    Public Sub Page0_SecondPileGrid_RejectsSpacingOntoNextPile()
+        Dim f = Started()
+        Typed(f.Txt_gm00(1), "30")
+        Typed(f.Txt_gm00(2), "20")
+        Typed(f.Txt_Pil(0), "3")
+        Typed(f.Txt_Pil(1), "3")
+        Dim g = f.GridofPile(1)
+        Dim leave = Sub(row As Integer, spacing As Double)
+                        Y_RealP = row
+                        g.Rows(row - 1).Cells(0).Value = Format(spacing, "#0.000")
+                        GetType(FrmMain).GetMethod("GridofPile0_CellLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {g, New DataGridViewCellEventArgs(0, row - 1)})
+                    End Sub
+        Dim p2 As Double = Y_Pos(2), p3 As Double = Y_Pos(3)
+        g.Err_Flg = False
+        leave(2, p3 - Y_Pos(1))                         ' 2 列目を 3 列目の位置へ
+        Assert.True(g.Err_Flg)
+        Assert.Equal(p2, Y_Pos(2), 6)
+        g.Err_Flg = False
+        leave(1, 0)
+        Assert.False(g.Err_Flg)
+        Assert.Equal(0.0, Y_Pos(1), 6)
+        leave(3, 20 - Y_Pos(2))
+        Assert.False(g.Err_Flg)
+        Assert.Equal(20.0, Y_Pos(3), 6)
+    End Sub
+
+    ''' <summary>
     ''' PC 桟橋：受梁は杭の列ごと（3 本）、ホロー桁は列の間（2 径間、桁長 = 列の間隔）。
     ''' RC 桟橋：検討する方向の形状ページ。
     ''' </summary>
@@ -234,6 +265,79 @@ Public Class PageJobsTests
             Assert.Equal({-2.5, 30.0, 1.0, 4.0, 5000.0}, {.Hyoko(1), .C0(1), .khCal(1), .N0(1), .KH(1)})
             Assert.Equal({-8.0, 5.0, 25.0, 14000.0}, {.Hyoko(2), .khCal(2), .N0(2), .E0(2)})
         End With
+    End Sub
+
+    ''' <summary>ドロップして、出たメッセージの題名とコンソールへの書き出しを返す。</summary>
+    Private Shared Function Dropped(f As FrmMain, target As Control, data As DataObject, ByRef out As String) As String
+        Dim shown As String = ""
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If fm IsNot f AndAlso fm.Modal Then shown &= fm.Text : fm.Close()
+                               Next
+                           End Sub
+        Dim console0 = Console.Out
+        Dim w As New StringWriter()
+        Console.SetOut(w)
+        t.Start()
+        Try
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
+                target, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        Finally
+            t.Stop()
+            Console.SetOut(console0)
+        End Try
+        out = w.ToString()
+        Return shown
+    End Function
+
+    ''' <summary>
+    ''' BOM のない Shift_JIS の XML ファイル（宣言に encoding="Shift_JIS"）も宣言どおりに読まれ、日本語が化けない。
+    ''' </summary>
+    <Fact>
+    Public Sub Page4_SoilXmlShiftJisFileDrop_ReadsDeclaredEncoding()
+        Dim f = Started()
+        Dims(f)
+        f.Tool_Bt04.PerformClick()
+        Dim d = Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos
+        d.Btn_gm0420.PerformClick()
+        Dim xml As String = Path.Combine(Path.GetTempPath(), "soil_" & Guid.NewGuid().ToString("N") & ".xml")
+        File.WriteAllText(xml,
+            "<?xml version=""1.0"" encoding=""Shift_JIS""?>" & vbLf &
+            "<ASSoilData xmlns=""http://example.com/ASSoilData"">" & vbLf &
+            "  <Project><ProjectName>試験桟橋</ProjectName></Project>" & vbLf &
+            "  <Datasets><Dataset><Samples>" & vbLf &
+            "    <Sample><SampleID>S1</SampleID><ElevationTop>-3</ElevationTop><SoilType>粘性土</SoilType><Nvalue>4</Nvalue></Sample>" & vbLf &
+            "  </Samples></Dataset></Datasets>" & vbLf &
+            "</ASSoilData>", System.Text.Encoding.GetEncoding("shift_jis"))
+        Dim out As String = ""
+        Dim shown As String
+        Try
+            shown = Dropped(f, d.GridofDoso, New DataObject(DataFormats.FileDrop, New String() {xml}), out)
+        Finally
+            File.Delete(xml)
+        End Try
+
+        Assert.Contains("成功", shown)
+        Assert.Contains("プロジェクト名: 試験桟橋", out)
+        Assert.Contains("土質: 粘性土", out)
+        Assert.Equal("-3.000", d.GridofDoso.Rows(0).Cells(0).Value)
+    End Sub
+
+    ''' <summary>
+    ''' 土質データでないテキストをドロップしても「成功」は出ず、エラーのメッセージが出る。
+    ''' </summary>
+    <Fact>
+    Public Sub Page4_DropNonSoilText_ShowsErrorNotSuccess()
+        Dim f = Started()
+        Dims(f)
+        f.Tool_Bt04.PerformClick()
+        Dim d = Global.Wellerex.My.MyProject.Forms.FrmM_KuiDos
+        Dim out As String = ""
+        Dim shown As String = Dropped(f, d.GridofDoso, New DataObject(DataFormats.UnicodeText, "土質データではない文字列"), out)
+
+        Assert.DoesNotContain("成功", shown)
+        Assert.Contains("エラー", shown)
     End Sub
 
 End Class
