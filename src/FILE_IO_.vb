@@ -75,7 +75,7 @@ Partial Module FILE_IO
     Public Function File_Save() As Integer
         Dim sw As Integer, FileName As String
         If FrmMain.Text = pir_newName Then
-            If CBool(File_SaveAs()) Then Return -1
+            If File_SaveAs() Then Return -1
         Else
             ' The window title is frmMainName followed by the file title without extension, so
             ' removing the prefix leaves the bare title. File_SaveData then adds PIR_FPath and
