@@ -118,9 +118,9 @@ Partial Module FILE_IO
                     sw = 1
                     Exit Do
                 Else
-                    ' 7 is vbNo. The ".prz" is cut off and the loop shows the dialog again with
+                    ' On No, the ".prz" is cut off and the loop shows the dialog again with
                     ' that name. Cancel stops without saving.
-                    If sw = 7 Then
+                    If sw = vbNo Then
                         FileName = Left(FrmMain.SaveFileDialog1.FileName, Len(FrmMain.SaveFileDialog1.FileName) - 4)
                         sw = 0
                     Else
