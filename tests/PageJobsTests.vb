@@ -233,30 +233,17 @@ Public Class PageJobsTests
             "  </Samples></Dataset></Datasets>" & vbLf &
             "</ASSoilData>", New System.Text.UTF8Encoding(False))
 
-        Dim shown As String = ""
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each fm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If fm IsNot f AndAlso fm.Modal Then shown &= fm.Text : fm.Close()
-                               Next
-                           End Sub
-        Dim console0 = Console.Out
-        Dim out As New StringWriter()
-        Console.SetOut(out)
-        t.Start()
+        Dim out As String = ""
+        Dim shown As String
         Try
-            Dim data As New DataObject(DataFormats.FileDrop, New String() {xml})
-            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
-                d.GridofDoso, {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+            shown = Dropped(f, d.GridofDoso, New DataObject(DataFormats.FileDrop, New String() {xml}), out)
         Finally
-            t.Stop()
-            Console.SetOut(console0)
             File.Delete(xml)
         End Try
 
         Assert.Contains("成功", shown)
-        Assert.Contains("プロジェクト名: 試験桟橋", out.ToString())
-        Assert.Contains("サンプルID: S2, 層上限: -8m, 土質: 砂質土", out.ToString())
+        Assert.Contains("プロジェクト名: 試験桟橋", out)
+        Assert.Contains("サンプルID: S2, 層上限: -8m, 土質: 砂質土", out)
         Assert.Equal("-8.000", d.GridofDoso.Rows(1).Cells(0).Value)
         Assert.Equal("25.0", d.GridofDoso.Rows(1).Cells(6).Value)
         Assert.Equal("", d.GridofDoso.Rows(2).Cells(0).Value)
