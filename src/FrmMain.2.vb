@@ -22,7 +22,8 @@ Partial Public Class FrmMain
         MinimumSize = sz
 
         ' The window is centred on the full bounds of its screen, not the working area. For
-        ' example, a 1920 x 1080 screen at the origin gives Left = 960 - 480 = 480 and Top = 540 - 360 = 180.
+        ' example, a 1920 x 1080 screen at the origin gives Left = 960 - 480 = 480 and
+        ' Top = 540 - 360 = 180.
         Left = CInt(System.Windows.Forms.Screen.GetBounds(Me).Left + System.Windows.Forms.Screen.GetBounds(Me).Width / 2 - sz.Width / 2)
         Top = CInt(System.Windows.Forms.Screen.GetBounds(Me).Top + System.Windows.Forms.Screen.GetBounds(Me).Height / 2 - sz.Height / 2)
 

@@ -602,8 +602,8 @@ Public Class frmMSK
 
     ''' <summary>
     ''' The list is rebuilt only when its item count differs from the row count for the chosen
-    ''' direction or its labels belong to the other direction. It returns 1 after a rebuild under Opt_gm0601 and 0 otherwise, so 0 does not tell
-    ''' whether a rebuild happened.
+    ''' direction or its labels belong to the other direction. It returns 1 after a rebuild under
+    ''' Opt_gm0601 and 0 otherwise, so 0 does not tell whether a rebuild happened.
     ''' </summary>
     Public Function Set_Cmb_Msk_Data() As Integer
 
