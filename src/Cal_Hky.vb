@@ -1049,7 +1049,12 @@ Module Cal_Hky
             r0 = Pil(i).Rp
             ri = Pil(i).Rt
 
-            e = System.Math.Abs(Pil(i).Hky(j).md_sg / Pil(i).Hky(j).vd_sg)
+            ' e = |M/N|, or 0 with no axial force.
+            If Pil(i).Hky(j).vd_sg = 0.0 Then
+                e = 0.0
+            Else
+                e = System.Math.Abs(Pil(i).Hky(j).md_sg / Pil(i).Hky(j).vd_sg)
+            End If
 
             Dim Sum1 As Double
             Dim Sum2 As Double
@@ -1062,12 +1067,13 @@ Module Cal_Hky
             ' Ess divides the base modulus of 2e8.
             Es = 200000000.0 / Pil(i).Ess
             ' Outer bisection on curvature Eo over (0, 1e5), with a tolerance of 1e-4 relative to
-            ' Eo. It stops when the section force Nu matches |vd_sg|.
+            ' Eo. It stops when the section force Nu matches |vd_sg|, or with no axial force when
+            ' the moment about the centre matches |md_sg|.
             Do Until (Math.Abs((x0_min - Xb_max) / Eo)) < 0.0001
                 xeg = 0.0
                 xk2 = Pil(i).Rc * 2.0
                 ' Inner bisection on the neutral-axis depth xc in (0, 2·Rc) for moment balance
-                ' about the load line at the current Eo.
+                ' about the load line at the current Eo, or force balance with no axial force.
                 Do Until Math.Abs(xeg - xk2) < 0.0000001
                     xc = (xeg + xk2) / 2.0
                     Call CoNc(Nc, r, r0, e, xc, 0.85, Eo, 0.002, ecu, fc_d, Sum3, Sum2)
@@ -1076,6 +1082,7 @@ Module Cal_Hky
                     Sum4 = Es * Ast * Eo * (0.5 * ri * ri + (r - xc) * e)
 
                     sum = Sum2 + Sum4
+                    If Pil(i).Hky(j).vd_sg = 0.0 Then sum = -(Sum1 + Sum3)
                     If sum > 0 Then
                         xeg = xc
                     ElseIf sum < 0 Then
@@ -1085,6 +1092,7 @@ Module Cal_Hky
                     End If
                 Loop
                 Nu = Sum3 + Sum1 - Math.Abs(Pil(i).Hky(j).vd_sg)
+                If Pil(i).Hky(j).vd_sg = 0.0 Then Nu = Sum2 + Sum4 - Math.Abs(Pil(i).Hky(j).md_sg)
                 If Nu > 0.0 Then
                     x0_min = Eo
                 ElseIf Nu < 0.0 Then
