@@ -637,7 +637,8 @@ Partial Public Class FrmMain
             ErMsgMjDt = ""
             ErMsgTitl = "ファイルエラー"
             ErMsgPath = Msg_Lst.HlpPathEp(ErrIndex) + "#page=" + ErNumber.ToString
-            frmError.Show_Dsp(1)
+            ' This runs on the worker thread, so the error form is shown on the UI thread.
+            Me.Invoke(New MethodInvoker(Sub() frmError.Show_Dsp(1)))
             Exit Sub
         End If
 
