@@ -43,8 +43,7 @@ Module Custom_DragEvent
                     ' ChkPirData runs before SaveCheck. A SaveCheck result of 2 leaves the current
                     ' file open.
                     If CInt(SaveCheck()) <> 2 Then
-                        File_Open_SetFMenu(fileName(0))
-                        FrmMain.Set_FileOpen_Form()
+                        If CInt(File_Open_SetFMenu(fileName(0))) = 0 Then FrmMain.Set_FileOpen_Form()
                     End If
                 End If
             End If

@@ -1578,11 +1578,15 @@ Partial Module FILE_IO
 
         Catch fEx As Exception
             ' 例外が発生した時の処理 
-            If (OpenError = False) Then AS_MSG_BOX.AS_MSG("ファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー", Nothing)
+            If (OpenError = False) Then
+                AS_MSG_BOX.AS_MSG("ファイルが見つかりません", MsgBoxStyle.OkOnly, "エラー", Nothing)
+            Else
+                Call Init_Include_Data()
+                AS_MSG_BOX.AS_MSG("ファイルを読み込めません", MsgBoxStyle.OkOnly, "エラー", Nothing)
+            End If
             ' Returns 1 both when the file cannot be opened and on any failure while reading.
-            ' OpenError becomes True as soon as the reader is open, so only the first case shows a
-            ' message. A failure part-way through leaves Blgdata holding the fields read up to
-            ' that point.
+            ' OpenError becomes True as soon as the reader is open. A failure part-way through
+            ' clears the data again, as File_Open_SetFMenu did before the read.
             Return 1
         End Try
 

@@ -732,11 +732,12 @@ Partial Public Class FrmMain
 
             Call GetRecentFile()
         Else
-            Call File_Open(1, RecentFile(j).Text)
+            Dim Ret As Integer = File_Open(1, RecentFile(j).Text)
 
             FILE_NEW_FLG = 0
 
-            Call Set_FileOpen_Form()
+            ' Only a return of 0 reloads the form, as in the Open handler.
+            If Ret = 0 Then Call Set_FileOpen_Form()
 
         End If
     End Sub

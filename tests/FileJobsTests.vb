@@ -143,6 +143,40 @@ Public Class FileJobsTests
     End Sub
 
     ''' <summary>
+    ''' 誤り: 途中に読めない値のある .pr3 を最近のファイルから開くと、読み込めないとメッセージを出し、読みかけのデータを消して無題にする。
+    ''' 開けなかったので、開くと同じく画面は戻さない（選んでいたページのまま）。
+    ''' </summary>
+    <Fact>
+    Public Sub RecentFile_MalformedFileShowsErrorAndKeepsPage()
+        EnterPier("桟橋A")
+        Dim pr3 As String = Path.Combine(dir, "bad.pr3"), sjis = Text.Encoding.GetEncoding("Shift-JIS")
+        FILE_IO.SaveFileAs(pr3, 0)
+        Dim lines As String() = File.ReadAllLines(pr3, sjis)
+        lines(Array.FindIndex(lines, Function(l) l.Contains("$法線直角方向の杭の列数"))) = "99999999999"   'Integer に入らない
+        File.WriteAllLines(pr3, lines, sjis)
+        SaveSetting(FILE_IO.ThisApp, FILE_IO.ThisKey, "RecentFile1", pr3)
+        FILE_IO.GetRecentFile()
+        frm.ToolBt(2).Checked = True
+        Dim shown As String = ""
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each fm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                   shown &= String.Join("", fm.Controls.OfType(Of Label)().Select(Function(l) l.Text)) : fm.Close()
+                               Next
+                           End Sub
+        AS_MSGBOX.AS_MsgBox.AutoAnswer = 0
+        t.Start()
+
+        Invoke("MenuItem_RecentFile_Click", frm.MenuItem_RecentFile01, EventArgs.Empty)
+
+        t.Stop()
+        Assert.Contains("ファイルを読み込めません", shown)
+        Assert.Equal(pir_newName, frm.Text)
+        Assert.Equal({0, 0}, {Blgdata.Kihon.KuiCount(0), Blgdata.Kihon.KuiCount(1)})   '読みかけの列数 3 も消える
+        Assert.True(frm.ToolBt(2).Checked)
+    End Sub
+
+    ''' <summary>
     ''' 誤り: 新しい版で作られた .prz を開くと、メッセージを出して読まない。データは消えているので題名は無題に戻り、
     ''' 上書き保存が前に開いていたファイルの名前で消えたデータを書かない。
     ''' </summary>
