@@ -637,7 +637,8 @@ Partial Public Class FrmMain
             ErMsgMjDt = ""
             ErMsgTitl = "ファイルエラー"
             ErMsgPath = Msg_Lst.HlpPathEp(ErrIndex) + "#page=" + ErNumber.ToString
-            frmError.Show_Dsp(1)
+            ' This runs on the worker thread, so the error form is shown on the UI thread.
+            Me.Invoke(New MethodInvoker(Sub() frmError.Show_Dsp(1)))
             Exit Sub
         End If
 
@@ -731,11 +732,12 @@ Partial Public Class FrmMain
 
             Call GetRecentFile()
         Else
-            Call File_Open(1, RecentFile(j).Text)
+            Dim Ret As Integer = File_Open(1, RecentFile(j).Text)
 
             FILE_NEW_FLG = 0
 
-            Call Set_FileOpen_Form()
+            ' Only a return of 0 reloads the form, as in the Open handler.
+            If Ret = 0 Then Call Set_FileOpen_Form()
 
         End If
     End Sub
